@@ -1,0 +1,6 @@
+''' <summary>
+''' Layout, calculated fields and data source are all set in InitializeComponent.
+''' </summary>
+Public Class RprKoliEtiket
+
+End Class

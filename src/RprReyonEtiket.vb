@@ -1,0 +1,6 @@
+''' <summary>
+''' Label layout, Excel data source and calculated fields are defined in the designer partial.
+''' </summary>
+Public Class RprReyonEtiket
+
+End Class
