@@ -50,4 +50,31 @@ Partial Public Class FrmCarKart
     Dim GridGuncelle As Boolean
     Dim TcGuncelle As Boolean
 
+    ''' <summary>
+    ''' Loads customer carkod: each CARKART column goes into the editor of the same name, and the
+    ''' identity number from KIMLIKLER.
+    ''' </summary>
+    Public Sub EskiCari(carkod As String)
+        Dim dt As New DataTable
+        Dim komut As New SqlCommand("select TOP 1 * from CARKART WITH(NOLOCK) WHERE CARKOD=@carkod", ObredexHizliSatisLibrary.Program.baglan)
+        komut.Parameters.AddWithValue("@carkod", carkod)
+        Dim sadp As New SqlDataAdapter(komut)
+        sadp.Fill(dt)
+        If dt.Rows.Count = 0 Then Return
+        For Each kolon As DataColumn In dt.Columns
+            For Each edit In Controls.Find(kolon.ColumnName, True).OfType(Of BaseEdit)()
+                If TypeOf edit Is CheckEdit Then
+                    CType(edit, CheckEdit).Checked = dt.Rows(0)(kolon).ToString.Trim = "1"
+                Else
+                    edit.EditValue = If(IsDBNull(dt.Rows(0)(kolon)), Nothing, If(TypeOf dt.Rows(0)(kolon) Is String, dt.Rows(0)(kolon).ToString.Trim, dt.Rows(0)(kolon)))
+                End If
+            Next
+        Next
+        komut.CommandText = "select TOP 1 KIMMERNISNO from KIMLIKLER WITH(NOLOCK) WHERE KIMKOD=@carkod"
+        If komut.Connection.State = ConnectionState.Open Then komut.Connection.Close()
+        komut.Connection.Open()
+        KIMMERNISNO.Text = If(komut.ExecuteScalar(), "").ToString.Trim
+        komut.Connection.Close()
+    End Sub
+
 End Class

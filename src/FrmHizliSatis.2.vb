@@ -6,7 +6,7 @@ Partial Public Class FrmHizliSatis
 
     Dim isl As New Program
     Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
-    Dim dt As New DataTable
+    Friend dt As New DataTable
     Dim FisId As String = ""
     Dim Bekle As Boolean = False
     Dim Unvan As String = ""

@@ -14,7 +14,7 @@ Partial Public Class FrmIadeFatura
 
     Private Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     Private dt As New DataTable
-    Private dtfis As New DataTable
+    Friend dtfis As New DataTable
 
     Public Sub New()
 

@@ -38,6 +38,7 @@ Partial Public Class FrmTahsilatGiris
         BEFatura = 2
         FaturasizFatura = 3
         EArşiv = 4
+        Fis = 5
     End Enum
     Public Sub New(ByVal f As FrmHizliSatis, ByVal ftip As SatisTipi)
 
