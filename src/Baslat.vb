@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Data.SqlClient
-Imports ObredexHizliSatisLibrary
-Imports ObredexCommon
-
 ''' <summary>
 ''' The program's start: reads the settings file, sets the shared connection and user state,
 ''' makes the fiscal register bridge and opens the sale screen with a new receipt, or the form

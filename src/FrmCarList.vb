@@ -3,25 +3,25 @@
 ''' picked customer to the screen that opened it.
 ''' </summary>
 Public Class FrmCarList
-    Dim isl As New ObredexHizliSatisLibrary.Program
+    Dim isl As New Program
     Dim frmhizlisatis As FrmHizliSatis
     Dim fkasahar As FrmKasaHar
     Sub New(ByVal ffrmhizlisatis As FrmHizliSatis)
         InitializeComponent()
-        LookAndFeel.TouchUIMode = ObredexHizliSatisLibrary.Program.touchmode
+        LookAndFeel.TouchUIMode = Program.touchmode
         isl.grid_oku(Name, GridControl1)
         frmhizlisatis = ffrmhizlisatis
     End Sub
     Sub New(ByVal ffkasahar As FrmKasaHar)
         InitializeComponent()
-        LookAndFeel.TouchUIMode = ObredexHizliSatisLibrary.Program.touchmode
+        LookAndFeel.TouchUIMode = Program.touchmode
         isl.grid_oku(Name, GridControl1)
         fkasahar = ffkasahar
     End Sub
     Sub liste()
         Try
             ' As in FrmKasaList, * in the typed text is the LIKE wildcard.
-            Dim komut As New SqlClient.SqlCommand("select CARKOD,CARUNVAN from CARKART WITH(NOLOCK) WHERE CARKOD + ' ' + CARUNVAN LIKE @ara ORDER BY CARKOD", ObredexHizliSatisLibrary.Program.baglan)
+            Dim komut As New SqlClient.SqlCommand("select CARKOD,CARUNVAN from CARKART WITH(NOLOCK) WHERE CARKOD + ' ' + CARUNVAN LIKE @ara ORDER BY CARKOD", Program.baglan)
             komut.Parameters.AddWithValue("@ara", "%" & txtara.Text.Trim.ToUpper.Replace("*", "%") & "%")
             Dim dt As New DataTable
             Dim sadp As New SqlClient.SqlDataAdapter(komut)

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports ObredexHizliSatisLibrary
-
 ''' <summary>The bridge the forms take: the fiscal register and a log file.</summary>
 Public Class Kopru
     Implements IBridge

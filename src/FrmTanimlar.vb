@@ -1,0 +1,4 @@
+Public Class FrmTanimlar
+    Inherits DevExpress.XtraEditors.XtraForm
+    Friend WithEvents txtKasKod As New DevExpress.XtraEditors.ButtonEdit
+End Class
