@@ -40,6 +40,60 @@ Module Baslat
         Islemler.Command = New SqlCommand With {.Connection = Program.baglan}
     End Sub
 
+    ''' <summary>
+    ''' The user and the POS parameters from the database: TKULDETAY for KULKOD, the user's TANIM row,
+    ''' ISLEMTIP, BARKODBOY and the next FATFISREFNO.
+    ''' </summary>
+    Sub ParametreYukle()
+        Dim oku = Function(sql As String) As DataTable
+                      Dim cmd As New SqlCommand(sql, Program.baglan)
+                      cmd.Parameters.AddWithValue("@KULKOD", Program.KULKOD)
+                      Dim dt As New DataTable
+                      Dim sadp As New SqlDataAdapter(cmd)
+                      sadp.Fill(dt)
+                      Return dt
+                  End Function
+        Dim kul = oku("select TOP 1 KULADI,KULDEPARTMAN from TKULDETAY WITH(NOLOCK) WHERE KULKOD=@KULKOD")
+        Dim tanim = oku("select TOP 1 * from TANIM WITH(NOLOCK) WHERE TANKULKOD=@KULKOD")
+        If kul.Rows.Count = 0 Or tanim.Rows.Count = 0 Then Throw New Exception("Kullanıcı veya tanımları bulunamadı: " & Program.KULKOD)
+        Program.KULADI = kul(0)("KULADI").ToString.Trim
+        Program.KULDEPARTMAN = kul(0)("KULDEPARTMAN").ToString.Trim
+        Dim t = tanim.Rows(0)
+        Dim metin = Function(ad As String) t(ad).ToString.Trim
+        Dim sayi = Function(ad As String) If(IsDBNull(t(ad)), 0, CInt(t(ad)))
+        Program.ParamCarKod = metin("TANCARKOD")
+        Program.ParamSatisFiyNo = metin("TANSATISFIYNO")
+        Program.ParamDepkod = metin("TANDEPKOD")
+        Program.ParamKasKod = metin("TANKASKOD")
+        Program.ParamKasAdi = metin("TANKASADI")
+        Program.ParamKasKartKod = metin("TANKASKARTKOD")
+        Program.ParamPosKod = metin("TANPOSKOD")
+        Program.ParamPosAdi = metin("TANPOSADI")
+        Program.ParamPosKartKod = metin("TANPOSKARTKOD")
+        Program.ParamFatFisTip = sayi("TANFATFISTIP")
+        Program.ParamFisTip = sayi("TANFISTIP")
+        Program.ParamIadeFatFisTip = sayi("TANIADEFATFISTIP")
+        Program.ParamHediyeFisTip = sayi("TANHEDIYEFISTIP")
+        Program.ParamStkFisRefNo = sayi("TANSTKFISREFNO")
+        Program.ParamCarFisRefNo = sayi("TANCARFISREFNO")
+        Program.ParamBanFisRefNo = sayi("TANBANFISREFNO")
+        Program.ParamEvrOnTaki = metin("TANFATONTAKI")
+        Program.ParamEvrHaneBoy = sayi("TANFATHANEBOY")
+        Program.ParamEvrNo = sayi("TANFATNO")
+        Program.ParamEEvrOnTaki = metin("TANEFATONTAKI")
+        Program.ParamEEvrHaneBoy = sayi("TANEFATHANEBOY")
+        Program.ParamEEvrNo = sayi("TANEFATNO")
+        Program.ParamTeraziPort = metin("TANTERAZIPORT")
+        Program.ParamAcikHesCalFlag = sayi("TANACIKHESCALFLAG") = 1
+        Program.ParamHediyeCekCalFlag = sayi("TANHEDIYECEKCALFLAG") = 1
+        Program.ParamFiyatDegFlag = sayi("TANFIYATDEGFLAG") = 1
+        Program.EFatura = sayi("TANEFATFLAG") = 1
+        Program.EArsiv = sayi("TANEARSIVFLAG") = 1
+        Program.ParamTblIslemtip = oku("select * from ISLEMTIP WITH(NOLOCK) WHERE ISLEMNO IN (1,2,4,6) ORDER BY ISLEMNO")
+        Program.ParamTartiTable = oku("select * from BARKODBOY WITH(NOLOCK) ORDER BY BARBOYNO")
+        Program.ParamFatFisRefNo = CInt(oku("select ISNULL(MAX(FATFISREFNO),0)+1 from FATFIS WITH(NOLOCK)").Rows(0)(0))
+    End Sub
+
     ''' <summary>The form named on the command line, made with the bridge where it takes one.</summary>
     Function FormAc(ad As String, kopru As IBridge) As Form
         Dim tip = GetType(Baslat).Assembly.GetTypes().FirstOrDefault(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso String.Equals(t.Name, ad, StringComparison.OrdinalIgnoreCase))
@@ -53,6 +107,7 @@ Module Baslat
         Application.SetCompatibleTextRenderingDefault(False)
         Try
             Hazirla(AyarOku(AyarDosyasi()))
+            ParametreYukle()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "SyvaTo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
