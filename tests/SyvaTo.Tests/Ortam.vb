@@ -1,0 +1,74 @@
+''' <summary>
+''' The tests' database: a new catalog on the SQL Server stand-in, made by the program's own POS
+''' script and the sample data of tests/Data, with the start's settings pointed at it. Message
+''' boxes are closed and counted, so a test that raises one fails instead of waiting.
+''' </summary>
+Public Module Ortam
+    Public ReadOnly Kutular As New List(Of String)
+    Private hazir As Boolean
+    Private WithEvents Bekci As New Timer With {.Interval = 300}
+
+    Public Function Kok() As String
+        Dim dizin = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(dizin, "SyvaTo.slnx"))
+            dizin = Path.GetDirectoryName(dizin.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        Return dizin
+    End Function
+
+    Public Sub BetikCalistir(baglanti As String, dosya As String)
+        Using con As New SqlClient.SqlConnection(baglanti)
+            con.Open()
+            For Each parca In Text.RegularExpressions.Regex.Split(File.ReadAllText(dosya), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If parca.Trim <> "" Then
+                    Dim cmd As New SqlClient.SqlCommand(parca, con)
+                    cmd.ExecuteNonQuery()
+                End If
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Makes the database once per run, then reloads the user and the parameters.</summary>
+    Public Sub Hazirla()
+        If Not hazir Then
+            Dim ayar = SyvaTo.Baslat.AyarOku(Path.Combine(Kok(), "src", "SyvaTo.ini"))
+            Dim sb As New SqlClient.SqlConnectionStringBuilder(ayar("BAGLANTI"))
+            Dim katalog = "TEST" & Now.ToString("HHmmssfff")
+            sb.InitialCatalog = "master"
+            Using con As New SqlClient.SqlConnection(sb.ConnectionString)
+                con.Open()
+                Dim cmd As New SqlClient.SqlCommand("CREATE DATABASE " & katalog, con)
+                cmd.ExecuteNonQuery()
+            End Using
+            sb.InitialCatalog = katalog
+            BetikCalistir(sb.ConnectionString, Path.Combine(Kok(), "src", "Database", "Pos.sql"))
+            BetikCalistir(sb.ConnectionString, Path.Combine(Kok(), "tests", "Data", "Ornek.sql"))
+            ayar("BAGLANTI") = sb.ConnectionString
+            ayar("OBREDEXNAME") = katalog
+            ayar("LAYOUTPATH") = Path.Combine(Path.GetTempPath(), katalog)
+            SyvaTo.Baslat.Hazirla(ayar)
+            hazir = True
+        End If
+        SyvaTo.Baslat.ParametreYukle()
+        Kutular.Clear()
+        Bekci.Start()
+    End Sub
+
+    Private Sub Bekci_Tick(sender As Object, e As EventArgs) Handles Bekci.Tick
+        For Each frm In Application.OpenForms.Cast(Of Form).ToList()
+            If frm.GetType.Namespace = "System.Windows.Forms" Then
+                Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                frm.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the form handle its pending events.</summary>
+    Public Sub Bekle(Optional ms As Integer = 200)
+        Dim son = Now.AddMilliseconds(ms)
+        While Now < son
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+End Module
