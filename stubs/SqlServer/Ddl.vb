@@ -24,7 +24,6 @@ Partial Public Class SqlSession
 
     Private Function ParseTableName(toks As List(Of Tok), k As Integer) As TableName
         Dim parts As New List(Of String)
-        Dim start = k
         k = ReadNameChain(toks, k, parts)
         If parts.Count = 0 Then Throw Translator.Untranslatable("a missing object name", toks)
         Dim t As New TableName With {.Spelling = parts(parts.Count - 1), .Db = db, .[Next] = k}

@@ -360,7 +360,6 @@ Partial Public Class SqlSession
         Dim k = 1
         If k < toks.Count AndAlso toks(k).IsWord("INTO") Then k += 1
         ' table name chain
-        Dim nameStart = k
         Dim parts As New List(Of String)
         k = ReadNameChain(toks, k, parts)
         If parts.Count = 0 Then Throw Translator.Untranslatable("INSERT", s)
