@@ -42,7 +42,7 @@ Partial Public Class FrmHizliSatis
     ''' With no lines nothing can be moved, edited or deleted. With a single line there is nowhere
     ''' to move it.
     ''' </summary>
-    Private Sub TileView2_RowCountChanged(sender As Object, e As EventArgs)
+    Private Sub TileView2_RowCountChanged(sender As Object, e As EventArgs) Handles TileView2.RowCountChanged
         Try
             If TileView2.DataRowCount = 0 Then
                 btnyukari.Enabled = False
@@ -64,7 +64,7 @@ Partial Public Class FrmHizliSatis
         End Try
 
     End Sub
-    Private Sub TileView2_FocusedRowObjectChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowObjectChangedEventArgs)
+    Private Sub TileView2_FocusedRowObjectChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowObjectChangedEventArgs) Handles TileView2.FocusedRowObjectChanged
         Try
             If e.RowHandle >= 0 Then
                 btnyukari.Enabled = True
@@ -323,7 +323,7 @@ Partial Public Class FrmHizliSatis
     ''' <summary>
     ''' A double-click on the grid runs the same path as the edit button.
     ''' </summary>
-    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
         Try
             Btndegistir_Click(sender, e)
         Catch ex As Exception
@@ -426,7 +426,7 @@ Partial Public Class FrmHizliSatis
         End Try
     End Sub
 
-    Private Sub TileView2_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs)
+    Private Sub TileView2_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles TileView2.PopupMenuShowing
         Try
             Dim OpenFileDialog1 As New OpenFileDialog
             If OpenFileDialog1.ShowDialog = DialogResult.OK Then

@@ -135,6 +135,12 @@ Namespace DevExpress.XtraGrid.Views.Tile
             RaiseClick(e)
         End Sub
 
+        Public Event PopupMenuShowing As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventHandler
+
+        Friend Sub RaisePopupMenu(p As Point, rowHandle As Integer)
+            RaiseEvent PopupMenuShowing(Me, New DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs(If(rowHandle >= 0, DevExpress.XtraGrid.Views.Grid.GridMenuType.Row, DevExpress.XtraGrid.Views.Grid.GridMenuType.User), p, rowHandle))
+        End Sub
+
         Friend Sub TileDoubleClicked(e As EventArgs)
             RaiseDoubleClick(e)
         End Sub
@@ -389,6 +395,7 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
             _view.RaiseMouseUp(e)
+            If e.Button = MouseButtons.Right Then _view.RaisePopupMenu(e.Location, HitRow(e.Location))
         End Sub
 
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
