@@ -180,7 +180,7 @@ Partial Public Class FrmHizliSatis
                         ' row never shifts the indexes of the matches still waiting to be deleted.
                         For z = j.Count - 1 To 0 Step -1
                             If j.Contains(j(z)) Then
-                                dt.Rows(j(z)).Delete()
+                                TileView2.GetDataRow(j(z)).Delete()
                                 txtbarkod.Text = ""
                             End If
                         Next

@@ -63,6 +63,27 @@ Public Module Ortam
         Next
     End Sub
 
+    ''' <summary>Raises a control's event as the user's key or click would (its protected OnXxx).</summary>
+    Public Sub Olay(ctl As Object, ad As String, e As EventArgs)
+        ctl.GetType().GetMethod(ad, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    End Sub
+
+    Public Sub Tus(ctl As Control, tus As Keys)
+        Olay(ctl, "OnKeyDown", New KeyEventArgs(tus))
+    End Sub
+
+    ''' <summary>Runs yap on the first open T once the program shows it (modal dialogs included).</summary>
+    Public Sub AcilincaYap(Of T As Form)(yap As Action(Of T))
+        Dim zaman As New Timer With {.Interval = 200}
+        AddHandler zaman.Tick, Sub()
+                                   Dim frm = Application.OpenForms.OfType(Of T).FirstOrDefault()
+                                   If frm Is Nothing OrElse Not frm.Visible Then Return
+                                   zaman.Stop()
+                                   yap(frm)
+                               End Sub
+        zaman.Start()
+    End Sub
+
     ''' <summary>Lets the form handle its pending events.</summary>
     Public Sub Bekle(Optional ms As Integer = 200)
         Dim son = Now.AddMilliseconds(ms)
