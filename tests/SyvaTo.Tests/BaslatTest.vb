@@ -23,4 +23,19 @@ Public Class BaslatTest
         Assert.Equal("AHMET YILMAZ", CType(frm, SyvaTo.FrmKullaniciInfo).txtkuladi.Text)
         Assert.Throws(Of ArgumentException)(Function() SyvaTo.Baslat.FormAc("FrmYok", Nothing))
     End Sub
+
+    <Fact>
+    Public Sub BaglantiFormuSunucununVeritabanlariniListeler()
+        Ortam.Hazirla()
+        Dim sb As New SqlClient.SqlConnectionStringBuilder(Program.baglan.ConnectionString)
+        Dim frm As New SyvaTo.FrmConnection
+        frm.Show()
+        frm.txtserver.Text = sb.DataSource
+        frm.txtsqlname.Text = sb.UserID
+        frm.txtsqlsifre.Text = "syvato"
+        Ortam.Olay(frm.txtsqlsifre, "OnLeave", EventArgs.Empty)
+        Assert.Contains(Program.ObredexName, frm.txtdatabase.Properties.Items.Cast(Of Object).Select(Function(o) o.ToString))
+        frm.Close()
+        Assert.Empty(Ortam.Kutular)
+    End Sub
 End Class

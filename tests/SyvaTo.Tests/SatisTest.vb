@@ -103,6 +103,19 @@ Public Class SatisTest
     End Sub
 
     <Fact>
+    Public Sub UrunListesiKolonDuzeniSaklanirVeAcilistaGeriGelir()
+        Dim ilk As New FrmStkList(frm)
+        ilk.Show()
+        ilk.GridView1.Columns(0).Width = 321
+        Call New Program().grid_yaz(ilk.Name, ilk.GridView1)
+        ilk.Close()
+        Dim ikinci As New FrmStkList(frm)
+        ikinci.Show()
+        Assert.Equal(321, ikinci.GridView1.Columns(0).Width)
+        ikinci.Close()
+    End Sub
+
+    <Fact>
     Public Sub FiyatGorFiyatVeKdvOraniGosterir()
         Dim bulunan As String = ""
         Ortam.AcilincaYap(Of FrmUrunFiyatGor)(Sub(d)
