@@ -5,6 +5,8 @@
 ''' </summary>
 Public Module Ortam
     Public ReadOnly Kutular As New List(Of String)
+    ''' <summary>When set, a question box is answered OK instead of being closed.</summary>
+    Public Onay As Boolean
     Private hazir As Boolean
     Private WithEvents Bekci As New Timer With {.Interval = 300}
 
@@ -51,6 +53,7 @@ Public Module Ortam
         End If
         SyvaTo.Baslat.ParametreYukle()
         Kutular.Clear()
+        Onay = False
         Bekci.Start()
     End Sub
 
@@ -58,7 +61,7 @@ Public Module Ortam
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType.Namespace = "System.Windows.Forms" Then
                 Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                frm.Close()
+                If Onay Then frm.DialogResult = DialogResult.OK Else frm.Close()
             End If
         Next
     End Sub

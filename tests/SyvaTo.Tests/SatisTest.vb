@@ -61,6 +61,24 @@ Public Class SatisTest
     End Sub
 
     <Fact>
+    Public Sub SatirlarArasindaGezinilirVeTumuSilinir()
+        Okut("10001")
+        Okut("10002")
+        Okut("10003")
+        Assert.Equal(2, frm.TileView2.FocusedRowHandle)
+        Assert.False(frm.btnasagi.Enabled)
+        frm.btnyukari.PerformClick()
+        frm.btnyukari.PerformClick()
+        Assert.Equal(0, frm.TileView2.FocusedRowHandle)
+        Assert.False(frm.btnyukari.Enabled)
+        Ortam.Onay = True
+        frm.BarButtonItem1.PerformClick()
+        Assert.Empty(Satirlar())
+        Assert.Equal(0D, CDec(frm.txtGenelTop.EditValue))
+        Assert.False(frm.btnsil.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub BilinmeyenVeSatisiDurdurulmusUrunEklenmez()
         Okut("999")
         Okut("8690000000050")
@@ -98,7 +116,7 @@ Public Class SatisTest
                                                Assert.Equal(1, d.GridView1.DataRowCount)
                                                Ortam.Olay(d.GridControl1, "OnDoubleClick", EventArgs.Empty)
                                            End Sub)
-        frm.BarButtonItem9.PerformClick()
+        Ortam.Tus(frm, Keys.F6)
         Assert.Equal({"10001=1/32,50"}, Satirlar())
     End Sub
 
