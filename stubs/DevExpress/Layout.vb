@@ -416,7 +416,7 @@ Namespace DevExpress.XtraLayout
             Dim found = False
             For Each it In group.Children()
                 Dim ci = TryCast(it, LayoutControlItem)
-                If ci IsNot Nothing AndAlso ci.Control IsNot Nothing AndAlso ci.Control.Location <> Point.Empty AndAlso Not ci.TextVisible Then
+                If ci IsNot Nothing AndAlso ci.Control IsNot Nothing AndAlso Placed(ci.Control) AndAlso Not ci.TextVisible Then
                     p = New Point(ci.Control.Left - ci.Location.X - ci.Padding.Left, ci.Control.Top - ci.Location.Y - ci.Padding.Top)
                     found = True
                     Exit For
@@ -433,6 +433,10 @@ Namespace DevExpress.XtraLayout
             Return p
         End Function
 
+        Private Shared Function Placed(c As Control) As Boolean
+            Return c.Location <> Point.Empty AndAlso c.Left >= 0 AndAlso c.Top >= 0
+        End Function
+
         ''' <summary>Rectangle of an item in this control.</summary>
         Private Function ItemBounds(item As BaseLayoutItem) As Rectangle
             Dim o = Origin(item.ParentGroup)
@@ -444,9 +448,9 @@ Namespace DevExpress.XtraLayout
             _origins.Clear()
             Dim items = AllItems()
             Dim controlItems = items.OfType(Of LayoutControlItem)().Where(Function(i) i.Control IsNot Nothing).ToList()
-            ' Designer left no positions: place each control in its item's cell.
-            If controlItems.Count > 0 AndAlso controlItems.All(Function(i) i.Control.Location = Point.Empty) Then
-                For Each ci In controlItems
+            ' Controls the designer left unplaced (at the origin, or off the control) go in their item's cell.
+            If controlItems.Count > 0 Then
+                For Each ci In controlItems.Where(Function(i) Not Placed(i.Control)).ToList()
                     Dim r = ItemBounds(ci)
                     Dim textW = If(ci.TextVisible AndAlso Not String.IsNullOrEmpty(ci.Text), Math.Max(ci.TextSize.Width, TextRenderer.MeasureText(ci.Text, Font).Width) + ci.TextToControlDistance, 0)
                     ci.Control.Bounds = New Rectangle(r.X + ci.Padding.Left + textW, r.Y + ci.Padding.Top, Math.Max(10, r.Width - ci.Padding.Left - ci.Padding.Right - textW), Math.Max(10, r.Height - ci.Padding.Top - ci.Padding.Bottom))
