@@ -35,7 +35,7 @@ Module Baslat
         Program.AnaObredexName = deger("ANAOBREDEXNAME")
         Program.KULKOD = deger("KULKOD")
         Islemler.KulKod = Program.KULKOD
-        Islemler.LayoutPath = If(deger("LAYOUTPATH") = "", Path.Combine(Path.GetTempPath(), "SyvaTo"), deger("LAYOUTPATH"))
+        Islemler.LayoutPath = Islemler.LayoutFolder(deger("LAYOUTPATH"))
         Directory.CreateDirectory(Islemler.LayoutPath)
         Islemler.Command = New SqlCommand With {.Connection = Program.baglan}
     End Sub
