@@ -62,11 +62,12 @@ Partial Public Class FrmCarKart
         sadp.Fill(dt)
         If dt.Rows.Count = 0 Then Return
         For Each kolon As DataColumn In dt.Columns
+            Dim deger = dt.Rows(0)(kolon)
             For Each edit In Controls.Find(kolon.ColumnName, True).OfType(Of BaseEdit)()
                 If TypeOf edit Is CheckEdit Then
-                    CType(edit, CheckEdit).Checked = dt.Rows(0)(kolon).ToString.Trim = "1"
+                    CType(edit, CheckEdit).Checked = deger.ToString.Trim = "1"
                 Else
-                    edit.EditValue = If(IsDBNull(dt.Rows(0)(kolon)), Nothing, If(TypeOf dt.Rows(0)(kolon) Is String, dt.Rows(0)(kolon).ToString.Trim, dt.Rows(0)(kolon)))
+                    edit.EditValue = If(IsDBNull(deger), Nothing, If(TypeOf deger Is String, deger.ToString.Trim, deger))
                 End If
             Next
         Next
