@@ -16,6 +16,9 @@ if ! locale -a 2>/dev/null | grep -qi '^tr_TR.utf8'; then
   sed -i 's/^# *tr_TR.UTF-8/tr_TR.UTF-8/' /etc/locale.gen && locale-gen >/dev/null
 fi
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all
+# CUPS with a PDF printer "PDF" as the default one (cups-pdf writes to ~/PDF)
+pgrep -x cupsd >/dev/null || { /usr/sbin/cupsd; sleep 1; }
+lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; } 2>/dev/null
 dotnet build SyvaTo.slnx -c Release -v q -nologo 2>&1 | grep -E "error|Warn|Error" | sort -u | head -50
 [ -f tests/SyvaTo.Tests/bin/Release/net48/SyvaTo.Tests.dll ] || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/SqlServer/start.sh || { echo "0 passed, 1 failed"; exit 1; }
