@@ -117,9 +117,14 @@ Module Baslat
             Application.Run(FormAc(args(0), kopru))
             Return
         End If
-        Dim frm As New FrmHizliSatis(kopru)
-        frm.yenifis()
-        frm.WindowState = FormWindowState.Maximized
-        Application.Run(frm)
+        Application.Run(SatisEkrani(kopru))
     End Sub
+
+    ''' <summary>The sale screen; its first receipt starts once it is shown, so that the barcode box takes the focus.</summary>
+    Function SatisEkrani(kopru As IBridge) As FrmHizliSatis
+        Dim frm As New FrmHizliSatis(kopru)
+        AddHandler frm.Shown, Sub() frm.yenifis()
+        frm.WindowState = FormWindowState.Maximized
+        Return frm
+    End Function
 End Module

@@ -24,32 +24,42 @@ Partial Class FrmTanimHizliMenu
         txtAdi = New DevExpress.XtraEditors.TextEdit()
         btnEkle = New DevExpress.XtraEditors.SimpleButton()
         btnSil = New DevExpress.XtraEditors.SimpleButton()
+        LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        LabelControl2 = New DevExpress.XtraEditors.LabelControl()
         SuspendLayout()
+        ' LabelControl1
+        LabelControl1.Location = New Point(12, 12)
+        LabelControl1.Name = "LabelControl1"
+        LabelControl1.Text = "Stok Kodu"
+        ' LabelControl2
+        LabelControl2.Location = New Point(218, 12)
+        LabelControl2.Name = "LabelControl2"
+        LabelControl2.Text = "Buton Adı"
         ' txtBarkod
-        txtBarkod.Location = New Point(12, 12)
+        txtBarkod.Location = New Point(12, 32)
         txtBarkod.Name = "txtBarkod"
         txtBarkod.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         txtBarkod.Size = New Size(200, 28)
         txtBarkod.TabIndex = 0
         ' txtAdi
-        txtAdi.Location = New Point(218, 12)
+        txtAdi.Location = New Point(218, 32)
         txtAdi.Name = "txtAdi"
         txtAdi.Size = New Size(300, 28)
         txtAdi.TabIndex = 1
         ' btnEkle
-        btnEkle.Location = New Point(524, 12)
+        btnEkle.Location = New Point(524, 32)
         btnEkle.Name = "btnEkle"
         btnEkle.Size = New Size(100, 28)
         btnEkle.TabIndex = 2
         btnEkle.Text = "Ekle"
         ' btnSil
-        btnSil.Location = New Point(630, 12)
+        btnSil.Location = New Point(630, 32)
         btnSil.Name = "btnSil"
         btnSil.Size = New Size(100, 28)
         btnSil.TabIndex = 3
         btnSil.Text = "Sil"
         ' GridControl1
-        GridControl1.Location = New Point(12, 50)
+        GridControl1.Location = New Point(12, 70)
         GridControl1.MainView = GridView1
         GridControl1.Name = "GridControl1"
         GridControl1.Size = New Size(718, 400)
@@ -73,12 +83,14 @@ Partial Class FrmTanimHizliMenu
         GridColumn2.Visible = True
         GridColumn2.VisibleIndex = 1
         ' FrmTanimHizliMenu
-        ClientSize = New Size(742, 462)
+        ClientSize = New Size(742, 482)
         Controls.Add(GridControl1)
         Controls.Add(btnSil)
         Controls.Add(btnEkle)
         Controls.Add(txtAdi)
         Controls.Add(txtBarkod)
+        Controls.Add(LabelControl1)
+        Controls.Add(LabelControl2)
         Name = "FrmTanimHizliMenu"
         StartPosition = FormStartPosition.CenterScreen
         Text = "Hızlı Menü Tanımları"
@@ -93,4 +105,6 @@ Partial Class FrmTanimHizliMenu
     Friend WithEvents txtAdi As DevExpress.XtraEditors.TextEdit
     Friend WithEvents btnEkle As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnSil As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
 End Class

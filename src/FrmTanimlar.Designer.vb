@@ -43,6 +43,7 @@ Partial Class FrmTanimlar
         ' GridView1
         GridView1.GridControl = GridControl1
         GridView1.Name = "GridView1"
+        GridView1.OptionsView.ColumnAutoWidth = False
         ' FrmTanimlar
         ClientSize = New Size(742, 462)
         Controls.Add(GridControl1)

@@ -13,6 +13,7 @@ Public Class FrmTanimlar
         Dim sadp As New SqlDataAdapter(cmd)
         sadp.Fill(dt)
         GridControl1.DataSource = dt
+        GridView1.BestFitColumns()
         If dt.Rows.Count > 0 Then txtKasKod.Text = dt(0)("TANKASKARTKOD").ToString.Trim
     End Sub
 

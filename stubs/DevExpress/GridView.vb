@@ -116,6 +116,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event RowCellStyle As RowCellStyleEventHandler
         Public Event PopupMenuShowing As PopupMenuShowingEventHandler
 
+        ''' <summary>Sizes each column to its header and values.</summary>
+        Public Sub BestFitColumns()
+            _display.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        End Sub
+
         Public Sub New()
             Appearance = New GridViewAppearances()
             OptionsCustomization = New GridOptionsCustomization()

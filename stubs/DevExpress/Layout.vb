@@ -475,6 +475,12 @@ Namespace DevExpress.XtraLayout
                     c.Enabled = True
                 End If
             Next
+            ' OptionsFocus.EnableAutoTabOrder: focus goes by the layout, top-left first, then across and down.
+            Dim sira = 0
+            For Each ctl In controlItems.Select(Function(x) x.Control).OrderBy(Function(x) x.Top).ThenBy(Function(x) x.Left)
+                ctl.TabIndex = sira
+                sira += 1
+            Next
             UpdateTabHeaders(items)
             Invalidate()
         End Sub

@@ -7,8 +7,7 @@ Public Class SatisTest
 
     Public Sub New()
         Ortam.Hazirla()
-        frm = New FrmHizliSatis(New Kopru(Nothing, Path.GetTempFileName()))
-        frm.yenifis()
+        frm = Baslat.SatisEkrani(New Kopru(Nothing, Path.GetTempFileName()))
         frm.Show()
         Ortam.Bekle()
     End Sub
@@ -27,6 +26,14 @@ Public Class SatisTest
     Private Function Satirlar() As String()
         Return Enumerable.Range(0, frm.TileView2.DataRowCount).Select(Function(i) frm.TileView2.GetRowCellValue(i, "FATHARSTKKOD").ToString & "=" & CDec(frm.TileView2.GetRowCellValue(i, "FATHARMIKTAR")).ToString("0.###") & "/" & CDec(frm.TileView2.GetRowCellValue(i, "FATHARTUTAR")).ToString("0.00")).ToArray()
     End Function
+
+    <Fact>
+    Public Sub IlkBarkodEkranaDokunmadanSatiraEklenir()
+        Dim odak = frm.ActiveControl
+        odak.Text = "8690000000012"
+        Ortam.Tus(odak, Keys.Enter)
+        Assert.Equal({"10001=1/32,50"}, Satirlar())
+    End Sub
 
     <Fact>
     Public Sub OkutulanUrunlerTartiliEtiketVeToplamlar()
@@ -137,8 +144,8 @@ Public Class SatisTest
     Public Sub FiyatGorFiyatVeKdvOraniGosterir()
         Dim bulunan As String = ""
         Ortam.AcilincaYap(Of FrmUrunFiyatGor)(Sub(d)
-                                                    d.txtBarKod.Text = "8690000000043"
-                                                    Ortam.Tus(d.txtBarKod, Keys.Enter)
+                                                    d.ActiveControl.Text = "8690000000043"
+                                                    Ortam.Tus(d.ActiveControl, Keys.Enter)
                                                     bulunan = d.txtStkCins.Text & " " & CDec(d.txtFiyat.EditValue).ToString("0.00") & " %" & CDec(d.txtKdvOrani.EditValue).ToString("0")
                                                     d.Close()
                                                 End Sub)
