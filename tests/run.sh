@@ -24,7 +24,7 @@ dotnet build SyvaTo.slnx -c Release -v q -nologo 2>&1 | grep -E "error|Warn|Erro
 bash stubs/SqlServer/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 out=$(mktemp)
 pkgs=$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: *//')
-xvfb-run -a mono "$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+xvfb-run -a -s "-screen 0 1920x1080x24" mono "$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/SyvaTo.Tests/bin/Release/net48/SyvaTo.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
 bash stubs/SqlServer/stop.sh >/dev/null 2>&1
 sum=$(grep -E "Total: [0-9]+" "$out" | tail -1)
