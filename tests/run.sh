@@ -22,11 +22,13 @@ lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share
 dotnet build SyvaTo.slnx -c Release -v q -nologo 2>&1 | grep -E "error|Warn|Error" | sort -u | head -50
 [ -f tests/SyvaTo.Tests/bin/Release/net48/SyvaTo.Tests.dll ] || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/SqlServer/start.sh || { echo "0 passed, 1 failed"; exit 1; }
+bash stubs/EFatura/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 out=$(mktemp)
 pkgs=$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: *//')
 xvfb-run -a mono "$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/SyvaTo.Tests/bin/Release/net48/SyvaTo.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
 bash stubs/SqlServer/stop.sh >/dev/null 2>&1
+bash stubs/EFatura/stop.sh >/dev/null 2>&1
 sum=$(grep -E "Total: [0-9]+" "$out" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$sum"); failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$sum")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$sum"); skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$sum")
