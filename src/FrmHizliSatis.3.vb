@@ -392,6 +392,9 @@ Partial Public Class FrmHizliSatis
                     txtKrediLimit.EditValue = CDec(dr("CARKREDILIMIT").ToString)
                     txtbakiye.EditValue = CDec(dr("CARBAKIYE").ToString)
                     txtAciklama.Text = ""
+                    ' The customer's sale price number (CARSTKSATISFIYNO); none or 0 keeps price number 1.
+                    Dim CarFiyNo As String = dr("CARSTKSATISFIYNO").ToString.Trim
+                    If CarFiyNo = "" Or CarFiyNo = "0" Then CarFiyNo = "1"
                     If dr("CAREFATFLAG").ToString.Trim = "1" Then
                         chkEFatura.Checked = True
                     Else
@@ -454,8 +457,8 @@ Partial Public Class FrmHizliSatis
                         txtEPosta.Text = ""
                         txtAdres.Text = ""
                     End If
-                    ' Every line is repriced at price number 1. A line with no such price keeps
-                    ' its current price and amount.
+                    ' Every line is repriced at the customer's price number. A line with no such
+                    ' price keeps its current price and amount.
                     Dim PesinFiy As Decimal = 0D
                     For i = 0 To TileView2.DataRowCount - 1
                         If txtOzKod2.Text = "BİLGİ FİŞİ" Then
@@ -464,9 +467,10 @@ Partial Public Class FrmHizliSatis
                         Else
                             Dim StkKod = TileView2.GetRowCellValue(i, "FATHARSTKKOD").ToString
                             Dim Miktar = CDec(TileView2.GetRowCellValue(i, "FATHARMIKTAR").ToString)
-                            cmd.CommandText = "select TOP 1 STKFIYTUTAR from STKFIYAT WITH(NOLOCK) WHERE STKFIYSTKKOD=@StkKod AND STKFIYNO='" & 1 & "'"
+                            cmd.CommandText = "select TOP 1 STKFIYTUTAR from STKFIYAT WITH(NOLOCK) WHERE STKFIYSTKKOD=@StkKod AND STKFIYNO=@FiyNo"
                             cmd.Parameters.Clear()
                             cmd.Parameters.AddWithValue("@StkKod", StkKod)
+                            cmd.Parameters.AddWithValue("@FiyNo", CarFiyNo)
                             ' Any earlier reader is closed so that none is still open on baglan
                             ' when the next one starts. Closing an already closed reader does
                             ' nothing.

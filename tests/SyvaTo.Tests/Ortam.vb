@@ -60,7 +60,8 @@ Public Module Ortam
     Private Sub Bekci_Tick(sender As Object, e As EventArgs) Handles Bekci.Tick
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType.Namespace = "System.Windows.Forms" Then
-                Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                ' A message box's text is not a control under Mono: it is read from its msgbox_text field.
+                Kutular.Add(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(frm) & " " & String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                 If Onay Then frm.DialogResult = DialogResult.OK Else frm.Close()
             End If
         Next

@@ -2,31 +2,7 @@ Imports SyvaTo
 
 ''' <summary>The sale screen's product jobs: scanning, quick tiles, line edits, lists and the price check.</summary>
 Public Class SatisTest
-    Implements IDisposable
-    Private ReadOnly frm As FrmHizliSatis
-
-    Public Sub New()
-        Ortam.Hazirla()
-        frm = New FrmHizliSatis(New Kopru(Nothing, Path.GetTempFileName()))
-        frm.yenifis()
-        frm.Show()
-        Ortam.Bekle()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.OfType(Of FrmHizliSatis).ToList()
-            f.Close()
-        Next
-    End Sub
-
-    Private Sub Okut(kod As String)
-        frm.txtbarkod.Text = kod
-        Ortam.Tus(frm.txtbarkod, Keys.Enter)
-    End Sub
-
-    Private Function Satirlar() As String()
-        Return Enumerable.Range(0, frm.TileView2.DataRowCount).Select(Function(i) frm.TileView2.GetRowCellValue(i, "FATHARSTKKOD").ToString & "=" & CDec(frm.TileView2.GetRowCellValue(i, "FATHARMIKTAR")).ToString("0.###") & "/" & CDec(frm.TileView2.GetRowCellValue(i, "FATHARTUTAR")).ToString("0.00")).ToArray()
-    End Function
+    Inherits SatisEkrani
 
     <Fact>
     Public Sub OkutulanUrunlerTartiliEtiketVeToplamlar()
