@@ -128,20 +128,16 @@ Public Class CariTest
     Public Sub MusteriBilgileriAlanlariSiraylaDenetlerVazgecinceDegistirmez()
         ObredexHizliSatisLibrary.Program.EArsiv = True
         Ortam.AcilincaYap(Of FrmMusteriBilgileri)(Sub(d)
+                                                        ' Each field is left wrong in turn, OK refuses it, then it is filled.
                                                         d.txtCarUnvan.Text = ""
-                                                        d.SimpleButton1.PerformClick()
-                                                        d.txtCarUnvan.Text = "YENİ MÜŞTERİ LTD."
                                                         d.txtVerDaire.Text = ""
-                                                        d.SimpleButton1.PerformClick()
-                                                        d.txtVerDaire.Text = "KADIKÖY"
                                                         d.txtVerHesNo.Text = "123456789"
-                                                        d.SimpleButton1.PerformClick()
-                                                        d.txtVerHesNo.Text = "12345678901"
                                                         d.txtAdres.Text = ""
-                                                        d.SimpleButton1.PerformClick()
-                                                        d.txtAdres.Text = "MODA CAD. NO:3"
                                                         d.txtEPosta.Text = ""
-                                                        d.SimpleButton1.PerformClick()
+                                                        For Each adim In {(CType(d.txtCarUnvan, Control), "YENİ MÜŞTERİ LTD."), (d.txtVerDaire, "KADIKÖY"), (d.txtVerHesNo, "12345678901"), (d.txtAdres, "MODA CAD. NO:3"), (d.txtEPosta, "")}
+                                                            d.SimpleButton1.PerformClick()
+                                                            adim.Item1.Text = adim.Item2
+                                                        Next
                                                         d.SimpleButton2.PerformClick()
                                                     End Sub)
         frm.SimpleButton22.PerformClick()
