@@ -215,6 +215,9 @@ Partial Public Class FrmHizliSatis
             txtAciklama.Text = ""
             txtVerDaire.Text = ""
             txtVergiHesNo.Text = ""
+            ' The last customer's special code ("BİLGİ FİŞİ" prices at 0) and e-mail go too.
+            txtOzKod2.Text = ""
+            txtEPosta.Text = ""
 
             ' The 0D literals keep the stored values Decimal.
             txtKrediLimit.EditValue = 0D

@@ -149,4 +149,14 @@ Public Class CariTest
         Assert.Equal("PERAKENDE MÜŞTERİ", frm.txtcarunvan.Text)
         Assert.Equal("11111111111", frm.txtVergiHesNo.Text)
     End Sub
+
+    <Fact>
+    Public Sub BilgiFisiCarisiSifirFiyatlarSonrakiFisEtkilenmez()
+        Okut("10001")
+        frm.CariGetir("120 05 001")
+        Assert.Equal({"10001=1/0,00"}, Satirlar())
+        frm.yenifis()
+        Okut("10001")
+        Assert.Equal({"10001=1/32,50"}, Satirlar())
+    End Sub
 End Class
