@@ -120,10 +120,11 @@ Module Baslat
         Application.Run(SatisEkrani(kopru))
     End Sub
 
-    ''' <summary>The sale screen; its first receipt starts once it is shown, so that the barcode box takes the focus.</summary>
+    ''' <summary>The sale screen with a new receipt; the barcode box takes the focus once it is shown.</summary>
     Function SatisEkrani(kopru As IBridge) As FrmHizliSatis
         Dim frm As New FrmHizliSatis(kopru)
-        AddHandler frm.Shown, Sub() frm.yenifis()
+        frm.yenifis()
+        AddHandler frm.Shown, Sub() frm.txtbarkod.Focus()
         frm.WindowState = FormWindowState.Maximized
         Return frm
     End Function
