@@ -7,10 +7,7 @@ Public Class KasaTest
 
     Public Sub New()
         Ortam.Hazirla()
-        Dim cmd As New SqlClient.SqlCommand("DELETE FROM KASAHAR", Program.baglan)
-        Program.baglan.Open()
-        cmd.ExecuteNonQuery()
-        Program.baglan.Close()
+        Sql("DELETE FROM KASAHAR")
         satis = New FrmHizliSatis(New Kopru(Nothing, Path.GetTempFileName()))
         satis.yenifis()
         satis.Show()
@@ -24,6 +21,13 @@ Public Class KasaTest
         Next
     End Sub
 
+    Private Shared Function Sql(komut As String) As DataTable
+        Dim dt As New DataTable
+        Dim sadp As New SqlClient.SqlDataAdapter(komut, Program.baglan)
+        sadp.Fill(dt)
+        Return dt
+    End Function
+
     ''' <summary>Saves with every question answered OK and gives the boxes the save raised.</summary>
     Private Function Kaydet(k As FrmKasaHar) As String()
         Ortam.Onay = True
@@ -33,108 +37,122 @@ Public Class KasaTest
         Return Ortam.Kutular.Skip(once).ToArray()
     End Function
 
-    ''' <summary>Runs yap on the cash form that the sale screen's button opens, then closes it.</summary>
-    Private Sub Islem(buton As DevExpress.XtraEditors.SimpleButton, yap As Action(Of FrmKasaHar))
+    ''' <summary>Runs yap on the cash form that opens, then closes it (dropping what is unsaved).</summary>
+    Private Sub Islem(ac As Action, yap As Action(Of FrmKasaHar))
         Ortam.AcilincaYap(Of FrmKasaHar)(Sub(k)
                                              yap(k)
+                                             Ortam.Onay = True
                                              k.Close()
                                          End Sub)
-        buton.PerformClick()
+        ac()
+        Ortam.Onay = False
     End Sub
 
-    ''' <summary>The day's list of the default register: type, counter, in, out.</summary>
-    Private Function Liste() As String()
+    ''' <summary>The list of the default register for a day: type, counter, in, out, transferred.</summary>
+    Private Function Liste(Optional tarih As Date = Nothing, Optional yap As Action(Of FrmKasaHarList) = Nothing) As String()
         Dim l As New FrmKasaHarList
         l.Show()
+        If tarih <> Nothing Then
+            l.txttarih.EditValue = tarih
+            l.SimpleButton1.PerformClick()
+        End If
         Dim v = l.GridView1
-        Dim satirlar = Enumerable.Range(0, v.DataRowCount).Select(Function(i) String.Join(" ", v.GetRowCellValue(i, "KASHARISLTIP"), v.GetRowCellValue(i, "KASHARKASKOD").ToString.Trim, v.GetRowCellValue(i, "KASHARKARKOD").ToString.Trim, CDec(v.GetRowCellValue(i, "KASHARBORC")).ToString("0.00"), CDec(v.GetRowCellValue(i, "KASHARALACAK")).ToString("0.00"))).ToArray()
+        Dim satirlar = Enumerable.Range(0, v.DataRowCount).Select(Function(i) String.Join(" ", v.GetRowCellValue(i, "KASHARISLTIP"), v.GetRowCellValue(i, "KASHARKARKOD").ToString.Trim, CDec(v.GetRowCellValue(i, "KASHARBORC")).ToString("0.00"), CDec(v.GetRowCellValue(i, "KASHARALACAK")).ToString("0.00"), v.GetRowCellValue(i, "AKTARIM"))).ToArray()
+        If yap IsNot Nothing Then yap(l)
         l.Close()
         Return satirlar
     End Function
 
-    Private Function Tahsilat150() As String()
+    ''' <summary>Opens the first movement of the day's list, gives it a new amount (and document no) and saves.</summary>
+    Private Function Degistir(tutar As String, Optional tarih As Date = Nothing, Optional evrakno As String = "") As String()
         Dim kutular As String() = Nothing
-        Islem(satis.SimpleButton17, Sub(k)
-                                        k.txtkarsikod.Text = "120 01 001"
-                                        Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                        k.txttutar.Text = "150,00"
-                                        kutular = Kaydet(k)
-                                    End Sub)
+        Liste(tarih, Sub(l) Islem(Sub()
+                                      l.GridView1.FocusedRowHandle = 0
+                                      Ortam.Olay(l.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                                  End Sub,
+                                  Sub(k)
+                                      k.txttutar.Text = tutar
+                                      k.txtevarkno1.Text = evrakno
+                                      kutular = Kaydet(k)
+                                  End Sub))
+        Return kutular
+    End Function
+
+    ''' <summary>A money-in of 150,00 from the sample customer, typed into the counter field.</summary>
+    Private Function Tahsilat150(Optional id As Action(Of String) = Nothing) As String()
+        Dim kutular As String() = Nothing
+        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
+                                                               k.txtkarsikod.Text = "120 01 001"
+                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
+                                                               k.txttutar.Text = "150,00"
+                                                               kutular = Kaydet(k)
+                                                               id?.Invoke(k.txtid.Text)
+                                                           End Sub)
+        Return kutular
+    End Function
+
+    ''' <summary>Picks the counter in the list T that the counter field's button opens, then saves the amount.</summary>
+    Private Function ListedenSecipKaydet(Of T As Form)(buton As DevExpress.XtraEditors.SimpleButton, sec As Action(Of T), tutar As String) As String()
+        Dim kutular As String() = Nothing
+        Ortam.AcilincaYap(sec)
+        Islem(AddressOf buton.PerformClick, Sub(k)
+                                                k.txtkarsikod.Controls.OfType(Of Button).First.PerformClick()
+                                                k.txttutar.Text = tutar
+                                                kutular = Kaydet(k)
+                                            End Sub)
         Return kutular
     End Function
 
     <Fact>
     Public Sub TahsilatCaridenKaydedilirVeListedeGorunur()
-        Dim kutular = Tahsilat150()
+        Dim id = ""
+        Dim kutular = Tahsilat150(Sub(x) id = x)
         Assert.Equal(2, kutular.Length)
         Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", kutular(1))
-        Assert.Equal({"1 MARKET 120 01 001 150,00 0,00"}, Liste())
+        Assert.Equal({"1 120 01 001 150,00 0,00 False"}, Liste())
+        ' The form shows the number SCOPE_IDENTITY() gave; the row carries the register, source and branch.
+        Dim r = Sql("SELECT * FROM KASAHAR").Rows(0)
+        Assert.Equal(r("KASHARREFNO").ToString, id)
+        Assert.Equal({"MARKET", "MARKET KASA", "ÖRNEK GIDA LTD. ŞTİ.", "1", "38", "MERKEZ", "001"}, {"KASHARKASKOD", "KASHARKASADI", "KASHARKARADI", "KASHARGCFLAG", "KASHARKAYNAK", "KASHARSUBE", "KASHAREKLEYEN"}.Select(Function(c) r(c).ToString.Trim).ToArray())
     End Sub
 
     <Fact>
     Public Sub OdemeCariListesindenSecilipKaydedilir()
-        Dim kutular As String() = Nothing
-        Ortam.AcilincaYap(Of FrmCarList)(Sub(c)
-                                             c.txtara.Text = "perakende"
-                                             Ortam.Olay(c.GridControl1, "OnDoubleClick", EventArgs.Empty)
-                                         End Sub)
-        Islem(satis.SimpleButton20, Sub(k)
-                                        k.txtkarsikod.Controls.OfType(Of Button).First.PerformClick()
-                                        k.txttutar.Text = "40"
-                                        kutular = Kaydet(k)
-                                    End Sub)
-        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", kutular.Last)
-        Assert.Equal({"2 MARKET PERAKENDE 0,00 40,00"}, Liste())
+        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", ListedenSecipKaydet(Of FrmCarList)(satis.SimpleButton20, Sub(c)
+                                                                                                                 c.txtara.Text = "perakende"
+                                                                                                                 Ortam.Olay(c.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                                                                                                             End Sub, "40").Last)
+        Assert.Equal({"2 PERAKENDE 0,00 40,00 False"}, Liste())
     End Sub
 
     <Fact>
     Public Sub TransferKasaListesindenSecilenKasayaKaydedilir()
-        Dim kutular As String() = Nothing
-        Ortam.AcilincaYap(Of FrmKasaList)(Sub(c)
-                                              c.txtara.Text = "yedek"
-                                              Ortam.Tus(c.GridControl1, Keys.Enter)
-                                          End Sub)
-        Islem(satis.SimpleButton16, Sub(k)
-                                        k.txtkarsikod.Controls.OfType(Of Button).First.PerformClick()
-                                        k.txttutar.Text = "25"
-                                        kutular = Kaydet(k)
-                                    End Sub)
-        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", kutular.Last)
-        Assert.Equal({"3 MARKET YEDEK 0,00 25,00"}, Liste())
+        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", ListedenSecipKaydet(Of FrmKasaList)(satis.SimpleButton16, Sub(c)
+                                                                                                                  c.txtara.Text = "yedek"
+                                                                                                                  Ortam.Tus(c.GridControl1, Keys.Enter)
+                                                                                                              End Sub, "25").Last)
+        Assert.Equal({"3 YEDEK 0,00 25,00 False"}, Liste())
     End Sub
 
     <Fact>
     Public Sub ListedenAcilanHareketDegisinceTekHareketKalir()
         Tahsilat150()
-        Dim l As New FrmKasaHarList
-        l.Show()
-        Dim kutular As String() = Nothing
-        Ortam.AcilincaYap(Of FrmKasaHar)(Sub(k)
-                                             k.txttutar.Text = "175"
-                                             kutular = Kaydet(k)
-                                             k.Close()
-                                         End Sub)
-        l.GridView1.FocusedRowHandle = 0
-        Ortam.Olay(l.GridControl1, "OnDoubleClick", EventArgs.Empty)
-        l.Close()
-        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", kutular.Last)
-        Assert.Equal({"1 MARKET 120 01 001 175,00 0,00"}, Liste())
+        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", Degistir("175").Last)
+        Assert.Equal({"1 120 01 001 175,00 0,00 False"}, Liste())
     End Sub
 
     <Fact>
     Public Sub TutarsizVeKarsiKasasizKayitReddedilir()
         Dim kutular As New List(Of String)
-        Islem(satis.SimpleButton17, Sub(k)
-                                        k.txtkarsikod.Text = "120 01 001"
-                                        Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                        kutular.AddRange(Kaydet(k))
-                                        Ortam.Onay = True
-                                    End Sub)
-        Islem(satis.SimpleButton16, Sub(k)
-                                        k.txttutar.Text = "25"
-                                        kutular.AddRange(Kaydet(k))
-                                        Ortam.Onay = True
-                                    End Sub)
+        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
+                                                               k.txtkarsikod.Text = "120 01 001"
+                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
+                                                               kutular.AddRange(Kaydet(k))
+                                                           End Sub)
+        Islem(AddressOf satis.SimpleButton16.PerformClick, Sub(k)
+                                                               k.txttutar.Text = "25"
+                                                               kutular.AddRange(Kaydet(k))
+                                                           End Sub)
         Assert.Equal(2, kutular.Count)
         Assert.Contains("Lütfen Tutar Girişi Yapınız ...", kutular(0))
         Assert.Contains("Lütfen Karşı Kasa Hesabını Giriniz ...", kutular(1))
