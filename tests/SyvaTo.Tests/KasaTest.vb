@@ -48,9 +48,9 @@ Public Class KasaTest
         Ortam.Onay = False
     End Sub
 
-    ''' <summary>The list of the default register for a day: type, counter, in, out, transferred.</summary>
+    ''' <summary>The list of the default register for a day, opened as the start opens it by name: type, counter, in, out, transferred.</summary>
     Private Function Liste(Optional tarih As Date = Nothing, Optional yap As Action(Of FrmKasaHarList) = Nothing) As String()
-        Dim l As New FrmKasaHarList
+        Dim l = CType(Baslat.FormAc("FrmKasaHarList", Nothing), FrmKasaHarList)
         l.Show()
         If tarih <> Nothing Then
             l.txttarih.EditValue = tarih
@@ -63,8 +63,8 @@ Public Class KasaTest
         Return satirlar
     End Function
 
-    ''' <summary>Opens the first movement of the day's list, gives it a new amount (and document no) and saves.</summary>
-    Private Function Degistir(tutar As String, Optional tarih As Date = Nothing, Optional evrakno As String = "") As String()
+    ''' <summary>Opens the first movement of the day's list, gives it a new amount and saves.</summary>
+    Private Function Degistir(tutar As String, Optional tarih As Date = Nothing) As String()
         Dim kutular As String() = Nothing
         Liste(tarih, Sub(l) Islem(Sub()
                                       l.GridView1.FocusedRowHandle = 0
@@ -72,7 +72,6 @@ Public Class KasaTest
                                   End Sub,
                                   Sub(k)
                                       k.txttutar.Text = tutar
-                                      k.txtevarkno1.Text = evrakno
                                       kutular = Kaydet(k)
                                   End Sub))
         Return kutular
@@ -157,5 +156,86 @@ Public Class KasaTest
         Assert.Contains("Lütfen Tutar Girişi Yapınız ...", kutular(0))
         Assert.Contains("Lütfen Karşı Kasa Hesabını Giriniz ...", kutular(1))
         Assert.Empty(Liste())
+    End Sub
+    <Fact>
+    Public Sub AyniKasayaTransferReddedilir()
+        Dim kutular As String() = Nothing
+        Islem(AddressOf satis.SimpleButton16.PerformClick, Sub(k)
+                                                               k.txtkarsikod.Text = "MARKET"
+                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
+                                                               k.txttutar.Text = "25"
+                                                               kutular = Kaydet(k)
+                                                           End Sub)
+        Assert.Contains("Transfer İşlemlerinde Karşı Kasa İle Kasa Kodu Aynı Olamaz ...", Assert.Single(kutular))
+        Assert.Empty(Liste())
+    End Sub
+
+    <Fact>
+    Public Sub KayitliOlmayanCariyeTahsilatReddedilir()
+        Dim kutular As String() = Nothing
+        Dim aranan = ""
+        Ortam.AcilincaYap(Of FrmCarList)(Sub(c)
+                                             aranan = c.txtara.Text & "/" & c.GridView1.DataRowCount
+                                             Ortam.Tus(c, Keys.Escape)
+                                         End Sub)
+        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
+                                                               k.txtkarsikod.Text = "999"
+                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
+                                                               k.txttutar.Text = "150"
+                                                               kutular = Kaydet(k)
+                                                           End Sub)
+        Assert.Equal("999/0", aranan)
+        Assert.Contains("Belirtilen Cari Kart Tabloda Kayıtlı Değil ...", kutular.Last)
+        Assert.Empty(Liste())
+    End Sub
+
+    <Fact>
+    Public Sub AktarilmisHareketDegistirilemez()
+        Tahsilat150()
+        Sql("UPDATE KASAHAR SET KASHARTRNREFNO=7")
+        Assert.Contains("Transfer Edilmiş Kayıt Üzerinde Değişiklik Yapılamaz ...", Degistir("175").Last)
+        Assert.Equal({"1 120 01 001 150,00 0,00 True"}, Liste())
+    End Sub
+
+    <Fact>
+    Public Sub GecmisGunHareketiDegistirilemez()
+        Dim dun = Today.AddDays(-1)
+        Sql("INSERT INTO KASAHAR (KASHARTAR,KASHARGCFLAG,KASHARKAYNAK,KASHARISLTIP,KASHARKASKOD,KASHARKARKOD,KASHARTUTAR) VALUES ('" & dun.ToString("yyyyMMdd") & "',2,38,2,'MARKET','PERAKENDE',40)")
+        Assert.Empty(Liste())
+        Assert.Contains("Bugün Harici İşlem Yapılamaz ...", Assert.Single(Degistir("45", dun)))
+        Assert.Equal({"2 PERAKENDE 0,00 40,00 False"}, Liste(dun))
+    End Sub
+
+    <Fact>
+    Public Sub KaydedilemeyenDegisiklikEskiHareketiSilmez()
+        Tahsilat150()
+        ' An amount beyond KASHARTUTAR's decimal(18,4) fails the insert after the delete: both roll back.
+        Dim kutular = Degistir("100000000000000")
+        Assert.DoesNotContain(kutular, Function(x) x.Contains("Başarıyla"))
+        Assert.Equal({"1 120 01 001 150,00 0,00 False"}, Liste())
+    End Sub
+
+    <Fact>
+    Public Sub KaydedilmemisBilgiSorulmadanKapanmazVeYeniAcilmaz()
+        Dim acik As Boolean
+        Dim tutar As Decimal
+        Dim kutular As String() = Nothing
+        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
+                                                               k.txttutar.Text = "150"
+                                                               k.SimpleButton3.PerformClick()
+                                                               acik = k.Visible
+                                                               Ortam.Onay = True
+                                                               k.SimpleButton1.PerformClick()
+                                                               tutar = CDec(k.txttutar.EditValue)
+                                                               kutular = Ortam.Kutular.ToArray()
+                                                               Ortam.Kutular.Clear()
+                                                           End Sub)
+        Assert.True(acik)
+        Assert.Equal(0D, tutar)
+        Assert.Equal(2, kutular.Length)
+        Assert.Contains("Yinede Pencereyi Kapatmak", kutular(0))
+        Assert.Contains("Yinede Yeni Kayıt Açmak", kutular(1))
+        ' After Yeni nothing is unsaved: the form closes without a question.
+        Assert.Empty(Ortam.Kutular)
     End Sub
 End Class
