@@ -77,17 +77,23 @@ Public Class KasaTest
         Return kutular
     End Function
 
-    ''' <summary>A money-in of 150,00 from the sample customer, typed into the counter field.</summary>
-    Private Function Tahsilat150(Optional id As Action(Of String) = Nothing) As String()
+    ''' <summary>Opens the cash form by the sale screen's button, types the counter code (Enter) and the amount, saves;
+    ''' gor then reads the form.</summary>
+    Private Function Yaz(buton As DevExpress.XtraEditors.SimpleButton, karsikod As String, tutar As String, Optional gor As Action(Of FrmKasaHar) = Nothing) As String()
         Dim kutular As String() = Nothing
-        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
-                                                               k.txtkarsikod.Text = "120 01 001"
-                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                                               k.txttutar.Text = "150,00"
-                                                               kutular = Kaydet(k)
-                                                               id?.Invoke(k.txtid.Text)
-                                                           End Sub)
+        Islem(AddressOf buton.PerformClick, Sub(k)
+                                                k.txtkarsikod.Text = karsikod
+                                                Ortam.Tus(k.txtkarsikod, Keys.Enter)
+                                                k.txttutar.Text = tutar
+                                                kutular = Kaydet(k)
+                                                gor?.Invoke(k)
+                                            End Sub)
         Return kutular
+    End Function
+
+    ''' <summary>A money-in of 150,00 from the sample customer.</summary>
+    Private Function Tahsilat150(Optional gor As Action(Of FrmKasaHar) = Nothing) As String()
+        Return Yaz(satis.SimpleButton17, "120 01 001", "150,00", gor)
     End Function
 
     ''' <summary>Picks the counter in the list T that the counter field's button opens, then saves the amount.</summary>
@@ -105,7 +111,7 @@ Public Class KasaTest
     <Fact>
     Public Sub TahsilatCaridenKaydedilirVeListedeGorunur()
         Dim id = ""
-        Dim kutular = Tahsilat150(Sub(x) id = x)
+        Dim kutular = Tahsilat150(Sub(k) id = k.txtid.Text)
         Assert.Equal(2, kutular.Length)
         Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı", kutular(1))
         Assert.Equal({"1 120 01 001 150,00 0,00 False"}, Liste())
@@ -142,51 +148,48 @@ Public Class KasaTest
 
     <Fact>
     Public Sub TutarsizVeKarsiKasasizKayitReddedilir()
-        Dim kutular As New List(Of String)
-        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
-                                                               k.txtkarsikod.Text = "120 01 001"
-                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                                               kutular.AddRange(Kaydet(k))
-                                                           End Sub)
-        Islem(AddressOf satis.SimpleButton16.PerformClick, Sub(k)
-                                                               k.txttutar.Text = "25"
-                                                               kutular.AddRange(Kaydet(k))
-                                                           End Sub)
+        Dim kutular = Yaz(satis.SimpleButton17, "120 01 001", "0").Concat(Yaz(satis.SimpleButton16, "", "25")).ToList()
         Assert.Equal(2, kutular.Count)
         Assert.Contains("Lütfen Tutar Girişi Yapınız ...", kutular(0))
         Assert.Contains("Lütfen Karşı Kasa Hesabını Giriniz ...", kutular(1))
         Assert.Empty(Liste())
     End Sub
+
     <Fact>
     Public Sub AyniKasayaTransferReddedilir()
-        Dim kutular As String() = Nothing
-        Islem(AddressOf satis.SimpleButton16.PerformClick, Sub(k)
-                                                               k.txtkarsikod.Text = "MARKET"
-                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                                               k.txttutar.Text = "25"
-                                                               kutular = Kaydet(k)
-                                                           End Sub)
+        Dim kutular = Yaz(satis.SimpleButton16, "MARKET", "25")
         Assert.Contains("Transfer İşlemlerinde Karşı Kasa İle Kasa Kodu Aynı Olamaz ...", Assert.Single(kutular))
         Assert.Empty(Liste())
     End Sub
 
     <Fact>
     Public Sub KayitliOlmayanCariyeTahsilatReddedilir()
-        Dim kutular As String() = Nothing
         Dim aranan = ""
         Ortam.AcilincaYap(Of FrmCarList)(Sub(c)
                                              aranan = c.txtara.Text & "/" & c.GridView1.DataRowCount
                                              Ortam.Tus(c, Keys.Escape)
                                          End Sub)
-        Islem(AddressOf satis.SimpleButton17.PerformClick, Sub(k)
-                                                               k.txtkarsikod.Text = "999"
-                                                               Ortam.Tus(k.txtkarsikod, Keys.Enter)
-                                                               k.txttutar.Text = "150"
-                                                               kutular = Kaydet(k)
-                                                           End Sub)
+        Dim kutular = Yaz(satis.SimpleButton17, "999", "150")
         Assert.Equal("999/0", aranan)
         Assert.Contains("Belirtilen Cari Kart Tabloda Kayıtlı Değil ...", kutular.Last)
         Assert.Empty(Liste())
+    End Sub
+
+    <Fact>
+    Public Sub VarsayilanKasaKoduBirdenCokKasayaUyuncaKasaListesindenSecilir()
+        ' The user's register code is searched like typed text: "KASA" matches both registers.
+        Program.ParamKasKartKod = "KASA"
+        Dim liste = ""
+        Ortam.AcilincaYap(Of FrmKasaList)(Sub(c)
+                                              liste = c.txtara.Text & "/" & c.GridView1.DataRowCount
+                                              c.GridView1.FocusedRowHandle = 1
+                                              Ortam.Olay(c.GridControl1, "OnDoubleClick", EventArgs.Empty)
+                                          End Sub)
+        Dim kasa = ""
+        Yaz(satis.SimpleButton20, "PERAKENDE", "40", Sub(k) kasa = k.txtkaskod.Text & "/" & k.txtkasadi.Text)
+        Assert.Equal("KASA/2", liste)
+        Assert.Equal("YEDEK/YEDEK KASA", kasa)
+        Assert.Equal("YEDEK", Sql("SELECT KASHARKASKOD FROM KASAHAR").Rows(0)(0).ToString.Trim)
     End Sub
 
     <Fact>
@@ -211,6 +214,7 @@ Public Class KasaTest
         Tahsilat150()
         ' An amount beyond KASHARTUTAR's decimal(18,4) fails the insert after the delete: both roll back.
         Dim kutular = Degistir("100000000000000")
+        Assert.Equal(2, kutular.Length)
         Assert.DoesNotContain(kutular, Function(x) x.Contains("Başarıyla"))
         Assert.Equal({"1 120 01 001 150,00 0,00 False"}, Liste())
     End Sub
