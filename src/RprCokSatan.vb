@@ -21,6 +21,7 @@ Public Class RprCokSatan
             Baglan.Open()
             Dim command As New SqlCommand
             command.Connection = Baglan
+            ' Only sale lines (GCFLAG 2) count: purchases in FATHAR are not sold quantities.
             ' An empty date parameter makes its CASE return FATHARTAR itself, so that side of
             ' BETWEEN matches every row. SUM adds quantities across units while MAX shows one unit
             ' per product. The CINS subquery fails if a STKKOD appears twice in STKKART.
@@ -29,7 +30,7 @@ Public Class RprCokSatan
                                     "SET @SON=@PSON" & vbNewLine &
                                     "select FATHARSTKKOD,(SELECT STKCINSI FROM STKKART with(nolock) WHERE STKKOD=FATHARSTKKOD)CINS," & vbNewLine &
                                     "SUM(FATHARMIKTAR) MIKTAR,MAX(FATHARSTKBRM) BIRIM from FATHAR with(nolock)" & vbNewLine &
-                                    "where FATHARTAR BETWEEN CASE WHEN @ILK='' THEN FATHARTAR ELSE @ILK END AND CASE WHEN @SON='' THEN FATHARTAR ELSE @SON END" & vbNewLine &
+                                    "where FATHARGCFLAG=2 AND FATHARTAR BETWEEN CASE WHEN @ILK='' THEN FATHARTAR ELSE @ILK END AND CASE WHEN @SON='' THEN FATHARTAR ELSE @SON END" & vbNewLine &
                                     " GROUP BY FATHARSTKKOD ORDER BY MIKTAR DESC"
             ' An empty string means no start bound; a picked date is sent as an eight-digit
             ' yyyyMMdd string.
