@@ -39,7 +39,7 @@ Public Class RprMaliyetKarsilastirma
             KmtCmd.Connection = Baglan
             ' FARK is last purchase price minus sale price, e.g. 10.00 bought and 8.50 sold gives
             ' 1.50. Rows with equal prices (FARK 0) are kept. Items with no purchase on or before
-            ' the sale date get 0 and are dropped.
+            ' the sale date get 0 and are dropped. SONALISTAR is the date of that same purchase.
             KmtCmd.CommandText = "DECLARE @ILKTAR AS DATETIME, @SONTAR AS DATETIME 
 SET @ILKTAR = @PILKTAR 
 SET @SONTAR = @PSONTAR 
@@ -49,10 +49,12 @@ SONALISFIY - SATISFIY AS FARK
 FROM ( 
     SELECT FATHARTAR AS TARIH, FATHARSTKKOD, SUM(FATHARMIKTAR) AS FATHARMIKTAR, 
     ISNULL((SELECT TOP 1 FATHARTAR FROM FATHAR ALIS 
-            WHERE ALIS.FATHARSTKKOD = STKLIST.FATHARSTKKOD 
+            WHERE ALIS.FATHARTAR <= STKLIST.FATHARTAR 
+            AND ALIS.FATHARSTKKOD = STKLIST.FATHARSTKKOD 
             AND ALIS.FATHARGCFLAG = 1 
             AND ALIS.FATHARIADE = 0 
-            AND ALIS.FATHARIPTALFLAG = 0), 0) AS SONALISTAR, 
+            AND ALIS.FATHARIPTALFLAG = 0 
+            ORDER BY ALIS.FATHARTAR DESC), 0) AS SONALISTAR, 
     ISNULL((SELECT TOP 1 FATHARFIYAT FROM FATHAR ALIS WITH(NOLOCK) 
             WHERE ALIS.FATHARTAR <= STKLIST.FATHARTAR 
             AND ALIS.FATHARSTKKOD = STKLIST.FATHARSTKKOD 

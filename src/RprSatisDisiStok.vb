@@ -28,6 +28,7 @@ Public Class RprSatisDisiStok
     Private Sub BtnDisaVer_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnDisaVer.ItemClick
         Try
             Dim Rapor As New ObredexForms.FrmExport(GridView1, Name)
+            Rapor.ShowDialog()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

@@ -444,6 +444,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return ""
             If TypeOf v Is Byte() Then Return ""
             If column.DisplayFormat.FormatType <> FormatType.None Then Return column.DisplayFormat.Format(v)
+            ' A date column without a format shows the short date, as DevExpress does.
+            If TypeOf v Is Date Then Return CDate(v).ToString("d")
             Return Convert.ToString(v)
         End Function
 

@@ -248,6 +248,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     If c.DisplayFormat.FormatType <> FormatType.None AndAlso Not String.IsNullOrEmpty(fmt) Then
                         If fmt.StartsWith("{0:") AndAlso fmt.EndsWith("}") Then fmt = fmt.Substring(3, fmt.Length - 4)
                         If Not fmt.Contains("{") Then col.DefaultCellStyle.Format = fmt
+                    ElseIf dc IsNot Nothing AndAlso dc.DataType Is GetType(Date) Then
+                        col.DefaultCellStyle.Format = "d"
                     End If
                     Dim numeric = dc IsNot Nothing AndAlso (dc.DataType Is GetType(Decimal) OrElse dc.DataType Is GetType(Double) OrElse dc.DataType Is GetType(Single) OrElse dc.DataType Is GetType(Integer) OrElse dc.DataType Is GetType(Long) OrElse dc.DataType Is GetType(Short))
                     If c.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far OrElse (numeric AndAlso c.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Default) Then
