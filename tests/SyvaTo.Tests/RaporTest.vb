@@ -1,4 +1,5 @@
 Imports SyvaTo
+Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>The reports: best sellers, selling below cost, non-sale stock outflow; their export and saved layout.</summary>
@@ -16,21 +17,25 @@ Public Class RaporTest
     End Sub
 
     ''' <summary>Opens the report as the start does when given its name.</summary>
-    Private Function Ac(Of T As Form)() As T
+    Private Shared Function Ac(Of T As Form)() As T
         Dim frm = CType(Baslat.FormAc(GetType(T).Name, New Kopru(Nothing, Path.GetTempFileName())), T)
         frm.Show()
         Ortam.Bekle()
         Return frm
     End Function
 
-    ''' <summary>Picks the sample data's period in the toolbar's date editors.</summary>
-    Private Shared Sub Donem(ilk As DevExpress.XtraBars.BarEditItem, son As DevExpress.XtraBars.BarEditItem)
-        ilk.EditValue = New Date(2025, 1, 6)
-        son.EditValue = New Date(2025, 1, 10)
-    End Sub
+    ''' <summary>Opens the report, picks the sample data's period in the toolbar's two date editors and runs it.</summary>
+    Private Shared Function Raporla(Of T As Form)(calistir As Action(Of T)) As T
+        Dim frm = Ac(Of T)()
+        Dim editorler = frm.Controls.Find("StandaloneBarDockControl1", True)(0).Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripControlHost)().Select(Function(h) CType(h.Control, DevExpress.XtraEditors.DateEdit)).ToArray()
+        editorler(0).EditValue = New Date(2025, 1, 6)
+        editorler(1).EditValue = New Date(2025, 1, 10)
+        calistir(frm)
+        Return frm
+    End Function
 
     ''' <summary>Clicks the report's "Dışa Ver" and lets the dialog it shows write a CSV file; returns the file's lines.</summary>
-    Private Shared Function DisaVer(buton As DevExpress.XtraBars.BarItem) As String()
+    Private Shared Function DisaVer(buton As BarItem) As String()
         Dim dosya = Path.GetTempFileName()
         Ortam.AcilincaYap(Of ObredexForms.FrmExport)(Sub(d)
                                                           d.Yaz(dosya, ObredexForms.FrmExport.Bicim.Csv)
@@ -46,54 +51,62 @@ Public Class RaporTest
 
     <Fact>
     Public Sub CokSatanDonemdeSatilanMiktaraGoreSiralar()
-        Dim frm = Ac(Of RprCokSatan)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        frm.BtnRaporla.PerformClick()
+        Dim frm = Raporla(Of RprCokSatan)(Sub(f) f.BtnRaporla.PerformClick())
         Assert.Equal({"10002|EKMEK|12,00", "10001|SÜT 1L|7,00", "10003|ÇAY 1KG|3,00"}, Satirlar(frm.GridView1, "FATHARSTKKOD", "CINS", "MIKTAR"))
         Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
-    Public Sub CokSatanDisaVerilenDosyaSatirlariTutar()
-        Dim frm = Ac(Of RprCokSatan)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        frm.BtnRaporla.PerformClick()
-        Assert.Equal({"Ürün Kodu;Ürün cinsi;Miktar;Birim", "10002;EKMEK;12,00;ADET", "10001;SÜT 1L;7,00;ADET", "10003;ÇAY 1KG;3,00;ADET"}, DisaVer(frm.BtnDisaVer))
-    End Sub
-
-    <Fact>
-    Public Sub MaliyetKarsilastirmaDisaVerilenDosyaSatirlariTutar()
-        Dim frm = Ac(Of RprMaliyetKarsilastirma)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        frm.BarButtonItem1.PerformClick()
-        Assert.Equal({"10.01.2025;10003;ÇAY 1KG;8.01.2025;2,00;220,00;210,00;10,00"}, DisaVer(frm.BarButtonItem2).Skip(1))
-    End Sub
-
-    <Fact>
-    Public Sub SatisDisiStokDisaVerilenDosyaSatirlariTutar()
-        Dim frm = Ac(Of RprSatisDisiStok)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        frm.BtnRaporla.PerformClick()
-        Assert.Equal({"10.01.2025;FİRE;10004;ELMA;2,50;30,00;75,00"}, DisaVer(frm.BtnDisaVer).Skip(1))
-    End Sub
-
-    <Fact>
     Public Sub MaliyetKarsilastirmaSonAlisinAltindaSatilaniListeler()
-        Dim frm = Ac(Of RprMaliyetKarsilastirma)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        frm.BarButtonItem1.PerformClick()
-        Assert.Equal({"10003|220|210|10"}, Enumerable.Range(0, frm.GridView1.DataRowCount).Select(Function(i) frm.GridView1.GetRowCellValue(i, "FATHARSTKKOD").ToString & "|" & CDec(frm.GridView1.GetRowCellValue(i, "SONALISFIY")).ToString("0.##") & "|" & CDec(frm.GridView1.GetRowCellValue(i, "SATISFIY")).ToString("0.##") & "|" & CDec(frm.GridView1.GetRowCellValue(i, "FARK")).ToString("0.##")).ToArray())
-        Assert.Equal({"10.01.2025|8.01.2025"}, Satirlar(frm.GridView1, "TARIH", "SONALISTAR"))
+        Dim frm = Raporla(Of RprMaliyetKarsilastirma)(Sub(f) f.BarButtonItem1.PerformClick())
+        Assert.Equal({"10.01.2025|10003|8.01.2025|220,00|210,00|10,00"}, Satirlar(frm.GridView1, "TARIH", "FATHARSTKKOD", "SONALISTAR", "SONALISFIY", "SATISFIY", "FARK"))
         Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
     Public Sub SatisDisiStokF5IleCikislariListeler()
-        Dim frm = Ac(Of RprSatisDisiStok)()
-        Donem(frm.txtIlkTarih, frm.txtSonTarih)
-        Ortam.Tus(frm, Keys.F5)
-        Assert.Equal({"FİRE|10004|ELMA"}, Satirlar(frm.GridView1, "STKFTKOD", "STKHARSTKKOD", "STKHARSTKCINS"))
-        Assert.Equal(2.5D, CDec(frm.GridView1.GetRowCellValue(0, "STKHARMIKTAR")))
+        Dim frm = Raporla(Of RprSatisDisiStok)(Sub(f) Ortam.Tus(f, Keys.F5))
+        Assert.Equal({"FİRE|10004|ELMA|2,50"}, Satirlar(frm.GridView1, "STKFTKOD", "STKHARSTKKOD", "STKHARSTKCINS", "STKHARMIKTAR"))
         Assert.Empty(Ortam.Kutular)
+    End Sub
+
+    <Fact>
+    Public Sub CokSatanDisaVerilenDosyaSatirlariTutar()
+        Dim frm = Raporla(Of RprCokSatan)(Sub(f) f.BtnRaporla.PerformClick())
+        Assert.Equal({"Ürün Kodu;Ürün cinsi;Miktar;Birim", "10002;EKMEK;12,00;ADET", "10001;SÜT 1L;7,00;ADET", "10003;ÇAY 1KG;3,00;ADET"}, DisaVer(frm.BtnDisaVer))
+    End Sub
+
+    <Fact>
+    Public Sub MaliyetKarsilastirmaDisaVerilenDosyaSatirlariTutar()
+        Dim frm = Raporla(Of RprMaliyetKarsilastirma)(Sub(f) f.BarButtonItem1.PerformClick())
+        Assert.Equal({"10.01.2025;10003;ÇAY 1KG;8.01.2025;2,00;220,00;210,00;10,00"}, DisaVer(frm.BarButtonItem2).Skip(1))
+    End Sub
+
+    <Fact>
+    Public Sub SatisDisiStokDisaVerilenDosyaSatirlariTutar()
+        Dim frm = Raporla(Of RprSatisDisiStok)(Sub(f) f.BtnRaporla.PerformClick())
+        Assert.Equal({"10.01.2025;FİRE;10004;ELMA;2,50;30,00;75,00"}, DisaVer(frm.BtnDisaVer).Skip(1))
+    End Sub
+
+    ''' <summary>The table on the screen that shows the grid's view.</summary>
+    Private Shared Function EkranTablosu(ctl As Control) As DataGridView
+        If TypeOf ctl Is DataGridView Then Return ctl
+        Return ctl.Controls.Cast(Of Control)().Select(Function(c) EkranTablosu(c)).FirstOrDefault(Function(t) t IsNot Nothing)
+    End Function
+
+    <Fact>
+    Public Sub TasinanKolonRaporTekrarAcilincaYerindedir()
+        Dim ilk = Raporla(Of RprSatisDisiStok)(Sub(f) f.BtnRaporla.PerformClick())
+        ' The user drags the "Ürün Cinsi" header onto the first header and lets go of the mouse.
+        Dim tablo = EkranTablosu(ilk.GridControl1)
+        Dim baslik = Function(metin As String) tablo.GetCellDisplayRectangle(tablo.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = metin).Index, -1, True)
+        Dim tut = baslik("Ürün Cinsi")
+        Dim birak = baslik("Tarih")
+        Ortam.Olay(tablo, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, tut.X + 20, tut.Y + 5, 0))
+        Ortam.Olay(tablo, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, birak.X + 20, birak.Y + 5, 0))
+        ilk.Close()
+        Dim ikinci = Ac(Of RprSatisDisiStok)()
+        Assert.Equal(0, ikinci.GridColumn2.VisibleIndex)
+        Assert.Equal("Ürün Cinsi", EkranTablosu(ikinci.GridControl1).Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).First().HeaderText)
     End Sub
 End Class
