@@ -241,14 +241,33 @@ Namespace DevExpress.XtraBars
                                                  RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                                              End Sub
             _editor = ed
-            Dim host As New ToolStripControlHost(ed)
-            host.AutoSize = False
-            host.Width = ed.Width
+            ' On a bar the caption stands left of the editor (PaintStyle Caption), as DevExpress draws it.
+            Dim box As New Panel With {.Height = ed.Height, .Width = ed.Width}
+            ed.Dock = DockStyle.Fill
+            box.Controls.Add(ed)
             Dim lbl As String = Caption
-            If Not String.IsNullOrEmpty(lbl) AndAlso Not inMenu Then host.ToolTipText = lbl
+            If Not String.IsNullOrEmpty(lbl) AndAlso Not inMenu Then
+                Dim l As New Label With {.Text = lbl, .AutoSize = True, .Dock = DockStyle.Left, .TextAlign = ContentAlignment.MiddleLeft}
+                box.Controls.Add(l)
+                box.Width += l.PreferredWidth
+            End If
+            Dim host As New EditHost(box)
+            host.AutoSize = False
+            host.Size = box.Size
             ToolItems.Add(host)
             Return host
         End Function
+
+        ''' <summary>Keeps the size it is given (Mono's ToolStrip otherwise sizes a hosted control to its preferred size).</summary>
+        Private Class EditHost
+            Inherits ToolStripControlHost
+            Public Sub New(c As Control)
+                MyBase.New(c)
+            End Sub
+            Public Overrides Function GetPreferredSize(constrainingSize As Size) As Size
+                Return Size
+            End Function
+        End Class
     End Class
 
     ''' <summary>One link of a bar/menu to an item.</summary>
@@ -482,6 +501,8 @@ Namespace DevExpress.XtraBars
             For Each l In b.LinksPersistInfo
                 If l.Item Is Nothing OrElse Not l.Visible Then Continue For
                 If l.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
+                ' A link's own width (BarLinkUserDefines.Width) is its editor's width.
+                If l.Width > 0 AndAlso TypeOf l.Item Is BarEditItem Then DirectCast(l.Item, BarEditItem).EditWidth = l.Width
                 strip.Items.Add(l.Item.CreateToolItem(False))
             Next
             b.Strip = strip

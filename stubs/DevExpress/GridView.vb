@@ -400,7 +400,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _mouseDown As Boolean
         ' Column header dragged by the user (Mono's DataGridView does not reorder columns itself).
         Private _dragColumn As DataGridViewColumn
-        Private _columnDropped As Boolean
         Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
         Public Sub New(view As GridView)
@@ -522,10 +521,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
-            If _columnDropped Then
-                _columnDropped = False
-                Return
-            End If
             If e.ColumnIndex >= 0 AndAlso Columns(e.ColumnIndex).Name = "__sel" Then
                 _view.SelectAllToggle()
                 Return
@@ -560,12 +555,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _mouseDown = True
             Dim hit = HitTest(e.X, e.Y)
-            _columnDropped = False
             ' A press near a header's edge resizes the column instead.
             Dim r = If(hit.ColumnIndex >= 0, GetColumnDisplayRectangle(hit.ColumnIndex, False), Rectangle.Empty)
             Dim inside = hit.Type = DataGridViewHitTestType.ColumnHeader AndAlso e.X > r.Left + 4 AndAlso e.X < r.Right - 4
             _dragColumn = If(OnMono AndAlso e.Button = MouseButtons.Left AndAlso AllowUserToOrderColumns AndAlso inside, Columns(hit.ColumnIndex), Nothing)
             MyBase.OnMouseDown(e)
+        End Sub
+
+        ' Mono raises the click before MouseUp: a header dropped on another one does not also sort.
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            If DropColumn(HitTest(e.X, e.Y)) Then Return
+            MyBase.OnMouseClick(e)
         End Sub
 
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
@@ -581,10 +581,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>A header dragged onto another header takes that header's place; the columns between shift by one.</summary>
-        Private Sub DropColumn(hit As HitTestInfo)
+        Private Function DropColumn(hit As HitTestInfo) As Boolean
             Dim col = _dragColumn
             _dragColumn = Nothing
-            If col Is Nothing OrElse hit.Type <> DataGridViewHitTestType.ColumnHeader OrElse hit.ColumnIndex < 0 OrElse hit.ColumnIndex = col.Index Then Return
+            If col Is Nothing OrElse hit.Type <> DataGridViewHitTestType.ColumnHeader OrElse hit.ColumnIndex < 0 OrElse hit.ColumnIndex = col.Index Then Return False
             Dim order = Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim target = order.IndexOf(Columns(hit.ColumnIndex))
             order.Remove(col)
@@ -594,8 +594,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For i = 0 To order.Count - 1
                 order(i).DisplayIndex = order.Count + i
             Next
-            _columnDropped = True
-        End Sub
+            Invalidate()
+            Return True
+        End Function
 
         ' Enter/Escape are reported as KeyDown (Enter does not move to the next row, as in DevExpress).
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean

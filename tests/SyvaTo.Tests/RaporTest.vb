@@ -27,7 +27,7 @@ Public Class RaporTest
     ''' <summary>Opens the report, picks the sample data's period in the toolbar's two date editors and runs it.</summary>
     Private Shared Function Raporla(Of T As Form)(calistir As Action(Of T)) As T
         Dim frm = Ac(Of T)()
-        Dim editorler = frm.Controls.Find("StandaloneBarDockControl1", True)(0).Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripControlHost)().Select(Function(h) CType(h.Control, DevExpress.XtraEditors.DateEdit)).ToArray()
+        Dim editorler = frm.Controls.Find("StandaloneBarDockControl1", True)(0).Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripControlHost)().Select(Function(h) h.Control.Controls.OfType(Of DevExpress.XtraEditors.DateEdit)().Single()).ToArray()
         editorler(0).EditValue = New Date(2025, 1, 6)
         editorler(1).EditValue = New Date(2025, 1, 10)
         calistir(frm)
