@@ -24,12 +24,12 @@ Public Class RaporTest
         Return frm
     End Function
 
-    ''' <summary>Opens the report, picks the sample data's period in the toolbar's two date editors and runs it.</summary>
-    Private Shared Function Raporla(Of T As Form)(calistir As Action(Of T)) As T
+    ''' <summary>Opens the report, picks the period (the sample data's by default) in the toolbar's two date editors and runs it.</summary>
+    Private Shared Function Raporla(Of T As Form)(calistir As Action(Of T), Optional ilk As Date? = #1/6/2025#, Optional son As Date? = #1/10/2025#) As T
         Dim frm = Ac(Of T)()
         Dim editorler = frm.Controls.Find("StandaloneBarDockControl1", True)(0).Controls.OfType(Of ToolStrip)().Single().Items.OfType(Of ToolStripControlHost)().Select(Function(h) h.Control.Controls.OfType(Of DevExpress.XtraEditors.DateEdit)().Single()).ToArray()
-        editorler(0).EditValue = New Date(2025, 1, 6)
-        editorler(1).EditValue = New Date(2025, 1, 10)
+        editorler(0).EditValue = ilk
+        editorler(1).EditValue = son
         calistir(frm)
         Return frm
     End Function
@@ -68,6 +68,19 @@ Public Class RaporTest
         Dim frm = Raporla(Of RprSatisDisiStok)(Sub(f) Ortam.Tus(f, Keys.F5))
         Assert.Equal({"FİRE|10004|ELMA|2,50"}, Satirlar(frm.GridView1, "STKFTKOD", "STKHARSTKKOD", "STKHARSTKCINS", "STKHARMIKTAR"))
         Assert.Empty(Ortam.Kutular)
+    End Sub
+
+    <Fact>
+    Public Sub CokSatanBosIlkTarihBastanSayar()
+        Dim frm = Raporla(Of RprCokSatan)(Sub(f) f.BtnRaporla.PerformClick(), Nothing, #1/8/2025#)
+        Assert.Equal({"10002|12,00", "10001|3,00", "10003|1,00"}, Satirlar(frm.GridView1, "FATHARSTKKOD", "MIKTAR"))
+    End Sub
+
+    <Fact>
+    Public Sub MaliyetKarsilastirmaTarihsizUyarirVeSorgulamaz()
+        Dim frm = Raporla(Of RprMaliyetKarsilastirma)(Sub(f) f.BarButtonItem1.PerformClick(), #1/6/2025#, Nothing)
+        Assert.Single(Ortam.Kutular)
+        Assert.Null(frm.GridControl1.DataSource)
     End Sub
 
     <Fact>
