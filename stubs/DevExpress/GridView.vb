@@ -253,6 +253,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     If c.DisplayFormat.FormatType <> FormatType.None AndAlso Not String.IsNullOrEmpty(fmt) Then
                         If fmt.StartsWith("{0:") AndAlso fmt.EndsWith("}") Then fmt = fmt.Substring(3, fmt.Length - 4)
                         If Not fmt.Contains("{") Then col.DefaultCellStyle.Format = fmt
+                    ElseIf dc IsNot Nothing AndAlso dc.DataType Is GetType(Date) Then
+                        col.DefaultCellStyle.Format = "d"
                     End If
                     Dim numeric = dc IsNot Nothing AndAlso (dc.DataType Is GetType(Decimal) OrElse dc.DataType Is GetType(Double) OrElse dc.DataType Is GetType(Single) OrElse dc.DataType Is GetType(Integer) OrElse dc.DataType Is GetType(Long) OrElse dc.DataType Is GetType(Short))
                     If c.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far OrElse (numeric AndAlso c.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Default) Then
@@ -401,6 +403,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly _filter As New TextBox()
         Private _filterText As String = ""
         Private _mouseDown As Boolean
+        ' Column header dragged by the user (Mono's DataGridView does not reorder columns itself).
+        Private _dragColumn As DataGridViewColumn
+        Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
         Public Sub New(view As GridView)
             _view = view
@@ -554,10 +559,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             _mouseDown = True
+            Dim hit = HitTest(e.X, e.Y)
+            ' A press near a header's edge resizes the column instead.
+            Dim r = If(hit.ColumnIndex >= 0, GetColumnDisplayRectangle(hit.ColumnIndex, False), Rectangle.Empty)
+            Dim inside = hit.Type = DataGridViewHitTestType.ColumnHeader AndAlso e.X > r.Left + 4 AndAlso e.X < r.Right - 4
+            _dragColumn = If(OnMono AndAlso e.Button = MouseButtons.Left AndAlso AllowUserToOrderColumns AndAlso inside, Columns(hit.ColumnIndex), Nothing)
             MyBase.OnMouseDown(e)
         End Sub
 
+        ' Mono raises the click before MouseUp: a header dropped on another one does not also sort.
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            If DropColumn(HitTest(e.X, e.Y)) Then Return
+            MyBase.OnMouseClick(e)
+        End Sub
+
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            DropColumn(HitTest(e.X, e.Y))
             MyBase.OnMouseUp(e)
             _mouseDown = False
             _view.DisplayMouseUp()
@@ -567,6 +584,24 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             _view.RaiseMouseUp(e)
         End Sub
+
+        ''' <summary>A header dragged onto another header takes that header's place; the columns between shift by one.</summary>
+        Private Function DropColumn(hit As HitTestInfo) As Boolean
+            Dim col = _dragColumn
+            _dragColumn = Nothing
+            If col Is Nothing OrElse hit.Type <> DataGridViewHitTestType.ColumnHeader OrElse hit.ColumnIndex < 0 OrElse hit.ColumnIndex = col.Index Then Return False
+            Dim order = Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim target = order.IndexOf(Columns(hit.ColumnIndex))
+            order.Remove(col)
+            order.Insert(target, col)
+            ' Mono renumbers all display indexes after each change, breaking ties by column index, so each
+            ' column in turn is sent past the last one: they end up in the new order.
+            For i = 0 To order.Count - 1
+                order(i).DisplayIndex = order.Count + i
+            Next
+            Invalidate()
+            Return True
+        End Function
 
         ' Enter/Escape are reported as KeyDown (Enter does not move to the next row, as in DevExpress).
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
