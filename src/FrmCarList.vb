@@ -18,6 +18,12 @@ Public Class FrmCarList
         isl.grid_oku(Name, GridControl1)
         fkasahar = ffkasahar
     End Sub
+    ''' <summary>For any other screen: secildi gets the picked customer's code.</summary>
+    Dim secildi As Action(Of String)
+    Sub New(ByVal fsecildi As Action(Of String))
+        Me.New(CType(Nothing, FrmHizliSatis))
+        secildi = fsecildi
+    End Sub
     Sub liste()
         Try
             ' As in FrmKasaList, * in the typed text is the LIKE wildcard.
@@ -48,6 +54,7 @@ Public Class FrmCarList
             Dim carkod = GridView1.GetFocusedRowCellValue("CARKOD").ToString.Trim
             If frmhizlisatis IsNot Nothing Then frmhizlisatis.CariGetir(carkod)
             If fkasahar IsNot Nothing Then fkasahar.carigetir(carkod)
+            If secildi IsNot Nothing Then secildi(carkod)
             Me.Close()
         Catch ex As Exception
         End Try
