@@ -97,9 +97,10 @@ Partial Public Class FrmTransfer
 
             Dim komut3 As New SqlCommand
             ' komut3 reads the quick-sale tables on Program.baglan and is not part of tran. The
-            ' FATFISTRNREFNO updates it runs commit on their own as soon as they execute, whatever
-            ' happens to tran afterwards.
+            ' FATFISTRNREFNO updates are kept in Isaretler and run only once tran has committed, so
+            ' a transfer that fails leaves its documents to be transferred again.
             komut3.Connection = Program.baglan
+            Dim Isaretler As New List(Of String)
 
             Dim tran As SqlTransaction
             ' Only komut1 is enlisted in tran. Every statement that must commit or roll back with
@@ -350,10 +351,10 @@ Partial Public Class FrmTransfer
 
                                 ' The source receipt is marked with the new invoice number. A
                                 ' receipt whose FATFISTRNREFNO is no longer "0" is skipped on
-                                ' later runs, and also later in this run if the same reference
-                                ' number appears twice. This update runs on komut3, outside tran.
+                                ' later runs. This update runs on komut3, outside tran, after
+                                ' the commit.
                                 komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & FatRef & "' WHERE FATFISREFNO='" & SatisReflist(i).ToString.Trim & "'"
-                                komut3.ExecuteNonQuery()
+                                Isaretler.Add(komut3.CommandText)
 
                                 ' All three counters move together, because each sale invoice
                                 ' produces exactly one invoice, one customer slip and one stock
@@ -614,7 +615,7 @@ Partial Public Class FrmTransfer
                         ' Every receipt merged into the Z invoice is marked with the same FatRef.
                         ' That single invoice number then stands for all of them.
                         komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & FatRef & "' WHERE FATFISREFNO IN (" & ReflistValue.ToString & ")"
-                        komut3.ExecuteNonQuery()
+                        Isaretler.Add(komut3.CommandText)
 
                         ' This block writes no customer slip, so CarRef is not advanced.
                         FatRef += 1
@@ -749,11 +750,12 @@ Partial Public Class FrmTransfer
                                     komut1.Parameters.Clear()
                                 Next
 
+                                ' The stock slip's header is read from IRSFIS, where the waybill was written above.
                                 komut1.CommandText = "INSERT INTO STKFIS(STKFISTAR,STKFISREFNO,STKFISTIPI,STKFISGCFLAG,STKFISKAYONC,STKFISKAYNAK,STKFISCARKOD,STKFISANADEPO,STKFISOZKOD1,STKFISOZKOD2,STKFISOZKOD3,STKFISACIKLAMA1,STKFISACIKLAMA2,STKFISACIKLAMA3," & vbCrLf &
                       "STKFISEVRAKNO1,STKFISEVRAKNO2,STKFISEVRAKNO3,STKFISMASMER,STKFISTOPBTUT,STKFISTOPNTUT,STKFISTOPKDV,STKFISTOPKTUT,STKFISSEVNO,STKFISISYKOD,STKFISTOPOTUT)" & vbCrLf &
-                      "SELECT FATFISTAR," & StkRef & ",3,FATFISGCFLAG,FATFISKAYONC,FATFISKAYNAK,FATFISCARKOD,FATFISANADEPO,FATFISOZKOD1,FATFISOZKOD2,FATFISOZKOD3,FATFISACIKLAMA1,FATFISACIKLAMA2,FATFISACIKLAMA3," & vbCrLf &
-                      "FATFISEVRAKNO1,FATFISEVRAKNO1,FATFISEVRAKNO3,FATFISMASMER,FATFISKDVMATRAHI FATFISTOPBTUT,FATFISKDVMATRAHI FATFISTOPNTUT,FATFISKDVTUTARI FATFISTOPKDV,FATFISGENTOPLAM FATFISTOPKTUT,FATFISSEVNO,FATFISISYKOD,FATFISKDVMATRAHI FATFISTOPOTUT" & vbCrLf &
-                      "FROM FATFIS WHERE FATFISREFNO='" & IrsRef & "'"
+                      "SELECT IRSFISTAR," & StkRef & ",3,IRSFISGCFLAG,IRSFISKAYONC,IRSFISKAYNAK,IRSFISCARKOD,IRSFISANADEPO,IRSFISOZKOD1,IRSFISOZKOD2,IRSFISOZKOD3,IRSFISACIKLAMA1,IRSFISACIKLAMA2,IRSFISACIKLAMA3," & vbCrLf &
+                      "IRSFISEVRAKNO1,IRSFISEVRAKNO1,IRSFISEVRAKNO3,IRSFISMASMER,IRSFISKDVMATRAHI IRSFISTOPBTUT,IRSFISKDVMATRAHI IRSFISTOPNTUT,IRSFISKDVTUTARI IRSFISTOPKDV,IRSFISGENTOPLAM IRSFISTOPKTUT,IRSFISSEVNO,IRSFISISYKOD,IRSFISKDVMATRAHI IRSFISTOPOTUT" & vbCrLf &
+                      "FROM IRSFIS WHERE IRSFISREFNO='" & IrsRef & "'"
                                 komut1.ExecuteNonQuery()
 
                                 komut1.CommandText = "INSERT INTO STKHAR(STKHARTAR,STKHARREFNO,STKHARTIPI,STKHARGCFLAG,STKHARKAYONC,STKHARKAYNAK,STKHARCARKOD,STKHARANADEPO,STKHARSTKKOD,STKHARSTKCINS,STKHARSTKBRM,STKHARBARKOD,STKHARMIKTAR,STKHARFIYAT,STKHARTUTAR,STKHAROZKOD,STKHARKDVYUZ,STKHARKDVMATRAH,STKHARKDVTUTAR,STKHARTOPLAMTUT,STKHARSIRANO,STKHARNETTUTAR,STKHARNETFIYAT,STKHAROTVMATRAH,STKHAROTVTUTAR)" & vbCrLf &
@@ -870,7 +872,7 @@ Partial Public Class FrmTransfer
                                 komut1.ExecuteNonQuery()
 
                                 komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & IrsRef & "' WHERE FATFISREFNO='" & IrsalyeReflist(i).ToString.Trim & "'"
-                                komut3.ExecuteNonQuery()
+                                Isaretler.Add(komut3.CommandText)
 
                                 ' KasRef and BanRef move on only when an entry was actually
                                 ' written above. A waybill with a zero total does not use up a
@@ -1087,7 +1089,7 @@ Partial Public Class FrmTransfer
                                 komut1.ExecuteNonQuery()
 
                                 komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & FatRef & "' WHERE FATFISREFNO='" & IadeReflist(i).ToString.Trim & "'"
-                                komut3.ExecuteNonQuery()
+                                Isaretler.Add(komut3.CommandText)
 
                                 FatRef += 1
                                 CarRef += 1
@@ -1140,9 +1142,13 @@ Partial Public Class FrmTransfer
                 komut1.CommandText = "INSERT INTO LOCKTABLE VALUES(39,0)"
                 komut1.ExecuteNonQuery()
 
-                ' The commit covers only the komut1 work on AnaBaglan. The komut3 updates have
-                ' already been applied separately.
+                ' The commit covers only the komut1 work on AnaBaglan; the documents are then
+                ' marked transferred in the POS database.
                 tran.Commit()
+                For Each isaret In Isaretler
+                    komut3.CommandText = isaret
+                    komut3.ExecuteNonQuery()
+                Next
 
                 If AnaBaglan.State = ConnectionState.Open Then AnaBaglan.Close()
                 If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
