@@ -51,8 +51,8 @@ Partial Public Class FrmTransfer
 
                 Dim FisTip As Integer = GridView1.GetRowCellValue(ss, "FATFISTIPI").ToString
                 ' A stored type of 3 is treated as 14 before it is matched against the parameter
-                ' types below, unless 3 is the POS's own return type, the one its returns are stored with.
-                FisTip = If(FisTip = 3 And Program.ParamIadeFatFisTip <> 3, 14, FisTip)
+                ' types below.
+                FisTip = If(FisTip = 3, 14, FisTip)
                 Dim FisRef As Integer = GridView1.GetRowCellValue(ss, "FATFISREFNO").ToString
                 Dim FisCar As String = GridView1.GetRowCellValue(ss, "FATFISCARKOD").ToString
                 ' Select Case takes the first branch that matches. A receipt of ParamFisTip with
