@@ -80,7 +80,7 @@ values(@TRNKOD,2,1)"
     End Sub
     Sub liste()
         Try
-            If txtAnaFiyTip Is Nothing Then
+            If txtAnaFiyTip.EditValue Is Nothing Then
                 Msg.Mesaj("Lütfen Fiyat Tipi Seçiniz ...", True)
                 Exit Sub
             End If
@@ -89,9 +89,8 @@ values(@TRNKOD,2,1)"
             Dim komut As New SqlCommand
             komut.Connection = baglan
             Dim deger As Integer = CInt(txtAnaFiyTip.EditValue)
-            ' Price type 1 compares against "Program.baglan" and the current SirketName database;
-            ' types 2 and 3 compare against "Program.baglanSANAYI" and a fixed database name.
-            Dim FiyatKatalog As String = If(deger = 1, "Program.baglan", "Program.baglanSANAYI")
+            ' Price type 1 compares against the SirketName database and types 2 and 3 against a
+            ' fixed database name, both on the same server as the POS database.
             Dim FiyatSirket As String = SirketName
             If deger = 1 Then
             Else
@@ -104,19 +103,19 @@ values(@TRNKOD,2,1)"
                 ' this price type 3 query joins STKBARKOD, so a product with several barcodes
                 ' gives one row per barcode.
                 komut.CommandText = "SELECT *,
-(select top 1 STKFIYTUTAR from " & FiyatKatalog & "." & FiyatSirket & ".dbo.STKFIYAT F WHERE F.STKFIYNO='" & deger & "' AND SS.STKFIYSTKKOD=F.STKFIYSTKKOD) AS ESKIFIYAT FROM (
+(select top 1 STKFIYTUTAR from " & FiyatSirket & ".dbo.STKFIYAT F WHERE F.STKFIYNO='" & deger & "' AND SS.STKFIYSTKKOD=F.STKFIYSTKKOD) AS ESKIFIYAT FROM (
 select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from STKFIYAT WITH(NOLOCK) WHERE STKFIYNO='" & deger & "'
 EXCEPT
-select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from " & FiyatKatalog & "." & FiyatSirket & ".dbo.STKFIYAT  WITH(NOLOCK) WHERE STKFIYNO='" & deger & "')SS
+select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from " & FiyatSirket & ".dbo.STKFIYAT  WITH(NOLOCK) WHERE STKFIYNO='" & deger & "')SS
 INNER JOIN STKKART WITH(NOLOCK)  ON STKKOD=SS.STKFIYSTKKOD INNER JOIN STKBARKOD ON STKBARSTKKOD=STKKOD"
 
 
             Else
                 komut.CommandText = "SELECT *,
-(select top 1 STKFIYTUTAR from " & FiyatKatalog & "." & FiyatSirket & ".dbo.STKFIYAT F WHERE F.STKFIYNO='" & deger & "' AND SS.STKFIYSTKKOD=F.STKFIYSTKKOD) AS ESKIFIYAT FROM (
+(select top 1 STKFIYTUTAR from " & FiyatSirket & ".dbo.STKFIYAT F WHERE F.STKFIYNO='" & deger & "' AND SS.STKFIYSTKKOD=F.STKFIYSTKKOD) AS ESKIFIYAT FROM (
 select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from STKFIYAT WITH(NOLOCK) WHERE STKFIYNO='" & deger & "'
 EXCEPT
-select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from " & FiyatKatalog & "." & FiyatSirket & ".dbo.STKFIYAT  WITH(NOLOCK) WHERE STKFIYNO='" & deger & "')SS
+select STKFIYSTKKOD,cast(STKFIYTUTAR as numeric(28,2)) as STKFIYTUTAR from " & FiyatSirket & ".dbo.STKFIYAT  WITH(NOLOCK) WHERE STKFIYNO='" & deger & "')SS
 INNER JOIN STKKART WITH(NOLOCK) ON STKKOD=SS.STKFIYSTKKOD"
             End If
             Dim da As New SqlDataAdapter(komut)
