@@ -152,6 +152,20 @@ Public Class EtiketTest
     End Sub
 
     <Fact>
+    Public Sub YaziciSecilmezseBasilmaz()
+        Dim frm = Ac(Of FrmEtiketYazdir)()
+        frm.txtAnaFiyTip.EditValue = 1
+        Bul(frm, "10002")
+        frm.SimpleButton3.PerformClick()
+        Ortam.AcilincaYap(Of FrmYaziciSecim)(Sub(d) d.btniptal.PerformClick())
+        Dim once = Pdfler()
+        frm.SimpleButton1.PerformClick()
+        Ortam.Bekle(4000)
+        Assert.Empty(Pdfler().Except(once).Select(AddressOf PdfMetni).Where(Function(m) m.Contains("EKMEK")))
+        Assert.Empty(Ortam.Kutular)
+    End Sub
+
+    <Fact>
     Public Sub SatirSilmeButonuOdakliSatiriSiler()
         Dim frm = Ac(Of FrmEtiketYazdir)()
         frm.txtAnaFiyTip.EditValue = 1
