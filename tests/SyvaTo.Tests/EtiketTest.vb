@@ -80,9 +80,13 @@ Public Class EtiketTest
         Dim etiketler As String()
         Do
             Ortam.Bekle(300)
-            etiketler = Pdfler().Except(once).OrderBy(Function(f) File.GetLastWriteTime(f)).Select(AddressOf PdfMetni).Where(Function(m) m.Contains("Fiyatlara KDV Dahildir.")).ToArray()
+            etiketler = YeniEtiketler(once)
         Loop While etiketler.Length < Math.Max(adet, 1) AndAlso Now < son
         Return etiketler
+    End Function
+
+    Private Function YeniEtiketler(once As String()) As String()
+        Return Pdfler().Except(once).OrderBy(Function(f) File.GetLastWriteTime(f)).Select(AddressOf PdfMetni).Where(Function(m) m.Contains("Fiyatlara KDV Dahildir.")).ToArray()
     End Function
 
     Private Function PdfMetni(dosya As String) As String
@@ -161,7 +165,7 @@ Public Class EtiketTest
         Dim once = Pdfler()
         frm.SimpleButton1.PerformClick()
         Ortam.Bekle(4000)
-        Assert.Empty(Pdfler().Except(once).Select(AddressOf PdfMetni).Where(Function(m) m.Contains("EKMEK")))
+        Assert.Empty(YeniEtiketler(once))
         Assert.Empty(Ortam.Kutular)
     End Sub
 
