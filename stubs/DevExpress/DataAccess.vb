@@ -1,10 +1,9 @@
-' Stand-in for DevExpress.DataAccess.Excel (ExcelDataSource and its settings): stored settings only, no Excel reading.
+' Stand-in for DevExpress.DataAccess.Excel (ExcelDataSource and its settings): holds what the label designers set; reads no Excel.
 Namespace DevExpress.DataAccess.Excel
 
     Public Class FieldInfo
         Public Property Name As String = ""
         Public Property Type As Type = GetType(String)
-        Public Property Selected As Boolean = True
     End Class
 
     Public Class FieldInfoCollection
@@ -21,14 +20,10 @@ Namespace DevExpress.DataAccess.Excel
     End Class
 
     Public Class ExcelSourceOptions
-        Public Sub New()
-        End Sub
         Public Sub New(importSettings As ExcelWorksheetSettings)
             Me.ImportSettings = importSettings
         End Sub
         Public Property ImportSettings As ExcelWorksheetSettings
-        Public Property SkipEmptyRows As Boolean = True
-        Public Property UseFirstRowAsHeader As Boolean = True
     End Class
 
     Public Class ExcelDataSource
