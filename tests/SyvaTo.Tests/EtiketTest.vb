@@ -8,10 +8,12 @@ Imports SyvaTo
 Public Class EtiketTest
     Implements IDisposable
     Private Shared sirket As String
+    Private ReadOnly ayarSirket As String
     Private ReadOnly PdfDizin As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     Public Sub New()
         Ortam.Hazirla()
+        ayarSirket = Program.SirketName
         If sirket Is Nothing Then
             sirket = "SRK" & Now.ToString("HHmmssfff")
             Calistir("CREATE DATABASE " & sirket)
@@ -32,6 +34,7 @@ Public Class EtiketTest
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FrmEtiketYazdir OrElse TypeOf x Is FrmStkFiyatDegis).ToList()
             f.Close()
         Next
+        Program.SirketName = ayarSirket
         ' Puts back the sample prices a test changed.
         Calistir("UPDATE STKFIYAT SET STKFIYTUTAR=10 WHERE STKFIYSTKKOD='10002' AND STKFIYNO=1; DELETE FROM STKFIYAT WHERE STKFIYNO=3")
     End Sub
