@@ -121,7 +121,7 @@ from STKKART WITH(NOLOCK) WHERE STKKOD=@stkkod"
                     ' product directly.
                     If sayi = 0 Or sayi > 1 Then
                         If baglan.State = ConnectionState.Open Then baglan.Close()
-                        Dim frm As New FrmStkList
+                        Dim frm As New FrmStkList(AddressOf Getir)
                         frm.ShowDialog()
                     Else
                         komut.CommandText = "select TOP 1 STKKOD from STKKART WITH(NOLOCK) WHERE STKKOD + ' ' + STKCINSI LIKE '%' + @ara + '%'"
@@ -140,7 +140,7 @@ from STKKART WITH(NOLOCK) WHERE STKKOD=@stkkod"
 
     Private Sub txtAra_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtAra.ButtonClick
         Try
-            Dim frm As New FrmStkList
+            Dim frm As New FrmStkList(AddressOf Getir)
             frm.ShowDialog()
         Catch ex As Exception
 

@@ -16,6 +16,13 @@ Public Class FrmStkList
         Me.frmHizliMenu = ffrmHizliMenu
     End Sub
 
+    ''' <summary>For any other screen: secildi gets the picked product's code.</summary>
+    Dim secildi As Action(Of String)
+    Sub New(fsecildi As Action(Of String))
+        Me.New()
+        secildi = fsecildi
+    End Sub
+
     Sub New()
         ' This call is required by the designer.
         InitializeComponent()
@@ -78,6 +85,9 @@ STKFIYNO='" & Program.ParamSatisFiyNo & "'),0) FIYAT from STKKART WITH(NOLOCK) W
                 Close()
             ElseIf frmHizliMenu IsNot Nothing Then
                 frmHizliMenu.txtBarkod.Text = stkkod
+                Close()
+            ElseIf secildi IsNot Nothing Then
+                secildi(stkkod)
                 Close()
             End If
         Catch ex As Exception
