@@ -149,6 +149,7 @@ Public Class FrmFisList
                     If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
 
                     detayForm.txtIadeRefNo.Text = ""
+                    detayForm.txtRefNo.Text = CStr(fiptip)
 
                     detayForm.XtraTabControl1.SelectedTabPage = detayForm.tabdetay
                     detayForm.ShowDialog()

@@ -235,6 +235,7 @@ Partial Public Class FrmIadeFatura
                 Dim dtWH2 As New DataTable
                 Satirda3.Fill(dtWH2)
                 GridControl3.DataSource = dtWH2
+                txtRefNo.Text = dtfis(0)("FATFISREFNO").ToString.Trim
 
                 If ObredexHizliSatisLibrary.Program.baglan.State = ConnectionState.Open Then ObredexHizliSatisLibrary.Program.baglan.Close()
                 txtIadeRefNo.Text = ""

@@ -47,7 +47,8 @@ Public Class FrmUrunDegistir
         ' Return mode skips the stock lookup and unit conversion, so the price stays locked as set
         ' in the designer.
         If Not Iade Is Nothing Then
-
+            ' The line belongs to the sold receipt: it is returned, never cancelled.
+            SimpleButton18.Enabled = False
         Else
             ' Carpan stays zero unless the line was scanned with a barcode that differs from the
             ' stock code. In that case the row holds base units and is shown in the second unit.

@@ -8,6 +8,7 @@ command -v mono >/dev/null && [ -e /usr/lib/mono/4.5/System.Windows.Forms.dll ] 
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
 [ -x /usr/lib/postgresql/15/bin/postgres ] || need+=(postgresql)
 command -v lpstat >/dev/null || need+=(cups cups-client printer-driver-cups-pdf)
+command -v pdftotext >/dev/null || need+=(poppler-utils)
 locale -a 2>/dev/null | grep -qi '^tr_TR.utf8' || need+=(locales)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null || exit 1
