@@ -234,6 +234,8 @@ Namespace DevExpress.XtraTab
             Set(value As XtraTabPage)
                 If value Is Nothing OrElse Not value.PageVisible Then Return
                 If MyBase.TabPages.Contains(value) Then SelectedTab = value
+                ' Before the handle exists the TabControl raises no SelectedIndexChanged; DevExpress does.
+                If Not _syncing Then RaiseChanged()
             End Set
         End Property
 

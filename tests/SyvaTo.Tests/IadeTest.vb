@@ -84,11 +84,11 @@ Public Class IadeTest
     Public Sub ListedeCiftTiklananSatisIadeEkranindaAcilir()
         Dim gorulen = ""
         Ortam.AcilincaYap(Of FrmIadeFatura)(Sub(d)
-                                                  gorulen = $"{d.XtraTabControl1.SelectedTabPage.Name} {d.txtevrakno1.Text} {d.txtbaslik.Text} {d.GridView2.DataRowCount} satır {d.GridView3.DataRowCount} ödeme {CDec(d.txtGenelTop.EditValue):0.00} {d.SimpleButton12.Enabled}"
+                                                  gorulen = $"{d.XtraTabControl1.SelectedTabPage.Name} geri {d.btngeri.Enabled} {d.txtevrakno1.Text} {d.txtbaslik.Text} {d.GridView2.DataRowCount} satır {d.GridView3.DataRowCount} ödeme {CDec(d.txtGenelTop.EditValue):0.00} {d.SimpleButton12.Enabled}"
                                                   d.Close()
                                               End Sub)
         Ac(Liste(), 9001)
-        Assert.Equal("tabdetay 06:05 PERAKENDE MÜŞTERİ 2 satır 2 ödeme 75,00 True", gorulen)
+        Assert.Equal("tabdetay geri True 06:05 PERAKENDE MÜŞTERİ 2 satır 2 ödeme 75,00 True", gorulen)
     End Sub
 
     <Fact>
