@@ -114,7 +114,9 @@ Module Baslat
         End Try
         Dim kopru As New Kopru(Nothing, Path.Combine(Islemler.LayoutPath, "okc.log"))
         If args.Length > 0 Then
-            Application.Run(FormAc(args(0), kopru))
+            ' A form may close itself in its constructor (FrmIadeFatura with no return type): nothing is run then.
+            Dim frm = FormAc(args(0), kopru)
+            If Not frm.IsDisposed Then Application.Run(frm)
             Return
         End If
         Application.Run(SatisEkrani(kopru))
