@@ -140,9 +140,9 @@ Public Class IadeTest
         frm.SimpleButton12.PerformClick()
         Dim refno = CInt(frm.txtIadeRefNo.Text)
         Dim fis = Oku("SELECT * FROM FATFIS WHERE FATFISREFNO=@p0", refno)(0)
-        Assert.Equal($"7 1 1 PERAKENDE 32,50 A{fatno:000000} GP-7 9001 Bozuk",
+        Assert.Equal($"{Program.ParamIadeFatFisTip} 1 1 PERAKENDE 32,50 A{fatno:000000} GP-7 9001 Bozuk",
                      $"{fis("FATFISTIPI")} {fis("FATFISGCFLAG")} {fis("FATFISIADEFLAG")} {fis("FATFISCARKOD")} {fis("FATFISGENTOPLAM"):0.00} {fis("FATFISEVRAKNO1")} {fis("FATFISEVRAKNO2")} {fis("FATFISEVRAKNO3")} {fis("FATFISACIKLAMA1")}")
-        Assert.Equal({"3 1 10001 1 32,50"}, Oku("SELECT * FROM FATHAR WHERE FATHARREFNO=@p0", refno).AsEnumerable().Select(Function(r) $"{r("FATHARTIPI")} {r("FATHARIADE")} {r("FATHARSTKKOD")} {r("FATHARMIKTAR"):0.###} {r("FATHARTUTAR"):0.00}"))
+        Assert.Equal({$"{Program.ParamIadeFatFisTip} 1 10001 1 32,50"}, Oku("SELECT * FROM FATHAR WHERE FATHARREFNO=@p0", refno).AsEnumerable().Select(Function(r) $"{r("FATHARTIPI")} {r("FATHARIADE")} {r("FATHARSTKKOD")} {r("FATHARMIKTAR"):0.###} {r("FATHARTUTAR"):0.00}"))
         Assert.Equal({"1 32,50 PERAKENDE"}, Oku("SELECT * FROM FATFISTOPLAM WHERE FTREFNO=@p0", refno).AsEnumerable().Select(Function(r) $"{r("FTISLTIP")} {r("FTTUTAR"):0.00} {r("FTISLKOD")}"))
         Assert.Equal(fatno + 1, CInt(Oku("SELECT TANFATNO FROM TANIM WHERE TANKULKOD='001'")(0)(0)))
         Assert.Equal(refno + 1, Program.ParamFatFisRefNo)
