@@ -50,6 +50,11 @@ Namespace ObredexHizliSatisLibrary
                 Select Case If(code, _errorCode)
                     Case 0 : Return "İşlem başarılı"
                     Case 8 : Return "Yazıcıda kağıt bitti"
+                    Case 11 : Return "Açık belge yok"
+                    Case 12 : Return "Açık belge var, önce kapatılmalı"
+                    Case 13 : Return "Ödeme tamamlanmadı, belge kapatılamaz"
+                    Case 14 : Return "Geçersiz değer"
+                    Case 16 : Return "Ürün (PLU) bulunamadı"
                     Case InvalidReply : Return "Cihazdan geçersiz cevap"
                     Case Else : Return "Cihaz hata kodu: " & If(code, _errorCode).ToString(CultureInfo.InvariantCulture)
                 End Select

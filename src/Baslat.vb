@@ -4,6 +4,9 @@
 ''' named on the command line.
 ''' </summary>
 Module Baslat
+    ''' <summary>Folder of the fiscal register's journal and memory files: OKCPATH, else LAYOUTPATH, else the program's folder.</summary>
+    Public OkcKlasoru As String
+
     ''' <summary>Settings file: SYVATO_AYAR if set, else SyvaTo.ini beside the program.</summary>
     Function AyarDosyasi() As String
         Dim yol = Environment.GetEnvironmentVariable("SYVATO_AYAR")
@@ -37,6 +40,8 @@ Module Baslat
         Islemler.KulKod = Program.KULKOD
         Islemler.LayoutPath = Islemler.LayoutFolder(deger("LAYOUTPATH"))
         Directory.CreateDirectory(Islemler.LayoutPath)
+        OkcKlasoru = If(deger("OKCPATH") <> "", deger("OKCPATH"), If(deger("LAYOUTPATH") <> "", Islemler.LayoutPath, AppDomain.CurrentDomain.BaseDirectory))
+        Directory.CreateDirectory(OkcKlasoru)
         Islemler.Command = New SqlCommand With {.Connection = Program.baglan}
     End Sub
 
@@ -94,6 +99,12 @@ Module Baslat
         Program.ParamFatFisRefNo = CInt(oku("select ISNULL(MAX(FATFISREFNO),0)+1 from FATFIS WITH(NOLOCK)").Rows(0)(0))
     End Sub
 
+    ''' <summary>The bridge with the fiscal register (its roll okc-rulo.txt and memory okc-bellek.json) and the log.</summary>
+    Function KopruYap() As Kopru
+        Return New Kopru(New Hugin.POS.CompactPrinter.FP300.CompactPrinter(Path.Combine(OkcKlasoru, "okc-rulo.txt"), Path.Combine(OkcKlasoru, "okc-bellek.json")),
+                         Path.Combine(Islemler.LayoutPath, "okc.log"))
+    End Function
+
     ''' <summary>The form named on the command line, made with the bridge where it takes one.</summary>
     Function FormAc(ad As String, kopru As IBridge) As Form
         Dim tip = GetType(Baslat).Assembly.GetTypes().FirstOrDefault(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso String.Equals(t.Name, ad, StringComparison.OrdinalIgnoreCase))
@@ -112,7 +123,7 @@ Module Baslat
             MessageBox.Show(ex.Message, "SyvaTo", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End Try
-        Dim kopru As New Kopru(Nothing, Path.Combine(Islemler.LayoutPath, "okc.log"))
+        Dim kopru = KopruYap()
         If args.Length > 0 Then
             Application.Run(FormAc(args(0), kopru))
             Return

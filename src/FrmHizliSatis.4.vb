@@ -205,8 +205,8 @@ Partial Public Class FrmHizliSatis
 
             If kontrol = False Then
                 Dim Frm As New FrmMusteriBilgileri(Me)
-                kontrol = Frm.Tamam
                 Frm.ShowDialog()
+                kontrol = Frm.Tamam
             Else
                 ' The e-invoice lookup runs only when the customer fields already passed the
                 ' checks above. Its result overwrites the check box, which in turn swaps the
@@ -217,8 +217,8 @@ Partial Public Class FrmHizliSatis
                     ' details form is shown when it is missing.
                     If chkEFatura.Checked = False And txtEPosta.Text.Trim = "" Then
                         Dim Frm As New FrmMusteriBilgileri(Me)
-                        kontrol = Frm.Tamam
                         Frm.ShowDialog()
+                        kontrol = Frm.Tamam
                     End If
                 End If
             End If

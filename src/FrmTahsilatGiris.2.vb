@@ -241,7 +241,7 @@ Partial Public Class FrmTahsilatGiris
 
         End Try
     End Sub
-    Private Sub SimpleButton15_Click(sender As Object, e As EventArgs) Handles SimpleButton15.Click
+    Private Sub SimpleButton15_Click(sender As Object, e As EventArgs) Handles SimpleButton15.Click, SimpleButton22.Click
         Try
             If Me.txttutar.Text.Trim = "" Then
                 Return
@@ -267,7 +267,15 @@ Partial Public Class FrmTahsilatGiris
                     ' An open-account payment always uses the sale form's customer, not this
                     ' form's fields.
                     Me.dt.Rows.Add(1, CDec(Me.txttutar.Text.Trim), Me.frm.txtcarkod.Text.Trim, Me.frm.txtcarunvan.Text.Trim, Me.frm.txtcarkod.Text.Trim)
+                Case "TabCek"
+                    ' A voucher checked on the voucher tab pays its whole amount, once.
+                    If CekNo <> "" Then
+                        Me.dt.Rows.Add(4, CekTutar, "CEK", "HEDİYE ÇEKİ " & CekNo, CekNo)
+                        CekNo = ""
+                        pnlCekButtons.Visible = False
+                    End If
             End Select
+            topla = False
             OdenenToplam()
             ' After each payment, the still-unpaid amount is pre-filled as the next entry. When
             ' nothing is owed, the field is cleared.
@@ -309,6 +317,54 @@ Partial Public Class FrmTahsilatGiris
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub FrmTahsilatGiris_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' The constructor stops before the receipt items when the credit limit is exceeded: that
+        ' sale is not taken.
+        If JsonStr = "" Then
+            Close()
+            Return
+        End If
+        OdenenToplam()
+        txttutar.Select()
+    End Sub
+
+    ''' <summary>Banknote buttons: the note's value is the amount; notes pressed one after another add up.</summary>
+    Private Sub Banknot_Click(sender As Object, e As EventArgs) Handles SimpleButton12.Click, SimpleButton16.Click, SimpleButton17.Click, SimpleButton18.Click, SimpleButton19.Click, SimpleButton20.Click
+        Try
+            Dim deger As Decimal = CDec(CType(sender, SimpleButton).Text.Trim)
+            If topla And txttutar.Text.Trim <> "" Then deger += CDec(txttutar.Text.Trim)
+            txttutar.Text = deger.ToString("n2")
+            topla = True
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>F2 "nAKİT" takes the amount as cash, F3 "bANKA" by card.</summary>
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick, BarButtonItem2.ItemClick
+        XtraTabControl1.SelectedTabPage = If(e.Item Is BarButtonItem1, TabKasa, TabBanka)
+        SimpleButton15_Click(sender, e)
+    End Sub
+
+    ''' <summary>Puts the amount still owed in the amount box (on the voucher tab, the checked voucher's amount).</summary>
+    Private Sub KalaniDoldur(sender As Object, e As EventArgs) Handles XtraTabControl1.SelectedPageChanged, txtParaUstu.Click
+        Try
+            If XtraTabControl1.SelectedTabPage Is TabCek And CekNo <> "" Then
+                txttutar.Text = CekTutar.ToString("n2")
+            ElseIf CDec(txtParaUstu.EditValue) < 0 Then
+                txttutar.Text = (CDec(txtParaUstu.EditValue) * -1).ToString("n2")
+            End If
+            topla = False
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>"İptal": nothing went to the register or the database yet; the payments go with the form.</summary>
+    Private Sub btncancel_Click(sender As Object, e As EventArgs) Handles btncancel.Click
+        Close()
     End Sub
 
 End Class

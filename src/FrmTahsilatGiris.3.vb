@@ -62,4 +62,78 @@ Partial Public Class FrmTahsilatGiris
         End Try
     End Sub
 
+    ''' <summary>The gift voucher checked on the voucher tab ("" when none): its number and amount.</summary>
+    Dim CekNo As String = ""
+    Dim CekTutar As Decimal = 0
+
+    Private Function CekTablo(ByVal sql As String, ByVal ParamArray degerler As Object()) As DataTable
+        Dim cmd As New SqlClient.SqlCommand(sql, baglan)
+        For i As Integer = 0 To degerler.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, degerler(i))
+        Next
+        Dim tablo As New DataTable
+        Dim sadp As New SqlClient.SqlDataAdapter(cmd)
+        sadp.Fill(tablo)
+        Return tablo
+    End Function
+
+    ''' <summary>
+    ''' The voucher's customer: the code in txtCarKod2 (the sale's customer when empty) from CARKART;
+    ''' then the voucher number is asked.
+    ''' </summary>
+    Private Sub CekMusteriSec(sender As Object, e As EventArgs) Handles txtCarKod2.ButtonClick, SimpleButton21.Click
+        Try
+            If txtCarKod2.Text.Trim = "" Then txtCarKod2.Text = frm.txtcarkod.Text.Trim
+            Dim cari = CekTablo("select CARUNVAN from CARKART WITH(NOLOCK) WHERE CARKOD=@p0", txtCarKod2.Text.Trim)
+            Dim bulundu As Boolean = cari.Rows.Count > 0
+            txtCarUnvan2.Text = If(bulundu, cari.Rows(0)("CARUNVAN").ToString.Trim, "")
+            lblCekMesaj.Text = "* Müşteri Bulunamadı ."
+            lblCekMesaj.Visible = Not bulundu
+            lblcek.Visible = bulundu
+            txtCekNo.Visible = bulundu
+            txtCekNo.Text = ""
+            lblceknogir.Visible = bulundu
+            If bulundu Then txtCekNo.Select()
+        Catch ex As Exception
+            Msg.Hata(ex)
+        End Try
+    End Sub
+
+    Private Sub txtCekNo_TextChanged(sender As Object, e As EventArgs) Handles txtCekNo.TextChanged
+        CekNo = ""
+        pnlCekButtons.Visible = False
+        lblceknogir.Visible = txtCekNo.Visible And txtCekNo.Text.Trim = ""
+    End Sub
+
+    ''' <summary>
+    ''' Enter checks the number against the customer's vouchers (HEDIYE: HEDBASKOD to HEDBITKOD, valid
+    ''' until HEDGECTAR) and the vouchers already taken (FATFISTOPLAM type 4); a good one shows "Ekle".
+    ''' </summary>
+    Private Sub txtCekNo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCekNo.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Try
+            Dim no As Decimal
+            If Not Decimal.TryParse(txtCekNo.Text.Replace(".", "").Trim, no) Then Exit Sub
+            Dim cek = CekTablo("select HEDBASKOD,HEDBITKOD,HEDGECTAR,HEDTUTAR from HEDIYE WITH(NOLOCK) WHERE HEDCARKOD=@p0", txtCarKod2.Text.Trim).AsEnumerable.FirstOrDefault(Function(r) CDec(r("HEDBASKOD")) <= no And no <= CDec(r("HEDBITKOD")))
+            Dim mesaj As String = ""
+            If cek Is Nothing Then
+                mesaj = "* Çek Bulunamadı ."
+            ElseIf Not IsDBNull(cek("HEDGECTAR")) AndAlso CDate(cek("HEDGECTAR")) < Today Then
+                mesaj = "* Çekin Süresi Dolmuş ."
+            ElseIf CInt(CekTablo("select COUNT(*) from FATFISTOPLAM WITH(NOLOCK) WHERE FTISLTIP=4 AND FTKARTKOD=@p0", no.ToString).Rows(0)(0)) > 0 Then
+                mesaj = "* Çek Daha Önce Kullanılmış ."
+            End If
+            lblCekMesaj.Text = mesaj
+            lblCekMesaj.Visible = mesaj <> ""
+            If mesaj <> "" Then Exit Sub
+            CekNo = no.ToString
+            CekTutar = CDec(cek("HEDTUTAR"))
+            txttutar.Text = CekTutar.ToString("n2")
+            lblceknogir.Visible = False
+            pnlCekButtons.Visible = True
+        Catch ex As Exception
+            Msg.Hata(ex)
+        End Try
+    End Sub
+
 End Class
