@@ -80,9 +80,8 @@ Partial Public Class FrmTahsilatGiris
         ' before the form is used.
         If (CDec(Me.txtlimit.EditValue) <> 0 And CDec(Me.txtkalanlimit.EditValue) < 0) Then
             Msg.Mesaj("Kredi Limiti Aşıldı Lütfen Ödeme Alınız ...", True)
-            ' Closing here ends the constructor early, so the fiscal item JSON and the tab setup
-            ' below never run for a blocked sale.
-            Me.Close()
+            ' The constructor ends early, so the fiscal item JSON and the tab setup below never run
+            ' for a blocked sale; a form not shown yet can't close, so Load closes it (JsonStr empty).
             Exit Sub
         End If
         JsonStr = "{""FiscalItems"":[" & vbCrLf

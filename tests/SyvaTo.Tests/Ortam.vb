@@ -60,7 +60,9 @@ Public Module Ortam
     Private Sub Bekci_Tick(sender As Object, e As EventArgs) Handles Bekci.Tick
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType.Namespace = "System.Windows.Forms" Then
-                Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                ' Mono's message box draws its text: it is read from the box's msgbox_text field.
+                Dim metin = frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                Kutular.Add(If(metin Is Nothing, "", metin.GetValue(frm) & " ") & String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                 If Onay Then frm.DialogResult = DialogResult.OK Else frm.Close()
             End If
         Next
