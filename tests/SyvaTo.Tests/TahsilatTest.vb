@@ -105,6 +105,43 @@ Public Class TahsilatTest
     End Sub
 
     <Fact>
+    Public Sub BanknotlarToplanirF2NakitAlirParaUstuVerilir()
+        Dim paraUstu = ""
+        Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                    t.SimpleButton12.PerformClick()
+                                                    t.SimpleButton16.PerformClick()
+                                                    Assert.Equal("300,00", t.txttutar.Text)
+                                                    Ortam.Tus(t, Keys.F2)
+                                                    paraUstu = t.LayoutControlItem23.Text & " " & CDec(t.txtParaUstu.EditValue).ToString("0.00")
+                                                    t.btnok.PerformClick()
+                                                End Sub)
+        frm.btnfis.PerformClick()
+        Assert.Equal("Para Üstü 47,50", paraUstu)
+        Assert.Equal({"2=300,00"}, Odemeler())
+        Assert.Contains(SonFis(), Function(s) s.StartsWith("PARA ÜSTÜ") And s.EndsWith("47,50"))
+    End Sub
+
+    <Fact>
+    Public Sub PosTipiListedenSecilir()
+        Dim satir = ""
+        Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                    Ortam.AcilincaYap(Of FrmOdemTipList)(Sub(l)
+                                                                                              l.Gridview1.FocusedRowHandle = 0
+                                                                                              Ortam.Olay(l.GridSplitContainer1Grid, "OnDoubleClick", EventArgs.Empty)
+                                                                                          End Sub)
+                                                    t.XtraTabControl1.SelectedTabPage = t.TabBanka
+                                                    t.txtBanKod.Text = ""
+                                                    t.txtBanAciklama.Text = ""
+                                                    t.txtBanKod.Controls.OfType(Of Button).First().PerformClick()
+                                                    t.SimpleButton15.PerformClick()
+                                                    satir = t.GridView1.GetRowCellValue(0, "FTKARTKOD") & "/" & t.GridView1.GetRowCellValue(0, "FTKARTACIK")
+                                                    t.btncancel.PerformClick()
+                                                End Sub)
+        frm.btnfis.PerformClick()
+        Assert.Equal("KK/KREDİ KARTI", satir)
+    End Sub
+
+    <Fact>
     Public Sub OkcOlmadanFisVarsayilanYaziciyaBasilir()
         Dim pdf = PdfSayisi()
         Dim satir = Rulo().Length
