@@ -99,7 +99,18 @@ Partial Public Class FrmTahsilatGiris
         End Try
     End Sub
 
+    ''' <summary>While the voucher number is typed, Enter checks it instead of finishing the sale.</summary>
+    Private Sub txtCekNo_Enter(sender As Object, e As EventArgs) Handles txtCekNo.Enter
+        AcceptButton = Nothing
+    End Sub
+
+    Private Sub txtCekNo_Leave(sender As Object, e As EventArgs) Handles txtCekNo.Leave
+        AcceptButton = btnok
+    End Sub
+
     Private Sub txtCekNo_TextChanged(sender As Object, e As EventArgs) Handles txtCekNo.TextChanged
+        ' The box shows the checked number grouped ("1.010") once it loses the focus: still the same voucher.
+        If CekNo <> "" And txtCekNo.Text.Replace(".", "").Trim = CekNo Then Exit Sub
         CekNo = ""
         pnlCekButtons.Visible = False
         lblceknogir.Visible = txtCekNo.Visible And txtCekNo.Text.Trim = ""
