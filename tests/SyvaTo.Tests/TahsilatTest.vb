@@ -122,6 +122,23 @@ Public Class TahsilatTest
     End Sub
 
     <Fact>
+    Public Sub AcikHesapSatisiOkcFisiVeHesapFisiVerir()
+        frm.txtcarkod.Text = "120 01 001"
+        frm.txtcarunvan.Text = "ÖRNEK GIDA LTD. ŞTİ."
+        Dim pdf = PdfSayisi()
+        Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                    Assert.Same(t.tabacikhesap, t.XtraTabControl1.SelectedTabPage)
+                                                    t.SimpleButton15.PerformClick()
+                                                    t.btnok.PerformClick()
+                                                End Sub)
+        frm.btnfis.PerformClick()
+        Assert.Contains(SonFis(), Function(s) s.StartsWith("DİĞER 7") And s.EndsWith("252,50"))
+        Assert.Equal({"1=252,50"}, Odemeler())
+        Assert.Equal(0, CInt(Sorgu("select FATFISKAPFLAG from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
+        PdfBekle(pdf)
+    End Sub
+
+    <Fact>
     Public Sub PosTipiListedenSecilir()
         Dim satir = ""
         Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
