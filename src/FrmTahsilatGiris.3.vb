@@ -118,7 +118,8 @@ Partial Public Class FrmTahsilatGiris
 
     ''' <summary>
     ''' Enter checks the number against the customer's vouchers (HEDIYE: HEDBASKOD to HEDBITKOD, valid
-    ''' until HEDGECTAR) and the vouchers already taken (FATFISTOPLAM type 4); a good one shows "Ekle".
+    ''' until HEDGECTAR) and the vouchers already taken (FATFISTOPLAM type 4, or this payment's); a good one
+    ''' shows "Ekle".
     ''' </summary>
     Private Sub txtCekNo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCekNo.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
@@ -131,7 +132,7 @@ Partial Public Class FrmTahsilatGiris
                 mesaj = "* Çek Bulunamadı ."
             ElseIf Not IsDBNull(cek("HEDGECTAR")) AndAlso CDate(cek("HEDGECTAR")) < Today Then
                 mesaj = "* Çekin Süresi Dolmuş ."
-            ElseIf CInt(CekTablo("select COUNT(*) from FATFISTOPLAM WITH(NOLOCK) WHERE FTISLTIP=4 AND FTKARTKOD=@p0", no.ToString).Rows(0)(0)) > 0 Then
+            ElseIf dt.Select("FTISLTIP=4 AND FTKARTKOD='" & no.ToString & "'").Length > 0 OrElse CInt(CekTablo("select COUNT(*) from FATFISTOPLAM WITH(NOLOCK) WHERE FTISLTIP=4 AND FTKARTKOD=@p0", no.ToString).Rows(0)(0)) > 0 Then
                 mesaj = "* Çek Daha Önce Kullanılmış ."
             End If
             lblCekMesaj.Text = mesaj

@@ -248,16 +248,17 @@ Public Class TahsilatTest
         End Using
         Dim mesajlar As New List(Of String)
         Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
-                                                    For Each no In {"2005", "1099", "5000"}
+                                                    For Each no In {"2005", "1099", "5000", "1050", "1050"}
                                                         CekGir(t, no)
                                                         mesajlar.Add(If(t.pnlCekButtons.Visible, "Ekle", t.lblCekMesaj.Text))
+                                                        t.SimpleButton22.PerformClick()
                                                     Next
-                                                    t.SimpleButton22.PerformClick()
                                                     mesajlar.Add(t.GridView1.DataRowCount.ToString)
                                                     t.btncancel.PerformClick()
                                                 End Sub)
         frm.btnfis.PerformClick()
-        Assert.Equal({"* Çekin Süresi Dolmuş .", "* Çek Daha Önce Kullanılmış .", "* Çek Bulunamadı .", "0"}, mesajlar)
+        ' 1099 was taken by an earlier sale, the second 1050 by this payment.
+        Assert.Equal({"* Çekin Süresi Dolmuş .", "* Çek Daha Önce Kullanılmış .", "* Çek Bulunamadı .", "Ekle", "* Çek Daha Önce Kullanılmış .", "1"}, mesajlar)
     End Sub
 
     <Fact>
