@@ -136,6 +136,7 @@ Public Class TahsilatTest
         Assert.Equal({"1=252,50"}, Odemeler())
         Assert.Equal(0, CInt(Sorgu("select FATFISKAPFLAG from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
         PdfBekle(pdf)
+        Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
@@ -171,6 +172,7 @@ Public Class TahsilatTest
         Assert.Equal({"2=252,50"}, Odemeler())
         Assert.Equal(satir, Rulo().Length)
         PdfBekle(pdf)
+        Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
@@ -203,6 +205,7 @@ Public Class TahsilatTest
         Assert.Equal(sayac + 1, CInt(Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0)))
         Assert.Equal(sayac + 1, Program.ParamEvrNo)
         PdfBekle(pdf)
+        Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
@@ -220,6 +223,7 @@ Public Class TahsilatTest
         Assert.Equal({"2=202,50", "4=50,00/1001"}, Odemeler())
         Assert.Equal(Program.ParamHediyeFisTip, CInt(Sorgu("select FATFISTIPI from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
         Assert.Equal(0, frm.TileView2.DataRowCount)
+        Assert.Empty(Ortam.Kutular)
     End Sub
 
     <Fact>
