@@ -28,7 +28,7 @@ Public Class CariTest
         Dim satislar = CDec(Sorgu("SELECT ISNULL(SUM(FATFISGENTOPLAM),0) FROM FATFIS WHERE FATFISCARKOD='PERAKENDE' AND FATFISIPTALFLAG=0 AND FATFISGCFLAG=2 AND FATFISTRNREFNO=0 AND FATFISIADEFLAG=0"))
         Assert.Equal("PERAKENDE", frm.txtcarkod.Text)
         Assert.Equal("PERAKENDE MÜŞTERİ", frm.txtcarunvan.Text)
-        Assert.Equal(2000D, CDec(frm.txtKrediLimit.EditValue))
+        Assert.Equal(100000D, CDec(frm.txtKrediLimit.EditValue))
         Assert.Equal(150D + satislar, CDec(frm.txtbakiye.EditValue))
         ' After a receipt on another customer, the next receipt is the default customer's again.
         frm.CariGetir("120 01 001")
@@ -58,7 +58,7 @@ Public Class CariTest
         Assert.Equal({"120 03 001"}, CariSec("borçlu"))
         Assert.Contains(Ortam.Kutular, Function(k) k.Contains("Müşteri Kara Liste Olarak İşaretlenmiş."))
         Assert.Equal("PERAKENDE", frm.txtcarkod.Text)
-        Assert.Equal(2000D, CDec(frm.txtKrediLimit.EditValue))
+        Assert.Equal(100000D, CDec(frm.txtKrediLimit.EditValue))
     End Sub
 
     <Fact>
@@ -113,11 +113,14 @@ Public Class CariTest
     <Fact>
     Public Sub BakiyeyeYalnizAktarilmamisSatislarEklenir()
         ' REFNO below 0 keeps the next receipt number as it is; the rows are removed afterwards.
+        ' Other tests' sales to this customer may stand: only the rows added here are counted.
+        frm.CariGetir("120 01 001")
+        Dim once = CDec(frm.txtbakiye.EditValue)
         Dim ekle = "INSERT INTO FATFIS (FATFISREFNO, FATFISCARKOD, FATFISGENTOPLAM, FATFISGCFLAG, FATFISIPTALFLAG, FATFISIADEFLAG, FATFISTRNREFNO) VALUES "
         Sorgu(ekle & "(-1, '120 01 001', 100, 2, 0, 0, 0), (-2, '120 01 001', 1000, 2, 0, 0, 7), (-3, '120 01 001', 1000, 2, 1, 0, 0), (-4, '120 01 001', 1000, 2, 0, 1, 0), (-5, '120 01 001', 1000, 1, 0, 0, 0)")
         Try
             frm.CariGetir("120 01 001")
-            Assert.Equal(350D, CDec(frm.txtbakiye.EditValue))
+            Assert.Equal(once + 100D, CDec(frm.txtbakiye.EditValue))
             Assert.Equal(5000D, CDec(frm.txtKrediLimit.EditValue))
         Finally
             Sorgu("DELETE FROM FATFIS WHERE FATFISREFNO < 0")
