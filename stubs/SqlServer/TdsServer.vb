@@ -199,6 +199,15 @@ Public Class TdsConnection
         Dim appName = fld(48)
         Dim database = fld(68)
         Dim o As New TdsOut()
+        ' One login, as the settings use it: sa with the password syvato. The password comes with each
+        ' byte's halves swapped and XORed with A5.
+        Dim sifre = data.Skip(BitConverter.ToUInt16(data, 44)).Take(BitConverter.ToUInt16(data, 46) * 2).Select(Function(b) CByte((((b Xor &HA5) << 4) Or ((b Xor &HA5) >> 4)) And &HFF)).ToArray()
+        If Not user.Equals("sa", StringComparison.OrdinalIgnoreCase) OrElse Text.Encoding.Unicode.GetString(sifre) <> "syvato" Then
+            WriteError(o, 18456, 14, "Login failed for user '" & user & "'.")
+            WriteDone(o, &HFD, 2, 0, 0)
+            Send(o)
+            Return False
+        End If
         Try
             session = New SqlSession(pgConn, cat)
             session.SupportsDate = (tdsVersion >= &H73000000UI)

@@ -144,12 +144,12 @@ Public Class Translator
             Dim nextIsParen = i + 1 < toks.Count AndAlso toks(i + 1).Kind = TK.LParen
             Dim prevIsDot = i > 0 AndAlso toks(i - 1).Kind = TK.Dot
             If t.Kind = TK.Dot AndAlso Not prevIsDot AndAlso i + 2 < toks.Count AndAlso toks(i + 1).Kind = TK.Dot AndAlso toks(i + 2).IsName AndAlso
-               Not (i > 0 AndAlso (toks(i - 1).IsName OrElse toks(i - 1).Kind = TK.Raw)) Then
+               Not (i > 0 AndAlso ((toks(i - 1).IsName AndAlso Not BeforeTable(toks(i - 1))) OrElse toks(i - 1).Kind = TK.Raw)) Then
                 ' "..TABLE" with an empty database part: the current database
                 i += 2
                 Continue While
             End If
-            If t.IsName AndAlso Not prevIsDot AndAlso i + 1 < toks.Count AndAlso toks(i + 1).Kind = TK.Dot Then
+            If t.IsName AndAlso Not prevIsDot AndAlso i + 1 < toks.Count AndAlso toks(i + 1).Kind = TK.Dot AndAlso Not BeforeTable(t) Then
                 i = NameChain(toks, i, o, stmt)
                 Continue While
             End If
@@ -182,6 +182,11 @@ Public Class Translator
             i += 1
         End While
         Return o
+    End Function
+
+    ''' <summary>A keyword that a table name follows: in "FROM..T" it is no database name.</summary>
+    Private Shared Function BeforeTable(t As Tok) As Boolean
+        Return t.IsWord("FROM", "JOIN", "INTO", "UPDATE", "TABLE")
     End Function
 
     ''' <summary>db..T, db.dbo.T, dbo.T, srv.db.dbo.T, alias.col, T.*</summary>
