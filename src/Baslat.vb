@@ -114,7 +114,9 @@ Module Baslat
         End Try
         Dim kopru As New Kopru(Nothing, Path.Combine(Islemler.LayoutPath, "okc.log"))
         If args.Length > 0 Then
-            Application.Run(FormAc(args(0), kopru))
+            Dim acilan = FormAc(args(0), kopru)
+            ' A form that closed itself while being made (FrmGuncelle when its connection dialog is cancelled) is not run.
+            If Not acilan.IsDisposed Then Application.Run(acilan)
             Return
         End If
         Dim frm As New FrmHizliSatis(kopru)

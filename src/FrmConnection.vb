@@ -122,7 +122,7 @@ Public Class FrmConnection
                 txtanamaster.Properties.Items.Add(dt(i)(0).ToString.Trim)
             Next
         Catch ex As Exception
-
+            Msg.Hata(ex.Message.ToString.Trim & vbNewLine & ex.StackTrace.Trim)
         End Try
     End Sub
 
@@ -143,12 +143,15 @@ Public Class FrmConnection
     Private Sub btnok_Click(sender As Object, e As EventArgs) Handles btnok.Click
         Try
             Dim Sqlbaglanti As New System.Data.SqlClient.SqlConnectionStringBuilder(baglan.ConnectionString)
-            ' Only the catalog changes; server and login stay as the leave handler built them.
+            ' Server and user stay as the leave handler built them; the catalog is the chosen one, and the
+            ' password is put back, as an opened connection's ConnectionString leaves it out (PersistSecurityInfo=False).
             Sqlbaglanti.InitialCatalog = txtdatabase.SelectedItem.ToString.Trim
+            Sqlbaglanti.Password = txtsqlsifre.Text.Trim
             baglan.ConnectionString = Sqlbaglanti.ConnectionString
 
             Dim Sqlanabaglanti As New System.Data.SqlClient.SqlConnectionStringBuilder(anabaglan.ConnectionString)
             Sqlanabaglanti.InitialCatalog = txtanadatabase.SelectedItem.ToString.Trim
+            Sqlanabaglanti.Password = txtanasqlsifre.Text.Trim
             anabaglan.ConnectionString = Sqlanabaglanti.ConnectionString
 
             ' Only the master database name is returned; no connection is prepared for it.

@@ -7,6 +7,8 @@ Public Module Ortam
     Public ReadOnly Kutular As New List(Of String)
     ''' <summary>When set, a question box is answered OK instead of being closed.</summary>
     Public Onay As Boolean
+    ''' <summary>The settings the tests run with, BAGLANTI on the test catalog.</summary>
+    Public Ayar As Dictionary(Of String, String)
     Private hazir As Boolean
     Private WithEvents Bekci As New Timer With {.Interval = 300}
 
@@ -30,25 +32,31 @@ Public Module Ortam
         End Using
     End Sub
 
+    ''' <summary>Makes a new catalog on the tests' server from scripts (paths from the checkout); returns its connection string.</summary>
+    Public Function KatalogYap(katalog As String, ParamArray betikler As String()) As String
+        Dim sb As New SqlClient.SqlConnectionStringBuilder(Ayar("BAGLANTI"))
+        sb.InitialCatalog = "master"
+        Using con As New SqlClient.SqlConnection(sb.ConnectionString)
+            con.Open()
+            Dim cmd As New SqlClient.SqlCommand("CREATE DATABASE " & katalog, con)
+            cmd.ExecuteNonQuery()
+        End Using
+        sb.InitialCatalog = katalog
+        For Each betik In betikler
+            BetikCalistir(sb.ConnectionString, Path.Combine(Kok(), betik))
+        Next
+        Return sb.ConnectionString
+    End Function
+
     ''' <summary>Makes the database once per run, then reloads the user and the parameters.</summary>
     Public Sub Hazirla()
         If Not hazir Then
-            Dim ayar = SyvaTo.Baslat.AyarOku(Path.Combine(Kok(), "src", "SyvaTo.ini"))
-            Dim sb As New SqlClient.SqlConnectionStringBuilder(ayar("BAGLANTI"))
+            Ayar = SyvaTo.Baslat.AyarOku(Path.Combine(Kok(), "src", "SyvaTo.ini"))
             Dim katalog = "TEST" & Now.ToString("HHmmssfff")
-            sb.InitialCatalog = "master"
-            Using con As New SqlClient.SqlConnection(sb.ConnectionString)
-                con.Open()
-                Dim cmd As New SqlClient.SqlCommand("CREATE DATABASE " & katalog, con)
-                cmd.ExecuteNonQuery()
-            End Using
-            sb.InitialCatalog = katalog
-            BetikCalistir(sb.ConnectionString, Path.Combine(Kok(), "src", "Database", "Pos.sql"))
-            BetikCalistir(sb.ConnectionString, Path.Combine(Kok(), "tests", "Data", "Ornek.sql"))
-            ayar("BAGLANTI") = sb.ConnectionString
-            ayar("OBREDEXNAME") = katalog
-            ayar("LAYOUTPATH") = Path.Combine(Path.GetTempPath(), katalog)
-            SyvaTo.Baslat.Hazirla(ayar)
+            Ayar("BAGLANTI") = KatalogYap(katalog, "src/Database/Pos.sql", "tests/Data/Ornek.sql")
+            Ayar("OBREDEXNAME") = katalog
+            Ayar("LAYOUTPATH") = Path.Combine(Path.GetTempPath(), katalog)
+            SyvaTo.Baslat.Hazirla(Ayar)
             hazir = True
         End If
         SyvaTo.Baslat.ParametreYukle()
@@ -60,7 +68,9 @@ Public Module Ortam
     Private Sub Bekci_Tick(sender As Object, e As EventArgs) Handles Bekci.Tick
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.GetType.Namespace = "System.Windows.Forms" Then
-                Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                ' A message box draws its text itself: it is in the box's msgbox_text field.
+                Dim metin = frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(frm)
+                Kutular.Add(String.Join(" ", frm.Controls.Cast(Of Control).Select(Function(c) c.Text).Prepend(metin).Where(Function(t) t IsNot Nothing)))
                 If Onay Then frm.DialogResult = DialogResult.OK Else frm.Close()
             End If
         Next
