@@ -720,7 +720,8 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _max
             End Get
             Set(value As Integer)
-                _max = value
+                ' As DevExpress: a Maximum below Minimum is taken as Minimum (and a Minimum above Maximum as Maximum).
+                _max = Math.Max(value, _min)
                 RaiseChanged()
             End Set
         End Property
@@ -729,7 +730,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Return _min
             End Get
             Set(value As Integer)
-                _min = value
+                _min = Math.Min(value, _max)
                 RaiseChanged()
             End Set
         End Property

@@ -149,6 +149,14 @@ Public Class GuncelleTest
     End Sub
 
     <Fact>
+    Public Sub MerkezdeBosOlanBolumYereldeDeBosalir()
+        Dim frm = Ac(AddressOf Sec)
+        Guncelle(frm, frm.chkKasaKart)
+        Assert.Contains("Başarıyla Tamamlandı", Assert.Single(Ortam.Kutular))
+        Assert.Empty(Sorgu(pos, "select KASKOD from KASAKART"))
+    End Sub
+
+    <Fact>
     Public Sub YazarkenHataOlursaHicbirBolumDegismez()
         ' A voucher without a date fails in the write phase, after the stock cards were already rewritten.
         Sorgu(merkez, "UPDATE HEDIYE SET HEDGECTAR=NULL")
