@@ -125,7 +125,7 @@ Module Baslat
         End Try
         Dim kopru = KopruYap()
         If args.Length > 0 Then
-            ' A form may close itself in its constructor (FrmIadeFatura with no return type): nothing is run then.
+            ' A form may close itself in its constructor (FrmIadeFatura with no return type, FrmGuncelle when its connection dialog is cancelled): nothing is run then.
             Dim frm = FormAc(args(0), kopru)
             If Not frm.IsDisposed Then Application.Run(frm)
             Return
