@@ -16,14 +16,6 @@ Public Class GunSonuTest
         Next
     End Sub
 
-    Private Shared Function Sorgu(sql As String) As DataTable
-        Dim dt As New DataTable
-        Using da As New SqlClient.SqlDataAdapter(sql, Program.baglan.ConnectionString)
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
-
     ''' <summary>The register's last Z report on its roll.</summary>
     Private Shared Function SonZ() As String()
         Dim r = File.ReadAllLines(Path.Combine(Baslat.OkcKlasoru, "okc-rulo.txt"))
@@ -68,13 +60,13 @@ Public Class GunSonuTest
         frm.txtTahsilat.EditValue = "100,00"
         frm.txtDevreden.EditValue = "25,00"
         frm.txtTeslim.EditValue = "75,00"
-        Dim once = Sorgu("select * from DEVIR").Rows.Count
+        Dim once = Ortam.Sorgu("select * from DEVIR").Rows.Count
         frm.SimpleButton1.PerformClick()
-        Assert.Equal(once, Sorgu("select * from DEVIR").Rows.Count)
+        Assert.Equal(once, Ortam.Sorgu("select * from DEVIR").Rows.Count)
         Assert.True(frm.Visible)
         Ortam.Onay = True
         frm.SimpleButton1.PerformClick()
-        Dim devir = Sorgu("select * from DEVIR order by DEVIRTAR desc").Rows(0)
+        Dim devir = Ortam.Sorgu("select * from DEVIR order by DEVIRTAR desc").Rows(0)
         Assert.Equal("MARKET 100,00 25,00 75,00", $"{devir("DEVIRKASAKOD")} {devir("DEVIRTAHSILAT"):0.00} {devir("DEVIRDEVREDEN"):0.00} {devir("DEVIRTESLIM"):0.00}")
         Assert.False(frm.Visible)
         Assert.Equal("100,00", ZToplam())
@@ -97,10 +89,10 @@ Public Class GunSonuTest
         Assert.False(frm.SimpleButton1.Enabled)
         frm.txtsifre.Text = "yeni123"
         frm.SimpleButton1.PerformClick()
-        Assert.NotEqual("yeni123", Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
+        Assert.NotEqual("yeni123", Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
         Ortam.Onay = True
         frm.SimpleButton1.PerformClick()
-        Assert.Equal("yeni123", Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
+        Assert.Equal("yeni123", Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
         Assert.Equal("Kayıt Başarıyla Güncellendi ...", Ortam.Kutular.Last())
     End Sub
 End Class

@@ -97,6 +97,15 @@ Public Module Ortam
         zaman.Start()
     End Sub
 
+    ''' <summary>The rows a query reads on the program's POS connection.</summary>
+    Public Function Sorgu(sql As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlClient.SqlDataAdapter(sql, Program.baglan.ConnectionString)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
     ''' <summary>Lets the form handle its pending events.</summary>
     Public Sub Bekle(Optional ms As Integer = 200)
         Dim son = Now.AddMilliseconds(ms)

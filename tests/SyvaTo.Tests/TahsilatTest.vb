@@ -32,16 +32,8 @@ Public Class TahsilatTest
         Next
     End Sub
 
-    Private Shared Function Sorgu(sql As String) As DataTable
-        Dim dt As New DataTable
-        Using da As New SqlClient.SqlDataAdapter(sql, Program.baglan.ConnectionString)
-            da.Fill(dt)
-        End Using
-        Return dt
-    End Function
-
     Private Function Odemeler() As String()
-        Return Sorgu("select FTISLTIP, FTTUTAR, FTKARTKOD from FATFISTOPLAM where FTREFNO=" & ref & " order by FTISLTIP").AsEnumerable.Select(Function(r) r(0).ToString & "=" & CDec(r(1)).ToString("0.00") & If(r(0) = 4, "/" & r(2).ToString.Trim, "")).ToArray()
+        Return Ortam.Sorgu("select FTISLTIP, FTTUTAR, FTKARTKOD from FATFISTOPLAM where FTREFNO=" & ref & " order by FTISLTIP").AsEnumerable.Select(Function(r) r(0).ToString & "=" & CDec(r(1)).ToString("0.00") & If(r(0) = 4, "/" & r(2).ToString.Trim, "")).ToArray()
     End Function
 
     ''' <summary>The register's paper roll (none before its first receipt).</summary>
@@ -93,11 +85,11 @@ Public Class TahsilatTest
         Assert.Contains("EKMEK", fis)
         Assert.Contains(fis, Function(s) s.StartsWith("NAKİT") And s.EndsWith("100,00"))
         Assert.Contains(fis, Function(s) s.StartsWith("KREDİ KARTI (EFT)") And s.EndsWith("152,50"))
-        Dim kayit = Sorgu("select FATFISEVRAKNO1, FATFISTIPI, FATFISGENTOPLAM from FATFIS where FATFISREFNO=" & ref).Rows(0)
+        Dim kayit = Ortam.Sorgu("select FATFISEVRAKNO1, FATFISTIPI, FATFISGENTOPLAM from FATFIS where FATFISREFNO=" & ref).Rows(0)
         Assert.Equal(fis.Last(Function(s) s.StartsWith("FİŞ NO: ")), "FİŞ NO: " & kayit(0).ToString.Trim)
         Assert.Equal(Program.ParamFisTip, CInt(kayit(1)))
         Assert.Equal(252.5D, CDec(kayit(2)))
-        Assert.Equal({"10001", "10002", "10003"}, Sorgu("select FATHARSTKKOD from FATHAR where FATHARREFNO=" & ref & " order by FATHARSIRANO").AsEnumerable.Select(Function(r) r(0).ToString.Trim).ToArray())
+        Assert.Equal({"10001", "10002", "10003"}, Ortam.Sorgu("select FATHARSTKKOD from FATHAR where FATHARREFNO=" & ref & " order by FATHARSIRANO").AsEnumerable.Select(Function(r) r(0).ToString.Trim).ToArray())
         Assert.Equal({"2=100,00", "6=152,50"}, Odemeler())
         Assert.Equal(ref + 1, Program.ParamFatFisRefNo)
         Assert.Equal(0, frm.TileView2.DataRowCount)
@@ -134,7 +126,7 @@ Public Class TahsilatTest
         frm.btnfis.PerformClick()
         Assert.Contains(SonFis(), Function(s) s.StartsWith("DİĞER 7") And s.EndsWith("252,50"))
         Assert.Equal({"1=252,50"}, Odemeler())
-        Assert.Equal(0, CInt(Sorgu("select FATFISKAPFLAG from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
+        Assert.Equal(0, CInt(Ortam.Sorgu("select FATFISKAPFLAG from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
         PdfBekle(pdf)
         Assert.Empty(Ortam.Kutular)
     End Sub
@@ -168,7 +160,7 @@ Public Class TahsilatTest
                                                     t.btnok.PerformClick()
                                                 End Sub)
         frm.btnfis.PerformClick()
-        Assert.Equal("Z-BLG-" & ref, Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & ref).Rows(0)(0).ToString.Trim)
+        Assert.Equal("Z-BLG-" & ref, Ortam.Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & ref).Rows(0)(0).ToString.Trim)
         Assert.Equal({"2=252,50"}, Odemeler())
         Assert.Equal(satir, Rulo().Length)
         PdfBekle(pdf)
@@ -185,7 +177,7 @@ Public Class TahsilatTest
                                                        m.txtAdres.Text = "CAFERAĞA MAH. MODA CAD. NO:1"
                                                        m.SimpleButton1.PerformClick()
                                                    End Sub)
-        Dim sayac = CInt(Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0))
+        Dim sayac = CInt(Ortam.Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0))
         Dim pdf = PdfSayisi()
         Dim sorulan = ""
         Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
@@ -198,11 +190,11 @@ Public Class TahsilatTest
                                                 End Sub)
         frm.btnfatura.PerformClick()
         Assert.Equal("A" & (sayac).ToString("000000"), sorulan)
-        Dim kayit = Sorgu("select FATFISEVRAKNO1, FATFISTIPI, FATFISVERHESNO from FATFIS where FATFISREFNO=" & ref).Rows(0)
+        Dim kayit = Ortam.Sorgu("select FATFISEVRAKNO1, FATFISTIPI, FATFISVERHESNO from FATFIS where FATFISREFNO=" & ref).Rows(0)
         Assert.Equal(sorulan, kayit(0).ToString.Trim)
         Assert.Equal(Program.ParamFatFisTip, CInt(kayit(1)))
         Assert.Equal("1234567890", kayit(2).ToString.Trim)
-        Assert.Equal(sayac + 1, CInt(Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0)))
+        Assert.Equal(sayac + 1, CInt(Ortam.Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0)))
         Assert.Equal(sayac + 1, Program.ParamEvrNo)
         PdfBekle(pdf)
         Assert.Empty(Ortam.Kutular)
@@ -221,7 +213,7 @@ Public Class TahsilatTest
                                                 End Sub)
         frm.btnfis.PerformClick()
         Assert.Equal({"2=202,50", "4=50,00/1001"}, Odemeler())
-        Assert.Equal(Program.ParamHediyeFisTip, CInt(Sorgu("select FATFISTIPI from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
+        Assert.Equal(Program.ParamHediyeFisTip, CInt(Ortam.Sorgu("select FATFISTIPI from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
         Assert.Equal(0, frm.TileView2.DataRowCount)
         Assert.Empty(Ortam.Kutular)
     End Sub
@@ -239,7 +231,7 @@ Public Class TahsilatTest
         frm.btnfis.PerformClick()
         Assert.True(acik)
         Assert.Contains(Ortam.Kutular, Function(k) k.Contains("Tutarın Tamamı Tahsil Edilmemiş"))
-        Assert.Equal(0, Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
+        Assert.Equal(0, Ortam.Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
         Assert.Equal(3, frm.TileView2.DataRowCount)
     End Sub
 
@@ -272,7 +264,7 @@ Public Class TahsilatTest
         frm.btnfis.PerformClick()
         Assert.Contains(Ortam.Kutular, Function(k) k.Contains("Kredi Limiti Aşıldı"))
         Assert.Empty(Application.OpenForms.OfType(Of FrmTahsilatGiris))
-        Assert.Equal(0, Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
+        Assert.Equal(0, Ortam.Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
     End Sub
 
     <Fact>
@@ -280,15 +272,15 @@ Public Class TahsilatTest
         frm.txtcarunvan.Text = "ÖRNEK GIDA LTD. ŞTİ."
         frm.txtVergiHesNo.Text = "1234567890"
         frm.txtAdres.Text = "CAFERAĞA MAH. MODA CAD. NO:1"
-        Dim sayac = CInt(Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0))
+        Dim sayac = CInt(Ortam.Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0))
         Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
                                                     Ortam.AcilincaYap(Of FrmFaturaNoGiris)(Sub(d) d.btniptal.PerformClick())
                                                     t.btnok.PerformClick()
                                                     t.btncancel.PerformClick()
                                                 End Sub)
         frm.btnfatura.PerformClick()
-        Assert.Equal(0, Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
-        Assert.Equal(sayac, CInt(Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0)))
+        Assert.Equal(0, Ortam.Sorgu("select * from FATFIS where FATFISREFNO=" & ref).Rows.Count)
+        Assert.Equal(sayac, CInt(Ortam.Sorgu("select TANFATNO from TANIM where TANKULKOD='001'").Rows(0)(0)))
         Assert.Equal(ref, Program.ParamFatFisRefNo)
     End Sub
 
@@ -299,12 +291,12 @@ Public Class TahsilatTest
                            frm.btnfis.PerformClick()
                        End Sub
         nakitSat()
-        Dim ilk = CInt(Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & ref).Rows(0)(0))
+        Dim ilk = CInt(Ortam.Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & ref).Rows(0)(0))
         frm.Close()
         ' A later start: a new bridge and register read from the same files.
         SatisAc()
         nakitSat()
-        Assert.Equal(ilk + 1, CInt(Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & (ref + 1)).Rows(0)(0)))
+        Assert.Equal(ilk + 1, CInt(Ortam.Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & (ref + 1)).Rows(0)(0)))
         Assert.Equal("FİŞ NO: " & (ilk + 1), SonFis().Last(Function(s) s.StartsWith("FİŞ NO: ")))
     End Sub
 End Class
