@@ -1,6 +1,6 @@
 Imports SyvaTo
 
-''' <summary>End of day, the fiscal register's own screen and my password, on the start's register stand-in.</summary>
+''' <summary>End of day, the fiscal register's own screen, my password and the shift screen, on the start's register stand-in.</summary>
 Public Class GunSonuTest
     Implements IDisposable
     Private ReadOnly kopru As Kopru
@@ -11,7 +11,7 @@ Public Class GunSonuTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FrmGunSonu OrElse TypeOf x Is FrmOkcBilgileri OrElse TypeOf x Is FrmKullaniciInfo).ToList()
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is FrmGunSonu OrElse TypeOf x Is FrmOkcBilgileri OrElse TypeOf x Is FrmKullaniciInfo OrElse TypeOf x Is FrmVardiya).ToList()
             f.Close()
         Next
     End Sub
@@ -84,6 +84,19 @@ Public Class GunSonuTest
     End Sub
 
     <Fact>
+    Public Sub OkcGunSonuRaporuZRaporuylaBasilir()
+        ZAl()
+        Dim gunSonu = Function() File.ReadAllLines(Path.Combine(Baslat.OkcKlasoru, "okc-rulo.txt")).Count(Function(s) s = "GÜN SONU RAPORU")
+        Dim once = gunSonu()
+        Dim frm = Ac(Of FrmOkcBilgileri)()
+        frm.XtraTabControl1.SelectedTabPage = frm.XtraTabPage2
+        Denetim(Of RadioButton)(frm, "rbtnEndDay").Checked = True
+        Denetim(Of Button)(frm, "btnPrintZReport").PerformClick()
+        Assert.StartsWith("Z RAPORU", Denetim(Of RichTextBox)(frm, "txtResult").Lines(1))
+        Assert.Equal(once + 1, gunSonu())
+    End Sub
+
+    <Fact>
     Public Sub SifremDegisir()
         Dim frm = Ac(Of FrmKullaniciInfo)()
         Assert.False(frm.SimpleButton1.Enabled)
@@ -94,5 +107,15 @@ Public Class GunSonuTest
         frm.SimpleButton1.PerformClick()
         Assert.Equal("yeni123", Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
         Assert.Equal("Kayıt Başarıyla Güncellendi ...", Ortam.Kutular.Last())
+    End Sub
+
+    <Fact>
+    Public Sub VardiyaAcilirAktarIlkYazildigiGibiSessizKalir()
+        Dim frm = Ac(Of FrmVardiya)()
+        frm.chkOkc.Checked = True
+        frm.SimpleButton1.PerformClick()
+        Ortam.Bekle(400)
+        Assert.True(frm.Visible)
+        Assert.Empty(Ortam.Kutular)
     End Sub
 End Class
