@@ -505,6 +505,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If col.Name = "__sel" Then
                 e.Value = _view.IsSelectedRowIndex(e.RowIndex)
                 e.FormattingApplied = True
+                ' Mono paints a check box cell from its Value, not from the formatted value.
+                If Not Equals(Rows(e.RowIndex).Cells(e.ColumnIndex).Value, e.Value) Then Rows(e.RowIndex).Cells(e.ColumnIndex).Value = e.Value
                 Return
             End If
             _view.CellStyle(e.RowIndex, col, e)
