@@ -330,10 +330,10 @@ Partial Public Class FrmTahsilatGiris
                             ' stored keeps its spaces: "123 456 7890" strips to 10 characters and
                             ' is stored as typed. An empty box leaves both fields empty.
                             Dim vergihes As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                         IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length <= 10,
+                                                         IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length <= 10,
                                                              frm.txtVergiHesNo.Text.Trim, ""))
                             Dim vergitc As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                        IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length > 10,
+                                                        IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length > 10,
                                                             frm.txtVergiHesNo.Text.Trim, ""))
                             Dim asyer, asyer1, asyer2 As String
                             asyer = ""
@@ -503,10 +503,10 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                         Dim carunvan As String = frm.txtcarunvan.Text.Trim
                         Dim verdaire As String = frm.txtVerDaire.Text.Trim
                         Dim vergihes As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                     IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length <= 10,
+                                                     IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length <= 10,
                                                          frm.txtVergiHesNo.Text.Trim, ""))
                         Dim vergitc As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                    IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length > 10,
+                                                    IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length > 10,
                                                         frm.txtVergiHesNo.Text.Trim, ""))
                         Dim asyer1, asyer2, asyer3 As String
                         asyer1 = ""
@@ -653,10 +653,10 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                         Dim carunvan As String = frm.txtcarunvan.Text.Trim
                         Dim verdaire As String = frm.txtVerDaire.Text.Trim
                         Dim vergihes As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                     IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length <= 10,
+                                                     IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length <= 10,
                                                          frm.txtVergiHesNo.Text.Trim, ""))
                         Dim vergitc As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                    IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length > 10,
+                                                    IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length > 10,
                                                         frm.txtVergiHesNo.Text.Trim, ""))
 
                         Dim asyer1, asyer2, asyer3 As String
@@ -852,10 +852,10 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                     Dim carunvan As String = frm.txtcarunvan.Text.Trim
                     Dim verdaire As String = frm.txtVerDaire.Text.Trim
                     Dim vergihes As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                 IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length <= 10,
+                                                 IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length <= 10,
                                                      frm.txtVergiHesNo.Text.Trim, ""))
                     Dim vergitc As String = IIf(frm.txtVergiHesNo.Text.Trim = "", "",
-                                                IIf(Replace(frm.txtVergiHesNo.Text.Trim, " ", "").Length > 10,
+                                                IIf(frm.txtVergiHesNo.Text.Trim.Replace(" ", "").Length > 10,
                                                     frm.txtVergiHesNo.Text.Trim, ""))
 
                     Dim asyer1, asyer2, asyer3 As String

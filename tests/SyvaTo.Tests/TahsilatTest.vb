@@ -299,4 +299,22 @@ Public Class TahsilatTest
         Assert.Equal(ilk + 1, CInt(Ortam.Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & (ref + 1)).Rows(0)(0)))
         Assert.Equal("FİŞ NO: " & (ilk + 1), SonFis().Last(Function(s) s.StartsWith("FİŞ NO: ")))
     End Sub
+
+    <Fact>
+    Public Sub SonrakiFislerDeSatisBitirilir()
+        ' The new receipt clears the tax number box: the sales after the first are finished all the same, on the register and without it.
+        For Each okc In {True, True, False}
+            Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                        t.chkOKC.Checked = okc
+                                                        t.btnok.PerformClick()
+                                                        If t.Visible Then t.btncancel.PerformClick()
+                                                    End Sub)
+            frm.btnfis.PerformClick()
+            frm.txtbarkod.Text = "10002"
+            Ortam.Tus(frm.txtbarkod, Keys.Enter)
+        Next
+        Assert.Equal({252.5D, 10D, 10D}, Ortam.Sorgu("select FATFISGENTOPLAM from FATFIS where FATFISREFNO>=" & ref & " order by FATFISREFNO").AsEnumerable.Select(Function(r) CDec(r(0))).ToArray())
+        Assert.Equal("Z-BLG-" & (ref + 2), Ortam.Sorgu("select FATFISEVRAKNO1 from FATFIS where FATFISREFNO=" & (ref + 2)).Rows(0)(0).ToString.Trim)
+        Assert.Empty(Ortam.Kutular)
+    End Sub
 End Class
