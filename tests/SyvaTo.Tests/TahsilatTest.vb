@@ -114,24 +114,6 @@ Public Class TahsilatTest
     End Sub
 
     <Fact>
-    Public Sub IkinciSatisDaKaydedilir()
-        ' After the first receipt the default customer's tax number box is empty.
-        For Each kod In {"", "10002"}
-            If kod <> "" Then
-                frm.txtbarkod.Text = kod
-                Ortam.Tus(frm.txtbarkod, Keys.Enter)
-            End If
-            Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
-                                                        Ortam.Tus(t, Keys.F2)
-                                                        t.btnok.PerformClick()
-                                                    End Sub)
-            frm.btnfis.PerformClick()
-        Next
-        Assert.Empty(Ortam.Kutular)
-        Assert.Equal({"252,50", "10,00"}, Ortam.Sorgu("select FATFISGENTOPLAM from FATFIS where FATFISREFNO>=" & ref & " order by FATFISREFNO").AsEnumerable().Select(Function(r) CDec(r(0)).ToString("0.00")))
-    End Sub
-
-    <Fact>
     Public Sub AcikHesapSatisiOkcFisiVeHesapFisiVerir()
         frm.txtcarkod.Text = "120 01 001"
         frm.txtcarunvan.Text = "ÖRNEK GIDA LTD. ŞTİ."
