@@ -16,11 +16,9 @@ Public Class EtiketTest
         ayarSirket = Program.SirketName
         If sirket Is Nothing Then
             sirket = "SRK" & Now.ToString("HHmmssfff")
-            Calistir("CREATE DATABASE " & sirket)
-            Ortam.BetikCalistir(Baglanti(sirket), Path.Combine(Ortam.Kok(), "src", "Database", "Sirket.sql"))
+            Ortam.KatalogYap(sirket, "src/Database/Sirket.sql")
             If CInt(Oku("select count(*) from sys.databases where name='CABA_POS_2021'")(0)(0)) = 0 Then
-                Calistir("CREATE DATABASE CABA_POS_2021")
-                Ortam.BetikCalistir(Baglanti("CABA_POS_2021"), Path.Combine(Ortam.Kok(), "src", "Database", "CabaPos2021.sql"))
+                Ortam.KatalogYap("CABA_POS_2021", "src/Database/CabaPos2021.sql")
             End If
         End If
         Program.SirketName = sirket
@@ -38,10 +36,6 @@ Public Class EtiketTest
         ' Puts back the sample prices a test changed.
         Calistir("UPDATE STKFIYAT SET STKFIYTUTAR=10 WHERE STKFIYSTKKOD='10002' AND STKFIYNO=1; DELETE FROM STKFIYAT WHERE STKFIYNO=3")
     End Sub
-
-    Private Function Baglanti(katalog As String) As String
-        Return New SqlClient.SqlConnectionStringBuilder(Program.baglan.ConnectionString) With {.InitialCatalog = katalog}.ConnectionString
-    End Function
 
     Private Sub Calistir(sql As String)
         Using con As New SqlClient.SqlConnection(Program.baglan.ConnectionString)
