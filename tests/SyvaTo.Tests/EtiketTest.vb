@@ -9,7 +9,6 @@ Public Class EtiketTest
     Implements IDisposable
     Private Shared sirket As String
     Private ReadOnly ayarSirket As String
-    Private ReadOnly PdfDizin As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     Public Sub New()
         Ortam.Hazirla()
@@ -57,15 +56,11 @@ Public Class EtiketTest
         Return frm
     End Function
 
-    Private Function Pdfler() As String()
-        Return If(Directory.Exists(PdfDizin), Directory.GetFiles(PdfDizin, "*.pdf"), {})
-    End Function
-
     ''' <summary>Chooses the preselected printer in FrmYaziciSecim when it opens, runs tikla, and returns the
     ''' printer chosen and the texts of the label PDFs that appear (known by their footer; other tests may print
     ''' receipts meanwhile), waiting for adet of them.</summary>
     Private Function Yazdir(tikla As Action, adet As Integer, ByRef yazici As String) As String()
-        Dim once = Pdfler()
+        Dim once = Ortam.Pdfler()
         Dim secilen As String = Nothing
         Ortam.AcilincaYap(Of FrmYaziciSecim)(Sub(d)
                                                    secilen = d.txtyazici.SelectedItem?.ToString
@@ -83,18 +78,7 @@ Public Class EtiketTest
     End Function
 
     Private Function YeniEtiketler(once As String()) As String()
-        Return Pdfler().Except(once).OrderBy(Function(f) File.GetLastWriteTime(f)).Select(AddressOf PdfMetni).Where(Function(m) m.Contains("Fiyatlara KDV Dahildir.")).ToArray()
-    End Function
-
-    Private Function PdfMetni(dosya As String) As String
-        For deneme = 1 To 20
-            Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & dosya & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            Dim metin = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            If p.ExitCode = 0 AndAlso metin.Trim <> "" Then Return metin
-            Threading.Thread.Sleep(500)
-        Next
-        Return ""
+        Return Ortam.Pdfler().Except(once).OrderBy(Function(f) File.GetLastWriteTime(f)).Select(AddressOf Ortam.PdfMetni).Where(Function(m) m.Contains("Fiyatlara KDV Dahildir.")).ToArray()
     End Function
 
     Private Function Izgara(ctl As Control) As DataGridView
@@ -171,7 +155,7 @@ Public Class EtiketTest
         Bul(frm, "10002")
         frm.SimpleButton3.PerformClick()
         Ortam.AcilincaYap(Of FrmYaziciSecim)(Sub(d) d.btniptal.PerformClick())
-        Dim once = Pdfler()
+        Dim once = Ortam.Pdfler()
         frm.SimpleButton1.PerformClick()
         Ortam.Bekle(4000)
         Assert.Empty(YeniEtiketler(once))

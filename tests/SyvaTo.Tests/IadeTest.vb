@@ -155,19 +155,15 @@ Public Class IadeTest
         Dim frm = IadeEkrani("06:40")
         SecimdenIade(frm, 0, "1")
         frm.SimpleButton12.PerformClick()
-        Dim klasor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim onceki = If(Directory.Exists(klasor), Directory.GetFiles(klasor, "*.pdf"), {})
+        Dim onceki = Ortam.Pdfler()
         frm.SimpleButton16.PerformClick()
         Dim aranan = "Ref No: " & frm.txtIadeRefNo.Text
         Dim metin = ""
         Dim son = Now.AddSeconds(30)
         While Now < son AndAlso Not (metin.Contains("İADE FATURASI") AndAlso metin.Contains(aranan))
             Ortam.Bekle(500)
-            If Not Directory.Exists(klasor) Then Continue While
-            For Each pdf In Directory.GetFiles(klasor, "*.pdf").Except(onceki)
-                Dim p = Process.Start(New ProcessStartInfo("pdftotext", $"""{pdf}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Dim cikti = p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
+            For Each pdf In Ortam.Pdfler().Except(onceki)
+                Dim cikti = Ortam.PdfMetni(pdf)
                 If cikti.Contains(aranan) Then metin = cikti
             Next
         End While

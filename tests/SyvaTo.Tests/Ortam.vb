@@ -97,6 +97,24 @@ Public Module Ortam
         zaman.Start()
     End Sub
 
+    ''' <summary>The PDF files cups-pdf has written for the default printer "PDF" (to ~/PDF).</summary>
+    Public Function Pdfler() As String()
+        Dim klasor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(klasor), Directory.GetFiles(klasor, "*.pdf"), {})
+    End Function
+
+    ''' <summary>A PDF's text by pdftotext, waiting while cups-pdf is still writing it ("" if it never reads).</summary>
+    Public Function PdfMetni(dosya As String) As String
+        For deneme = 1 To 20
+            Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & dosya & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim metin = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            If p.ExitCode = 0 AndAlso metin.Trim <> "" Then Return metin
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
     ''' <summary>The rows a query reads on the program's POS connection.</summary>
     Public Function Sorgu(sql As String) As DataTable
         Dim dt As New DataTable

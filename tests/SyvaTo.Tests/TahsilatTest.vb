@@ -50,8 +50,7 @@ Public Class TahsilatTest
 
     ''' <summary>Files cups-pdf has written for the default "PDF" printer.</summary>
     Private Shared Function PdfSayisi() As Integer
-        Dim klasor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(Directory.Exists(klasor), Directory.GetFiles(klasor, "*.pdf").Length, 0)
+        Return Ortam.Pdfler().Length
     End Function
 
     Private Shared Sub PdfBekle(onceki As Integer)
