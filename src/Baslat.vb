@@ -133,11 +133,10 @@ Module Baslat
         Application.Run(SatisEkrani(kopru))
     End Sub
 
-    ''' <summary>The sale screen with a new receipt; the barcode box takes the focus once it is shown.</summary>
+    ''' <summary>The sale screen with a new receipt; the layout's focus order gives the barcode box the first focus.</summary>
     Function SatisEkrani(kopru As IBridge) As FrmHizliSatis
         Dim frm As New FrmHizliSatis(kopru)
         frm.yenifis()
-        AddHandler frm.Shown, Sub() frm.txtbarkod.Focus()
         frm.WindowState = FormWindowState.Maximized
         Return frm
     End Function
