@@ -405,7 +405,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _mouseDown As Boolean
         ' Column header dragged by the user (Mono's DataGridView does not reorder columns itself).
         Private _dragColumn As DataGridViewColumn
-        Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
         Public Sub New(view As GridView)
             _view = view
@@ -565,7 +564,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ' A press near a header's edge resizes the column instead.
             Dim r = If(hit.ColumnIndex >= 0, GetColumnDisplayRectangle(hit.ColumnIndex, False), Rectangle.Empty)
             Dim inside = hit.Type = DataGridViewHitTestType.ColumnHeader AndAlso e.X > r.Left + 4 AndAlso e.X < r.Right - 4
-            _dragColumn = If(OnMono AndAlso e.Button = MouseButtons.Left AndAlso AllowUserToOrderColumns AndAlso inside, Columns(hit.ColumnIndex), Nothing)
+            _dragColumn = If(DevExpress.Utils.Calisma.OnMono AndAlso e.Button = MouseButtons.Left AndAlso AllowUserToOrderColumns AndAlso inside, Columns(hit.ColumnIndex), Nothing)
             MyBase.OnMouseDown(e)
         End Sub
 

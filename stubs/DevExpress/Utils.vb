@@ -3,6 +3,11 @@ Imports System.Drawing
 
 Namespace DevExpress.Utils
 
+    ''' <summary>What the stand-in works around where it runs under Mono.</summary>
+    Friend Module Calisma
+        Friend ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+    End Module
+
     Public Enum DefaultBoolean
         [True] = 0
         [False] = 1
