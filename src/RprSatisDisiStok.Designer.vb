@@ -121,7 +121,7 @@ Partial Class RprSatisDisiStok
         Me.GridColumn4.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn4.FieldName = "STKHARMIKTAR"
         Me.GridColumn4.Name = "GridColumn4"
-        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "FATHARMIKTAR", "{0:n2}")})
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "STKHARMIKTAR", "{0:n2}")})
         Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 4
         Me.GridColumn4.Width = 87

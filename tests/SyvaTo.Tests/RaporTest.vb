@@ -1,4 +1,4 @@
-Imports SyvaTo
+﻿Imports SyvaTo
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
 
@@ -68,6 +68,16 @@ Public Class RaporTest
         Dim frm = Raporla(Of RprSatisDisiStok)(Sub(f) Ortam.Tus(f, Keys.F5))
         Assert.Equal({"FİRE|10004|ELMA|2,50"}, Satirlar(frm.GridView1, "STKFTKOD", "STKHARSTKKOD", "STKHARSTKCINS", "STKHARMIKTAR"))
         Assert.Empty(Ortam.Kutular)
+    End Sub
+
+    <Fact>
+    Public Sub SatisDisiStokAltMiktarListelenenleriToplar()
+        For Each miktar In {"1.75", "1", "2.5"}
+            Ortam.Sorgu("INSERT INTO STKHAR (STKHARTAR, STKHARREFNO, STKHARTIPI, STKHARGCFLAG, STKHARKAYNAK, STKHARSTKKOD, STKHARSTKCINS, STKHARSTKBRM, STKHARMIKTAR, STKHARFIYAT, STKHARTUTAR, STKHAROZELFIS, STKHARDEPO) VALUES ('20250203', 90103, 12, 2, 1, '10004', 'ELMA', 'KG', " & miktar & ", 30, 0, 0, 0)")
+        Next
+        Dim frm = Raporla(Of RprSatisDisiStok)(Sub(f) f.BtnRaporla.PerformClick(), #2/3/2025#, #2/3/2025#)
+        Dim alt = EkranTablosu(frm.GridControl1).Parent.Controls.OfType(Of Label)().Select(Function(l) l.Text).Where(Function(t) t.Contains("Miktar: "))
+        Assert.Contains("Miktar: 5,25", alt.Single())
     End Sub
 
     <Fact>
