@@ -43,8 +43,8 @@ Partial Public Class FrmTransfer
                 Dim Nakit As Decimal = GridView1.GetRowCellValue(ss, "NAKIT").ToString.Trim
                 Dim Banka As Decimal = GridView1.GetRowCellValue(ss, "BANKA").ToString.Trim
 
-                ' Both totals include every selected row, whatever list the row goes into. The
-                ' Z-report block and the waybill block both use these totals.
+                ' Both totals include every selected row, whatever list the row goes into. They
+                ' are posted once: by the Z-report block, or else by the first waybill written.
                 TotalBankaAmount += Banka
                 TotalNakitAmount += Nakit
 
@@ -622,6 +622,8 @@ Partial Public Class FrmTransfer
                         StkRef += 1
                         KasRef += 1
                         BanRef += 1
+                        TotalNakitAmount = 0
+                        TotalBankaAmount = 0
                     End If
                     sqlkmt10.Close()
                 End If
@@ -771,8 +773,8 @@ Partial Public Class FrmTransfer
                                     komut1.ExecuteNonQuery()
                                 Next
                                 dt5.Rows.Clear()
-                                ' Each waybill writes a cash entry only when the selected rows
-                                ' carried any cash, using the overall cash total of the selection.
+                                ' A waybill writes a cash entry only when the selection's cash
+                                ' total is not yet posted and not zero.
                                 If TotalNakitAmount <> 0 Then
                                     komut1.CommandText = "INSERT INTO KASAFIS(KASFISTAR, KASFISREFNO, KASFISTIPI, KASFISKAYONC, KASFISOZELFIS," & vbCrLf &
                                   "KASFISKAYNAK, KASFISGCFLAG,KASFISKASKOD, KASFISKASADI,KASFISOZKOD1,KASFISACIKLAMA1,KASFISEVRAKNO1," & vbCrLf &
@@ -879,6 +881,8 @@ Partial Public Class FrmTransfer
                                 ' number.
                                 If TotalNakitAmount <> 0 Then KasRef += 1
                                 If TotalBankaAmount <> 0 Then BanRef += 1
+                                TotalNakitAmount = 0
+                                TotalBankaAmount = 0
 
                                 IrsRef += 1
                                 StkRef += 1
