@@ -282,7 +282,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         ''' <summary>Value for a typed text.</summary>
-        Protected Function ParseText(s As String) As Object
+        Protected Overridable Function ParseText(s As String) As Object
             Select Case _props.GetValueKind()
                 Case ValueKind.Numeric
                     Return ParseNumber(s)
@@ -560,6 +560,11 @@ Namespace DevExpress.XtraEditors
                 EditValue = Clamp(v)
             End Set
         End Property
+
+        ''' <summary>A typed value is kept within MinValue-MaxValue as well.</summary>
+        Protected Overrides Function ParseText(s As String) As Object
+            Return Clamp(CDec(MyBase.ParseText(s)))
+        End Function
 
         Private Function Clamp(v As Decimal) As Decimal
             Dim p = Properties

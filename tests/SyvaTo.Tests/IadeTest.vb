@@ -1,4 +1,4 @@
-Imports SyvaTo
+﻿Imports SyvaTo
 
 ''' <summary>
 ''' The sales list and returns, on two receipts of the day (tests/Data/Iade.sql): 9001 at 06:05 (SÜT 2 x 32,50 and EKMEK
@@ -128,6 +128,18 @@ Public Class IadeTest
         Assert.Equal(42.5D, CDec(frm.txtGenelTop2.EditValue))
         Assert.False(frm.btnEkle.Enabled)
         Assert.Empty(Ortam.Kutular)
+    End Sub
+
+    <Fact>
+    Public Sub YazilanMiktarSatilaniAsmaz()
+        Dim frm = IadeEkrani("06:05")
+        frm.txtbarkod.Text = "8690000000012"
+        frm.SimpleButton15.PerformClick()
+        ' 5 typed over the sold 2.
+        frm.txtMiktar.SelectAll()
+        frm.txtMiktar.SelectedText = "5"
+        frm.btnEkle.PerformClick()
+        Assert.Equal({"10001=2/65,00"}, Satirlar(frm))
     End Sub
 
     <Fact>
