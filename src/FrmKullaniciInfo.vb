@@ -57,6 +57,11 @@ WHERE KULKOD=@KULKOD"
         End Try
     End Sub
 
+    ' The start runs this form with Application.Run, where the button's DialogResult closes nothing.
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+        Close()
+    End Sub
+
     Private Sub FrmKullaniciInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub

@@ -1,4 +1,4 @@
-Imports SyvaTo
+﻿Imports SyvaTo
 
 ''' <summary>End of day, the fiscal register's own screen, my password and the shift screen, on the start's register stand-in.</summary>
 Public Class GunSonuTest
@@ -107,6 +107,17 @@ Public Class GunSonuTest
         frm.SimpleButton1.PerformClick()
         Assert.Equal("yeni123", Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
         Assert.Equal("Kayıt Başarıyla Güncellendi ...", Ortam.Kutular.Last())
+    End Sub
+
+    <Fact>
+    Public Sub SifremIptalKapanirVeYazmaz()
+        Dim frm = Ac(Of FrmKullaniciInfo)()
+        Dim once = Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString
+        frm.txtsifre.Text = "iptal123"
+        frm.SimpleButton2.PerformClick()
+        Ortam.Bekle()
+        Assert.True(frm.IsDisposed)
+        Assert.Equal(once, Ortam.Sorgu("SELECT KULSIFRE FROM TKULDETAY WHERE KULKOD='001'").Rows(0)(0).ToString)
     End Sub
 
     <Fact>
