@@ -1,4 +1,4 @@
-﻿Imports SyvaTo
+Imports SyvaTo
 
 ''' <summary>End of day, the fiscal register's own screen, my password and the shift screen, on the start's register stand-in.</summary>
 Public Class GunSonuTest

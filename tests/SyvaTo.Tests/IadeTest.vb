@@ -1,4 +1,4 @@
-﻿Imports SyvaTo
+Imports SyvaTo
 
 ''' <summary>
 ''' The sales list and returns, on two receipts of the day (tests/Data/Iade.sql): 9001 at 06:05 (SÜT 2 x 32,50 and EKMEK

@@ -1,4 +1,4 @@
-﻿Imports SyvaTo
+Imports SyvaTo
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
 
