@@ -221,8 +221,10 @@ from STKKART WITH(NOLOCK) WHERE STKKOD=@stkkod"
 
                 Dim dFiyat As Decimal = If(GridView.GetRowCellValue(i, "FIYAT").ToString.Trim = "", 0, CDec(GridView.GetRowCellValue(i, "FIYAT").ToString))
                 ' This turns the stored pack total back into a unit price, so 74.10 / 6 prints
-                ' 12.35 per unit. CARPAN must parse as a nonzero decimal. Otherwise the exception
-                ' goes to Msg.Hata and the remaining labels are not printed.
+                ' 12.35 per unit. An empty CARPAN counts as 1, as when the row was added. Any other
+                ' CARPAN must parse as a nonzero decimal. Otherwise the exception goes to Msg.Hata
+                ' and the remaining labels are not printed.
+                If carpan = "" Then carpan = "1"
                 dFiyat = dFiyat / CDec(carpan)
                 prnt.txtKoliAdedi.Text = "Koli Adedi:" & CDec(carpan).ToString("n0")
                 prnt.txtbirim.Text = "₺" & dFiyat.ToString("n2") & " TRY/" & GridView.GetRowCellValue(i, "STKBRM").ToString.Trim
