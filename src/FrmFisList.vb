@@ -60,8 +60,9 @@ Public Class FrmFisList
             If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
             GridControl1.DataSource = dt
         Catch ex As Exception
-            ' Errors are dropped here; only the connection is closed.
+            ' The error is shown to the user and the connection is closed.
             If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 
@@ -105,7 +106,7 @@ Public Class FrmFisList
                 Dim fiptip As Integer = GridView1.GetFocusedRowCellValue("FATFISREFNO")
 
 
-                Dim detayForm As New FrmIadeFatura
+                Using detayForm As New FrmIadeFatura
                 'tarih
                 detayForm.txtfistar.EditValue = CDate(GridView1.GetFocusedRowCellValue("FATFISTAR").ToString)
                 detayForm.txtevrakno1.Text = GridView1.GetFocusedRowCellValue("FATFISSAAT").ToString
@@ -158,11 +159,13 @@ Public Class FrmFisList
                     If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
                     Msg.Mesaj("İade Fişi Bulunamadı" & vbNewLine & "Muhasebe İle Görüşünüz ...", True)
                 End If
+                End Using
 
             End If
 
         Catch ex As Exception
-
+            If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 End Class
