@@ -58,6 +58,7 @@ VALUES(@DEVIRTAR,
 
 
             komut.ExecuteNonQuery()
+            SimpleButton1.Enabled = False
 
             ' The connection is closed before the message and printing, so a printer failure never
             ' leaves it open.
@@ -75,8 +76,8 @@ VALUES(@DEVIRTAR,
                 i = True
 
                 ' The form closes only after PrintZReport returns. If printing throws, the form
-                ' stays open, but the DEVIR row is already saved, so pressing Kaydet again inserts
-                ' a second row.
+                ' stays open, but the DEVIR row is already saved, so Kaydet is disabled once the
+                ' row is saved.
                 cpr = New CPResponse(bridge.Printer.PrintZReport(GetPrintTarget()))
                 Me.Close()
 
