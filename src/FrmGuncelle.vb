@@ -24,6 +24,10 @@ Public Class FrmGuncelle
     ''' loop, to show or hide the two status labels.
     ''' </summary>
     Dim MyHide As Boolean = False
+    ''' <summary>
+    ''' Set to True by the constructor when a connection setting is empty; Load then closes the form.
+    ''' </summary>
+    Dim Kapat As Boolean = False
     Dim Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     ''' <summary>
     ''' Last row index of the section being copied. It is -1 for an empty table and is reset to 0
@@ -43,13 +47,13 @@ Public Class FrmGuncelle
         ' An empty value here means the dialog gave no usable setting for that connection or
         ' database.
         If Baglan.ConnectionString = "" Then
-            Me.Close()
+            Kapat = True
         End If
         If AnaBaglan.ConnectionString = "" Then
-            Me.Close()
+            Kapat = True
         End If
         If MasterName = "" Then
-            Me.Close()
+            Kapat = True
         End If
         ' DoWork sets the progress bar, labels and buttons directly from the worker thread. This
         ' static setting turns off, for every form in the process, the check that would otherwise
@@ -106,7 +110,9 @@ Public Class FrmGuncelle
             SimpleButton1.Enabled = False
             SimpleButton2.Enabled = False
         Catch ex As Exception
-
+            Msg.Mesaj(ex.Message, True)
+            btnguncelle.Enabled = True
+            LabelControl1.Visible = False
         End Try
     End Sub
     ''' <summary>
@@ -941,6 +947,7 @@ Public Class FrmGuncelle
             If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
+            Me.Invoke(New MethodInvoker(Sub()
             btnguncelle.Enabled = True
             LabelControl1.Visible = False
             ProgressBarControl1.EditValue = 0
@@ -956,6 +963,7 @@ Public Class FrmGuncelle
             ' closes.
             NotifyIcon1.Dispose()
             Me.Close()
+                                        End Sub))
         Catch ex As Exception
             ' Rollback can itself throw, for example when the connection has already broken. The
             ' inner catch keeps the rest of this handler running, so the connection is still
@@ -967,6 +975,7 @@ Public Class FrmGuncelle
             If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
+            Me.Invoke(New MethodInvoker(Sub()
             Msg.Mesaj(ex.Message & vbCrLf & ex.StackTrace, True)
             btnguncelle.Enabled = True
             LabelControl1.Visible = False
@@ -977,6 +986,33 @@ Public Class FrmGuncelle
             GroupControl2.Enabled = True
             SimpleButton1.Enabled = True
             SimpleButton2.Enabled = True
+                                        End Sub))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Raised on the UI thread. An error here comes from a step outside the write phase handler,
+    ''' so the connections are closed and the controls restored.
+    ''' </summary>
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        Try
+            If e.Error IsNot Nothing Then
+                If AnaBaglan.State = ConnectionState.Open Then
+                    AnaBaglan.Close()
+                End If
+                If Baglan.State = ConnectionState.Open Then
+                    Baglan.Close()
+                End If
+                Msg.Mesaj(e.Error.Message, True)
+                btnguncelle.Enabled = True
+                LabelControl1.Visible = False
+                ProgressBarControl1.EditValue = 0
+                GroupControl1.Enabled = True
+                GroupControl2.Enabled = True
+                SimpleButton1.Enabled = True
+                SimpleButton2.Enabled = True
+            End If
+        Catch ex As Exception
         End Try
     End Sub
 
@@ -1036,6 +1072,10 @@ Public Class FrmGuncelle
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
+            If Kapat Then
+                Me.Close()
+                Return
+            End If
             ' The title shows only the major and minor parts of the assembly version; build and
             ' revision are left out.
             Me.Text = "Obredex Tech Pos Veri Güncelleme v." & My.Application.Info.Version.Major & "." &
