@@ -67,6 +67,9 @@ Partial Public Class FrmHizliSatis
                 txtresim.Image = My.Resources.Resources.ResimHata2
             End If
         Catch ex As Exception
+            If Program.baglan.State = ConnectionState.Open Then
+                Program.baglan.Close()
+            End If
             Msg.Hata(ex)
         End Try
     End Sub
@@ -193,7 +196,7 @@ Partial Public Class FrmHizliSatis
                 End If
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     Sub yenifis()
