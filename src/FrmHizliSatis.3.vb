@@ -5,6 +5,7 @@ Partial Public Class FrmHizliSatis
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public WithEvents txtbarkod As DevExpress.XtraEditors.ButtonEdit
+    Private EkleSatir As Integer = -1
 #Region "URUN"
     Sub UrunGetir()
         Try
@@ -183,7 +184,7 @@ Partial Public Class FrmHizliSatis
                     ' This flag is set only for seven-character codes. The dialog gets the last
                     ' grid row, and totals are recomputed after it closes.
                     If MiktarDegisti Then
-                        Dim frm As New FrmUrunDegistir(TileView2.GetDataRow(TileView2.DataRowCount - 1), Nothing)
+                        Dim frm As New FrmUrunDegistir(TileView2.GetDataRow(If(EkleSatir >= 0, EkleSatir, TileView2.DataRowCount - 1)), Nothing)
                         frm.ShowDialog()
                         AltToplam()
                     End If
@@ -279,7 +280,7 @@ Partial Public Class FrmHizliSatis
                     txtbarkod.Focus()
                     AltToplam()
                     If MiktarDegisti Then
-                        Dim frm As New FrmUrunDegistir(TileView2.GetDataRow(TileView2.DataRowCount - 1), Nothing)
+                        Dim frm As New FrmUrunDegistir(TileView2.GetDataRow(If(EkleSatir >= 0, EkleSatir, TileView2.DataRowCount - 1)), Nothing)
                         frm.ShowDialog()
                         AltToplam()
                     End If
@@ -308,6 +309,7 @@ Partial Public Class FrmHizliSatis
     Sub Ekle(ByVal FiyTip As String, ByVal BarKod As String, ByVal StkKod As String, ByVal StkCins As String, ByVal StkBrm As String, ByVal Fiyat As Decimal, ByVal StkKdvNo As Integer, ByVal Tartili As Boolean, ByVal Miktar As Decimal, ByVal Carpan As Decimal)
         Try
             Dim Miktar2 As Decimal = 0D
+            EkleSatir = -1
             If TileView2.DataRowCount = 0 Then
             Else
                 For i = 0 To TileView2.DataRowCount - 1
@@ -322,6 +324,7 @@ Partial Public Class FrmHizliSatis
                             ' This is the quantity in the barcode's pack unit. For example, 24
                             ' with multiplier 12 gives 2.
                             Miktar2 = Miktar / Carpan
+                            EkleSatir = i
                             TileView2.SetRowCellValue(i, "FATHARMIKTAR2", Miktar2)
                             TileView2.SetRowCellValue(i, "FATHARMIKTAR", Miktar)
                             TileView2.SetRowCellValue(i, "FATHARTUTAR", Math.Round(Miktar * CDec(TileView2.GetRowCellValue(i, "FATHARFIYAT").ToString.Trim), 2, MidpointRounding.ToEven))
@@ -334,6 +337,7 @@ Partial Public Class FrmHizliSatis
                         ElseIf TileView2.GetRowCellValue(i, "FATHARSTKKOD").ToString.Trim = BarKod And FiyTip = TileView2.GetRowCellValue(i, "FATHARFIYTIP").ToString.Trim Then
                             Miktar = Miktar + CDec(TileView2.GetRowCellValue(i, "FATHARMIKTAR").ToString.Trim)
                             Miktar2 = Miktar / Carpan
+                            EkleSatir = i
                             TileView2.SetRowCellValue(i, "FATHARMIKTAR2", Miktar2)
                             TileView2.SetRowCellValue(i, "FATHARMIKTAR", Miktar)
                             TileView2.SetRowCellValue(i, "FATHARTUTAR", Math.Round(Miktar * CDec(TileView2.GetRowCellValue(i, "FATHARFIYAT").ToString.Trim), 2, MidpointRounding.ToEven))
@@ -350,10 +354,12 @@ Partial Public Class FrmHizliSatis
             ' The values go in dt's column order, so the two must stay aligned. A "BİLGİ FİŞİ"
             ' customer gets a price and amount of 0, and the rate from isl.kdvoran(StkKdvNo) is
             ' stored.
+            Miktar2 = Miktar / Carpan
             dt.Rows.Add(
                 StkKod, StkCins, BarKod, StkBrm, Miktar, If(txtOzKod2.Text = "BİLGİ FİŞİ", 0D, Math.Round(Miktar * Fiyat, 2, MidpointRounding.ToEven)), If(txtOzKod2.Text = "BİLGİ FİŞİ", 0D, Fiyat), isl.kdvoran(StkKdvNo), FiyTip, Miktar2, Carpan
             )
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 #End Region
