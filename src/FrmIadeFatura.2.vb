@@ -25,7 +25,7 @@ Partial Public Class FrmIadeFatura
         If ObredexHizliSatisLibrary.Program.ParamIadeFatFisTip = 0 Then
             Msg.Mesaj("İade Fiş Tipi Tanımlanmamış." + vbNewLine +
             "Lütfen Genel Tanımlardan Fiş Tipi Belirtiniz ...", True)
-            Me.Close()
+            AddHandler Me.Shown, Sub(s As Object, a As EventArgs) Me.Close()
         Else
             XtraTabControl1.ShowTabHeader = DevExpress.Utils.DefaultBoolean.True
             txtfistar.EditValue = Now
@@ -190,8 +190,8 @@ Partial Public Class FrmIadeFatura
                 Msg.Mesaj("Lütfen Belge No Giriniz ...", True)
                 Exit Sub
             End If
-            ' The detail tab is shown before the lookup, so it stays selected even when no receipt
-            ' is found.
+            ' The detail tab is shown before the lookup; the info tab is selected again when no
+            ' receipt is found or the lookup fails.
             XtraTabControl1.SelectedTabPage = tabdetay
             ' The connection is shared and may still be open from an earlier call, so it is closed
             ' before Open to avoid an error on an already open connection.
@@ -241,12 +241,20 @@ Partial Public Class FrmIadeFatura
                 txtIadeRefNo.Text = ""
             Else
                 If ObredexHizliSatisLibrary.Program.baglan.State = ConnectionState.Open Then ObredexHizliSatisLibrary.Program.baglan.Close()
+                GridControl2.DataSource = Nothing
+                GridControl3.DataSource = Nothing
+                txtGenelTop.EditValue = 0D
+                txtCarKod.Text = ""
+                CarUnvan = ""
+                XtraTabControl1.SelectedTabPage = tabinfo
                 Msg.Mesaj("İade Fişi Bulunamadı" + vbNewLine +
                     "Muhasebe İle Görüşünüz ...", True)
                 Exit Sub
             End If
         Catch ex As Exception
-
+            If ObredexHizliSatisLibrary.Program.baglan.State = ConnectionState.Open Then ObredexHizliSatisLibrary.Program.baglan.Close()
+            XtraTabControl1.SelectedTabPage = tabinfo
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 
