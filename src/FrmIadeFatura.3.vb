@@ -3,8 +3,7 @@ Partial Public Class FrmIadeFatura
 
     Private Sub txtMiktar_TextChanged(sender As Object, e As EventArgs) Handles txtMiktar.TextChanged
         Try
-            ' If any field is empty or non-numeric, CDec throws and the catch leaves txtTutar at
-            ' its previous value.
+            ' If any field is empty or non-numeric, CDec throws and the catch clears txtTutar.
             Dim adet As Decimal = CDec(txtMiktar.EditValue)
             Dim fiyat As Decimal = CDec(txtFiyat.EditValue)
             Dim kdvyuz As Decimal = CDec(txtKdvYuz.EditValue)
@@ -12,7 +11,7 @@ Partial Public Class FrmIadeFatura
             Dim tutar As Decimal = adet * fiyat
             txtTutar.EditValue = tutar
         Catch ex As Exception
-
+            txtTutar.EditValue = Nothing
         End Try
     End Sub
     Private Sub txtIadeRefNo_TextChanged(sender As Object, e As EventArgs) Handles txtIadeRefNo.TextChanged
