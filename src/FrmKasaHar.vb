@@ -414,7 +414,7 @@ select scope_identity()"
                 txtkarunvan.Focus()
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     ''' <summary>
