@@ -49,7 +49,8 @@ AND KASHARKASKOD=@kaskod"
             If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
             GridControl1.DataSource = dticerik
         Catch ex As Exception
-
+            GridControl1.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
