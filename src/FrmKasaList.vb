@@ -36,7 +36,7 @@ Public Class FrmKasaList
             ' every row with KASCALFLAG=1.
             isl.Grid_doldur(GridControl1, "select * from KASAKART WITH(NOLOCK) WHERE KASCALFLAG=1 AND KASKOD + ' ' + KASADI LIKE '%' + '" & Replace(Replace(txtara.Text.Trim.ToUpper, "'", "''"), "*", "%") & "' + '%' ORDER BY KASKOD")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub GridView1_ColumnPositionChanged(sender As Object, e As EventArgs) Handles GridView1.ColumnPositionChanged
