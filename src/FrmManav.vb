@@ -43,6 +43,10 @@ Public Class FrmManav
             End If
             GridControl1.DataSource = DtGrup
         Catch ex As Exception
+            If (Baglan.State = ConnectionState.Open) Then
+                Baglan.Close()
+            End If
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -51,8 +55,8 @@ Public Class FrmManav
 
             GrupList()
             SerialPort1.Close()
-            ' DataReceived runs on a worker thread and writes txtMiktar and LabelControl6
-            ' directly, which this setting allows.
+            ' DataReceived runs on a worker thread and passes its readings to the UI thread
+            ' through TartimYaz.
             Control.CheckForIllegalCrossThreadCalls = False
             SerialPort1.PortName = ObredexHizliSatisLibrary.Program.ParamTeraziPort
             SerialPort1.BaudRate = 9600
@@ -300,10 +304,10 @@ FROM STKKART WHERE STKGRUPKOD=@StkGrup ORDER BY STKCINSI"
     Private Sub SerialPort1_DataReceived(sender As Object, e As IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
 
         Try
-            ' ReadExisting first drains whatever is already buffered, so ReadLine then waits for
-            ' the next complete line and the parsed reading is a fresh one rather than a partial
-            ' or stale fragment.
-            Dim gelen As String = SerialPort1.ReadExisting
+            ' The first ReadLine finishes whatever line is already partly buffered, so the second
+            ' ReadLine then waits for the next complete line and the parsed reading is a fresh one
+            ' rather than a partial or stale fragment.
+            Dim gelen As String = SerialPort1.ReadLine
             Dim smk As String = SerialPort1.ReadLine
 
             Dim ni As Decimal = 0
@@ -317,11 +321,7 @@ FROM STKKART WHERE STKGRUPKOD=@StkGrup ORDER BY STKCINSI"
                 ni = pieces(0).ToString().Replace("kg", "").ToString().Replace(".", ",")
 
                 ' With Dara 0.150, a gross reading of 1.250 shows as 1.100.
-                ni -= Dara
-
-
-                txtMiktar.EditValue = ni
-                LabelControl6.Text = ni.ToString() & " KG"
+                TartimYaz(ni, True)
 
             ElseIf smk.StartsWith("-") Then
 
@@ -330,19 +330,30 @@ FROM STKKART WHERE STKGRUPKOD=@StkGrup ORDER BY STKCINSI"
 
                 ni = pieces(0).ToString().Replace("kg", "").ToString().Replace(".", ",")
 
-                ' A negative reading is handled as a magnitude: the tare is subtracted, then the
-                ' sign is restored. With "- 0.200 kg" and Dara 0.100, the amount is -0.100.
-                ni -= Dara
-
-                txtMiktar.EditValue = ni * -1
-                LabelControl6.Text = (ni * -1).ToString() & " KG"
+                ' A negative reading is parsed as a magnitude and its sign is restored before the
+                ' tare is subtracted. With "- 0.200 kg" and Dara 0.100, the amount is -0.300.
+                TartimYaz(ni * -1, True)
             End If
         Catch ex As Exception
             ' A line that cannot be parsed zeroes the amount. Through the TextChanged handler,
             ' this disables Ok and Tare.
+            TartimYaz(0D, False)
+        End Try
+    End Sub
+
+    Private Sub TartimYaz(ByVal brut As Decimal, ByVal gecerli As Boolean)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Decimal, Boolean)(AddressOf TartimYaz), brut, gecerli)
+            Return
+        End If
+        If gecerli Then
+            Dim ni As Decimal = brut - Dara
+            txtMiktar.EditValue = ni
+            LabelControl6.Text = ni.ToString() & " KG"
+        Else
             txtMiktar.EditValue = 0D
             LabelControl6.Text = "0.000 KG"
-        End Try
+        End If
     End Sub
 
     Private Sub txtStkCins_EditValueChanged(sender As Object, e As EventArgs) Handles txtStkCins.Click
