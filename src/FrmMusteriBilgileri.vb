@@ -27,8 +27,8 @@ Public Class FrmMusteriBilgileri
             CheckEdit1.Checked = fHizli.chkEFatura.Checked
             txtAdres.Text = fHizli.txtAdres.Text.Trim
 
-            ' Açıklama is not copied in, so it starts empty and replaces the sales screen's value
-            ' on OK.
+            ' Açıklama is copied in, so OK keeps the sales screen's value unless it is edited.
+            txtAciklama.Text = fHizli.txtAciklama.Text.Trim
             txtEPosta.Text = fHizli.txtEPosta.Text.Trim
         Catch ex As Exception
 
@@ -52,9 +52,8 @@ Public Class FrmMusteriBilgileri
                 Msg.Mesaj("Lütfen Vergi/Tc Kimlik No Giriniz ...", True)
                 Exit Sub
             End If
-            ' Only the length is tested, on the untrimmed text, so a value with surrounding spaces
-            ' can fail here.
-            If txtVerHesNo.Text.Length <> 10 And txtVerHesNo.Text.Length <> 11 Then
+            ' Only the length of the trimmed text is tested.
+            If txtVerHesNo.Text.Trim.Length <> 10 And txtVerHesNo.Text.Trim.Length <> 11 Then
                 Msg.Mesaj("Vergi/Tc Kimlik No 10 veya 11 Hane Olmalı ...", True)
                 Exit Sub
             End If
@@ -91,7 +90,7 @@ Public Class FrmMusteriBilgileri
             Me.Close()
 
         Catch ex As Exception
-
+            Msg.Mesaj(ex.Message, True)
         End Try
 
     End Sub

@@ -64,6 +64,7 @@ Public Class CariTest
     <Fact>
     Public Sub MusteriBilgileriBosVergiNoyuReddederDoluyuAlirEFaturaIsaretler()
         ObredexHizliSatisLibrary.Program.EFatura = True
+        frm.txtAciklama.Text = "KAPIDA TESLİM"
         Dim tamam As Boolean
         Dim acik As Boolean
         Ortam.AcilincaYap(Of FrmMusteriBilgileri)(Sub(d)
@@ -85,6 +86,8 @@ Public Class CariTest
         Assert.Equal("YENİ MÜŞTERİ LTD.", frm.txtcarunvan.Text)
         Assert.Equal("9876543210", frm.txtVergiHesNo.Text)
         Assert.True(frm.chkEFatura.Checked)
+        ' The sale's note, not typed again in the dialog, stays.
+        Assert.Equal("KAPIDA TESLİM", frm.txtAciklama.Text)
     End Sub
 
     <Fact>
