@@ -35,7 +35,7 @@ Public Class FrmOdemTipList
             ' KrediKartı queries '6'; only approved rows are listed, ordered by ODETIPSIRANO.
             isl.Grid_doldur(GridSplitContainer1Grid, "select * from ODEMETIP WITH(NOLOCK) WHERE ODETIPONAY=1 AND ODETIPISLEMNO='" & CInt(tip) & "' ORDER BY ODETIPSIRANO")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
