@@ -36,7 +36,7 @@ Public Class FrmOkcBilgileri
             Dim resp As CPResponse = Nothing
 
             ' The text must hold two numbers joined by '-', as in "1-10". Without a '-' the second
-            ' index throws, the catch swallows it and the grid stays empty.
+            ' index throws, the catch logs it and the grid stays empty.
             Dim PluListe() As String = txtPluAddress.Text.Split("-"c)
             Dim Pstart As Integer = CInt(PluListe(0))
             Dim Pend As Integer = CInt(PluListe(1))
@@ -60,6 +60,7 @@ Public Class FrmOkcBilgileri
             Next
 
         Catch ex As Exception
+            bridge.Log("İŞLEM BAŞARISIZ: " + ex.Message)
         End Try
     End Sub
 
@@ -75,6 +76,8 @@ Public Class FrmOkcBilgileri
             End If
 
         Catch ex As Exception
+            bridge.Log("İŞLEM BAŞARISIZ: " + ex.Message)
+            MsgBox("İŞLEM BAŞARISIZ: " + ex.Message)
         End Try
     End Sub
 
