@@ -35,7 +35,7 @@ Public Class FrmStkList
             isl.Grid_doldur(GridControl1, "select *,ISNULL((SELECT TOP 1 STKFIYTUTAR FROM " & Program.ObredexName & "..STKFIYAT WHERE STKFIYSTKKOD=STKKOD AND 
 STKFIYNO='" & Program.ParamSatisFiyNo & "'),0) FIYAT from STKKART WITH(NOLOCK) WHERE STKKOD + ' ' + STKCINSI LIKE '%' + '" & Replace(Replace(ButtonEdit1.Text.Trim, "'", "''"), "*", "%") & "' + '%'")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
