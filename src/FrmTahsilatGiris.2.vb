@@ -118,10 +118,10 @@ Partial Public Class FrmTahsilatGiris
             ' Rows with an empty stock code still count toward the zero-VAT totals but are left
             ' out of the JSON items.
             If ikod <> "" Then
-                JsonStr &= If(i = 0, "", "," & vbCrLf)
+                JsonStr &= If(JsonStr.EndsWith("[" & vbCrLf), "", "," & vbCrLf)
                 JsonStr &= "{""Id"":1," & vbCrLf & """Quantity"":" & imik & "," & vbCrLf
                 JsonStr &= """Price"":" & ifiyat & "," & vbCrLf
-                JsonStr &= """Name"":" & """" & FixTurkishUpperCase(inam) & """," & vbCrLf
+                JsonStr &= """Name"":" & """" & FixTurkishUpperCase(inam).Replace("\", "\\").Replace("""", "\""") & """," & vbCrLf
                 JsonStr &= """DeptId"":" & kdvtip & "," & vbCrLf & """Status"":1," & vbCrLf & """Adj"":null}"
             End If
         Next
@@ -286,7 +286,7 @@ Partial Public Class FrmTahsilatGiris
 
 
         Catch ex As Exception
-
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
     Private Sub SimpleButton17_Click(sender As Object, e As EventArgs) Handles btnyukari.Click, btnasagi.Click, btnsil.Click
