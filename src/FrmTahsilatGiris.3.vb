@@ -5,12 +5,13 @@ Partial Public Class FrmTahsilatGiris
 
     Private Sub txtkaskod_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtkaskod.ButtonClick
         Try
-            Dim frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.Nakit)
+            Using frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.Nakit)
             If frm.ShowDialog = DialogResult.OK Then
                 ' Only the first selected row is used.
                 txtkaskod.Text = frm.Result(0).ODETIPKOD
                 txtkasadi.Text = frm.Result(0).ODETIPACIKLAMA
             End If
+            End Using
         Catch ex As Exception
 
         End Try
@@ -26,8 +27,8 @@ Partial Public Class FrmTahsilatGiris
                 If GridView1.GetRowCellValue(i, "FTISLTIP").ToString.Trim = "4" Then
                     HediyeCekiVarSayisi = HediyeCekiVarSayisi + 1
                 End If
-                ' A null or non-numeric amount cell throws here. The empty Catch then leaves the
-                ' total and the gift-voucher flag as they were before this call.
+                ' A null or non-numeric amount cell throws here. The Catch then reports the error;
+                ' the total and the gift-voucher flag stay as they were before this call.
                 Toplam = Toplam + CDec(GridView1.GetRowCellValue(i, "FTTUTAR").ToString.Trim)
             Next
             If HediyeCekiVarSayisi = 0 Then
@@ -46,17 +47,18 @@ Partial Public Class FrmTahsilatGiris
             End If
 
         Catch ex As Exception
-
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 
     Private Sub txtBanKod_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtBanKod.ButtonClick
         Try
-            Dim frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.KrediKartı)
+            Using frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.KrediKartı)
             If frm.ShowDialog = DialogResult.OK Then
                 txtBanKod.Text = frm.Result(0).ODETIPKOD
                 txtBanAciklama.Text = frm.Result(0).ODETIPACIKLAMA
             End If
+            End Using
         Catch ex As Exception
 
         End Try
