@@ -83,7 +83,7 @@ Partial Public Class FrmTahsilatGiris
                     Try
                         rprint = New CPResponse(dvc.Printer.OpenDrawer())
                     Catch ex As Exception
-                        Msg.Mesaj("Çekmece Hatası:Fotoğrafını Çek Bana Bildir..." + rprint.ErrorCode.ToString + vbCrLf + vbCrLf +
+                        Msg.Mesaj("Çekmece Hatası:Fotoğrafını Çek Bana Bildir..." + If(rprint IsNot Nothing, rprint.ErrorCode.ToString, "") + vbCrLf + vbCrLf +
                                 ex.Message + vbCrLf + ex.StackTrace,
                             True)
                         ' After reporting the failure the drawer open is tried once more, outside
@@ -101,10 +101,10 @@ Partial Public Class FrmTahsilatGiris
                     End Try
 
                     If JsonStr = "" Then
-                        ' Item lines are sent only if the previous device response has ErrorCode 0
-                        ' or 3. Otherwise the error is shown, no items are printed, and the flow
+                        ' Item lines are sent when there is no previous device response or it has
+                        ' ErrorCode 0 or 3. Otherwise the error is shown, no items are printed, and the flow
                         ' still goes on to the payments.
-                        If rprint.ErrorCode = 0 Or rprint.ErrorCode = 3 Then
+                        If rprint Is Nothing OrElse rprint.ErrorCode = 0 OrElse rprint.ErrorCode = 3 Then
                             For i As Integer = 0 To frm.TileView2.DataRowCount - 1
                                 Dim dcodeint As Integer = 1
                                 ' The cell is converted through its string form, so the rate is
@@ -166,7 +166,7 @@ Partial Public Class FrmTahsilatGiris
                                 Exit Sub
                             End If
                         Catch ex As Exception
-                            Msg.Mesaj(ex.Message + rprint.ErrorMessage + vbCrLf + rprint.ErrorCode.ToString() + vbCrLf + "348.satır",
+                            Msg.Mesaj(ex.Message + If(rprint IsNot Nothing, rprint.ErrorMessage + vbCrLf + rprint.ErrorCode.ToString(), "") + vbCrLf + "348.satır",
                                     False)
                             rprint = New CPResponse(dvc.Printer.OpenDrawer())
                         End Try
@@ -287,6 +287,7 @@ Partial Public Class FrmTahsilatGiris
                     Catch ex As Exception
                         Msg.Mesaj(ex.Message + rprint.ErrorMessage + rprint.ErrorCode.ToString() +
                                 ex.StackTrace.ToString, False)
+                        Exit Sub
                     End Try
 
 
@@ -421,7 +422,7 @@ FATHARKDVTUTAR,FATHARTOPLAMTUT,FATHARSATKOD,FATHARNETTUTAR,FATHARNETFIYAT,FATHAR
 '','" + isl.rakamcevir(stkkartkdv.ToString) + "','" + isl.rakamcevir(kdvtutar.ToString) + "','" +
                                     isl.rakamcevir(toplamtutar.ToString) + "',
 '" + isl.rakamcevir(stktutar.ToString) + "','" + SqlMetin(Program.KULKOD) + "','" + isl.rakamcevir(kdvtutar.ToString) + "','" +
-                                    isl.rakamcevir(kdvtutar.ToString) + "','" + CStr(Belge) + "')"
+                                    isl.rakamcevir((stkfiyat / (1 + (stkkartkdv / 100))).ToString) + "','" + CStr(Belge) + "')"
                                 cmd3.ExecuteNonQuery()
 
                             Next
@@ -486,10 +487,13 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                         Dim isirsaliyekapat As Integer = 0
 
 
-                        ' In this branch irsaliyekapat is still False here, because only the
-                        ' device branch sets it before saving. isirsaliyekapat is therefore always
-                        ' 1. Type "1" rows are picked up later in the payment loop, where they
-                        ' only choose the FaturaYaz form type.
+                        ' irsaliyekapat is set here from the payment rows before saving, as in
+                        ' the device branch, so a type "1" row stores 0 in FATFISKAPFLAG and its
+                        ' absence stores 1. The payment loop below also uses it to choose the
+                        ' FaturaYaz form type.
+                        For i As Integer = 0 To GridView1.DataRowCount - 1
+                            If GridView1.GetRowCellValue(i, "FTISLTIP").ToString.Trim = "1" Then irsaliyekapat = True
+                        Next
                         If irsaliyekapat = True Then
                             isirsaliyekapat = 0
                         Else
