@@ -82,17 +82,20 @@ Public Class FrmTahsilatGirisPos
     End Sub
 
     ''' <summary>
-    ''' Shared by the "Nakit" and "Ödeme Alındı" buttons; an exception is swallowed and leaves the
+    ''' Shared by the "Nakit" and "Ödeme Alındı" buttons; an exception is reported and leaves the
     ''' dialog open.
     ''' </summary>
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click, SimpleButton4.Click
         Try
             Dim response As New CPResponse(bridge.Printer.PrintPayment(1, 1, Tutar))
-            islemonay = 2
-            Me.Close()
+            If response.ErrorCode = 0 Then
+                islemonay = 2
+                Me.Close()
+            End If
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
+            islemonay = 0
         End Try
     End Sub
 
