@@ -24,6 +24,8 @@ Partial Public Class FrmTransfer
             baglanti.InitialCatalog = ObredexHizliSatisLibrary.Program.SirketName.ToString()
             Me.AnaBaglan.ConnectionString = baglanti.ConnectionString
         Catch ex As Exception
+            Me.AnaBaglan.ConnectionString = String.Empty
+            Msg.Mesaj(ex.Message, True)
 
         End Try
     End Sub
