@@ -65,6 +65,7 @@ from FATFIS WHERE FATFISTRNREFNO=0 AND FATFISTAR=@TARIH " & sw & ")SS"
             GridControl1.DataSource = dt
         Catch ex As Exception
             If baglan.State = ConnectionState.Open Then baglan.Close()
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 
