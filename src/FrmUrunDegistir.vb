@@ -102,6 +102,7 @@ Public Class FrmUrunDegistir
                     rdr2.Close()
                 End If
             End If
+            Baglan.Close()
         End If
        
         txtmiktar.Focus()
