@@ -73,6 +73,7 @@ Public Class FrmUrunFiyatGor
                         If baglan.State = ConnectionState.Open Then baglan.Close()
                     Else
                         sdr.Close()
+                        Msg.Mesaj("Ürün Bulunamadı ...", True)
                         If baglan.State = ConnectionState.Open Then baglan.Close()
                     End If
                 Else
