@@ -23,15 +23,15 @@ Public Class RprCokSatan
             command.Connection = Baglan
             ' Only sale lines (GCFLAG 2) count: purchases in FATHAR are not sold quantities.
             ' An empty date parameter makes its CASE return FATHARTAR itself, so that side of
-            ' BETWEEN matches every row. SUM adds quantities across units while MAX shows one unit
-            ' per product. The CINS subquery fails if a STKKOD appears twice in STKKART.
+            ' BETWEEN matches every row. Quantities are summed per product and unit.
+            ' The CINS subquery fails if a STKKOD appears twice in STKKART.
             command.CommandText = "DECLARE  @ILK VARCHAR(10),@SON VARCHAR(10)" & vbNewLine &
                                     "SET @ILK=@PILK" & vbNewLine &
                                     "SET @SON=@PSON" & vbNewLine &
                                     "select FATHARSTKKOD,(SELECT STKCINSI FROM STKKART with(nolock) WHERE STKKOD=FATHARSTKKOD)CINS," & vbNewLine &
-                                    "SUM(FATHARMIKTAR) MIKTAR,MAX(FATHARSTKBRM) BIRIM from FATHAR with(nolock)" & vbNewLine &
+                                    "SUM(FATHARMIKTAR) MIKTAR,FATHARSTKBRM BIRIM from FATHAR with(nolock)" & vbNewLine &
                                     "where FATHARGCFLAG=2 AND FATHARTAR BETWEEN CASE WHEN @ILK='' THEN FATHARTAR ELSE @ILK END AND CASE WHEN @SON='' THEN FATHARTAR ELSE @SON END" & vbNewLine &
-                                    " GROUP BY FATHARSTKKOD ORDER BY MIKTAR DESC"
+                                    " GROUP BY FATHARSTKKOD,FATHARSTKBRM ORDER BY MIKTAR DESC"
             ' An empty string means no start bound; a picked date is sent as an eight-digit
             ' yyyyMMdd string.
             command.Parameters.AddWithValue("@PILK", If(IsNothing(txtIlkTarih.EditValue), "", CDate(txtIlkTarih.EditValue).ToString("yyyyMMdd")))
@@ -40,9 +40,10 @@ Public Class RprCokSatan
             Dim da As New SqlDataAdapter(command)
             da.Fill(dt)
             GridControl1.DataSource = dt
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
