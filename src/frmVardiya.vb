@@ -27,7 +27,7 @@ Public Class FrmVardiya
             ' Copying only the connection string leaves AnaBaglan and Baglan unaffected when these
             ' are opened or closed.
             Dim ImpBaglan As New SqlConnection(AnaBaglan.ConnectionString)
-            Dim MikroBaglan As New SqlConnection(Baglan.ConnectionString)
+            Using MikroBaglan As New SqlConnection(Baglan.ConnectionString)
 
             ' The connection is opened only for the ÖKC document type.
             If chkOkc.Checked = True Then
@@ -40,10 +40,11 @@ Public Class FrmVardiya
                 BelgeCommand.CommandText = ""
 
             End If
+            End Using
 
 
         Catch ex As Exception
-
+            Msg.Mesaj(ex.Message, True)
         End Try
 
 

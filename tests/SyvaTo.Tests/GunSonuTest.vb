@@ -121,12 +121,12 @@ Public Class GunSonuTest
     End Sub
 
     <Fact>
-    Public Sub VardiyaAcilirAktarIlkYazildigiGibiSessizKalir()
+    Public Sub VardiyaAcilirBaglantisizAktarHatayiSoyler()
         Dim frm = Ac(Of FrmVardiya)()
         frm.chkOkc.Checked = True
         frm.SimpleButton1.PerformClick()
         Ortam.Bekle(400)
         Assert.True(frm.Visible)
-        Assert.Empty(Ortam.Kutular)
+        Assert.Contains("ConnectionString", Assert.Single(Ortam.Kutular))
     End Sub
 End Class
