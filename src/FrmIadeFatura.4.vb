@@ -174,7 +174,8 @@ VALUES(@tar, @refno, @tip, 1, 1, 0, 3, @stkref, @carref, 0, 0, 0, 1, 1, 0, 0, 1,
                 p("@kdvtop", CDec(txtKdvTop.EditValue))
                 p("@neden", txtneden.Text.Trim)
                 cmd.ExecuteNonQuery()
-                ' As in the sale: KDVMATRAH and NET* hold the amount without VAT, KDVTUTAR the VAT.
+                ' As in the sale: KDVMATRAH and NETTUTAR hold the amount without VAT, NETFIYAT the unit
+                ' price without VAT, KDVTUTAR the VAT.
                 For i As Integer = 0 To dt.Rows.Count - 1
                     Dim r As DataRow = dt(i)
                     Dim matrah As Decimal = CDec(r("FATHARTUTAR")) / (1 + CDec(r("FATHARKDVYUZ")) / 100)
@@ -188,6 +189,7 @@ VALUES(@tar, @refno, @tip, 1, 1, 0, 3, @stkref, @carref, 0, 0, 0, 1, 1, 0, 0, 1,
                     p("@kulkod", KULKOD)
                     p("@matrah", matrah)
                     p("@kdv", CDec(r("FATHARTUTAR")) - matrah)
+                    p("@netfiyat", CDec(r("FATHARFIYAT")) / (1 + CDec(r("FATHARKDVYUZ")) / 100))
                     For Each ad As String In {"FATHARSTKKOD", "FATHARSTKCINS", "FATHARSTKBRM", "FATHARBARKOD", "FATHARMIKTAR", "FATHARFIYTIP", "FATHARFIYAT", "FATHARTUTAR", "FATHARKDVYUZ"}
                         p("@" & ad, r(ad))
                     Next
@@ -198,7 +200,7 @@ FATHARBARKOD,FATHARMIKTAR,FATHARFIYTIP,FATHARFIYAT,FATHARTUTAR,FATHARACIKLAMA,FA
 FATHARKDVTUTAR,FATHARTOPLAMTUT,FATHARSATKOD,FATHARNETTUTAR,FATHARNETFIYAT,FATHAREFATFLAG)
 VALUES(@tar, @refno, @tip, 1, 1, 0, 3, 1, @carkod, @sira, 1, @FATHARSTKKOD, @FATHARSTKCINS, @FATHARSTKBRM, @depo,
 @FATHARBARKOD, @FATHARMIKTAR, @FATHARFIYTIP, @FATHARFIYAT, @FATHARTUTAR, '', @FATHARKDVYUZ, @matrah,
-@kdv, @FATHARTUTAR, @kulkod, @matrah, @matrah, 0)"
+@kdv, @FATHARTUTAR, @kulkod, @matrah, @netfiyat, 0)"
                     cmd.ExecuteNonQuery()
                 Next
                 ' The return is owed to the receipt's customer: an open-account row, as the

@@ -579,7 +579,7 @@ FATHARKDVTUTAR,FATHARTOPLAMTUT,FATHARSATKOD,FATHARNETTUTAR,FATHARNETFIYAT,FATHAR
 '','" + isl.rakamcevir(stkkartkdv.ToString) + "','" + isl.rakamcevir(kdvtutar.ToString) + "','" +
                                 isl.rakamcevir(toplamtutar.ToString) + "',
 '" + isl.rakamcevir(stktutar.ToString) + "','" + SqlMetin(Program.KULKOD) + "','" + isl.rakamcevir(kdvtutar.ToString) + "','" +
-                                isl.rakamcevir(kdvtutar.ToString) + "','" + CStr(Belge) + "')"
+                                isl.rakamcevir((stkfiyat / (1 + (stkkartkdv / 100))).ToString) + "','" + CStr(Belge) + "')"
                             cmd3.ExecuteNonQuery()
                         Next
                         For i As Integer = 0 To GridView1.DataRowCount - 1
@@ -777,7 +777,7 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                                             isl.rakamcevir(toplamtutar.ToString) + "',
 '" + isl.rakamcevir(stktutar.ToString) + "','" + SqlMetin(Program.KULKOD) + "','" +
                                             isl.rakamcevir(kdvtutar.ToString) + "','" +
-                                            isl.rakamcevir(kdvtutar.ToString) + "','" + CStr(Belge) + "')"
+                                            isl.rakamcevir((stkfiyat / (1 + (stkkartkdv / 100))).ToString) + "','" + CStr(Belge) + "')"
                             cmd4.ExecuteNonQuery()
 
                         Next
@@ -959,7 +959,7 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
                             isl.rakamcevir(toplamtutar.ToString) + "',
                 '" + isl.rakamcevir(stktutar.ToString) + "','" + SqlMetin(Program.KULKOD) + "','" +
                             isl.rakamcevir(kdvtutar.ToString) + "','" +
-                            isl.rakamcevir(kdvtutar.ToString) + "','" + CStr(Belge) + "')"
+                            isl.rakamcevir((stkfiyat / (1 + (stkkartkdv / 100))).ToString) + "','" + CStr(Belge) + "')"
                         cmd4.ExecuteNonQuery()
 
                     Next

@@ -131,6 +131,25 @@ Public Class TahsilatTest
     End Sub
 
     <Fact>
+    Public Sub OkcOlmadanAcikHesapSatisiKapanmamisKaydedilirNetBirimFiyatla()
+        frm.txtbarkod.Text = "10002"
+        Ortam.Tus(frm.txtbarkod, Keys.Enter)
+        frm.txtcarkod.Text = "120 01 001"
+        frm.txtcarunvan.Text = "ÖRNEK GIDA LTD. ŞTİ."
+        Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                    t.SimpleButton15.PerformClick()
+                                                    t.chkOKC.Checked = False
+                                                    t.btnok.PerformClick()
+                                                End Sub)
+        frm.btnfis.PerformClick()
+        Assert.Equal({"1=262,50"}, Odemeler())
+        Assert.Equal(0, CInt(Ortam.Sorgu("select FATFISKAPFLAG from FATFIS where FATFISREFNO=" & ref).Rows(0)(0)))
+        ' EKMEK twice: the net price is the unit's, the net amount the line's.
+        Dim ekmek = Ortam.Sorgu("select FATHARMIKTAR, FATHARNETFIYAT, FATHARNETTUTAR from FATHAR where FATHARSTKKOD='10002' and FATHARREFNO=" & ref).Rows(0)
+        Assert.Equal("2/10,00/20,00", CDec(ekmek(0)).ToString("0") & "/" & CDec(ekmek(1)).ToString("0.00") & "/" & CDec(ekmek(2)).ToString("0.00"))
+    End Sub
+
+    <Fact>
     Public Sub PosTipiListedenSecilir()
         Dim satir = ""
         Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
