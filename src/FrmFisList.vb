@@ -14,18 +14,18 @@ Public Class FrmFisList
             List.Add(Program.ParamFisTip)
             List.Add(Program.ParamIadeFatFisTip)
             List.Add(Program.ParamHediyeFisTip)
-            Dim qq As String = ""
-            ' The list always holds four entries, so none of these branches match and qq stays
-            ' empty. Every type for the day is then listed.
+            Dim tipSarti As String = ""
+            ' The list always holds four entries, so none of these branches match and tipSarti
+            ' stays empty. Every type for the day is then listed.
             If List.Count = 0 Then
                 Msg.Mesaj("Lütfen Seçim Yapınız ...", True)
                 Return
             ElseIf List.Count = 1 Then
-                qq = "And FATFISTIPI=" & List(0).ToString & ""
+                tipSarti = "And FATFISTIPI=" & List(0).ToString & ""
             ElseIf List.Count = 2 Then
-                qq = "And (FATFISTIPI=" & List(0).ToString & " Or  FATFISTIPI=" & List(1).ToString & ")"
+                tipSarti = "And (FATFISTIPI=" & List(0).ToString & " Or  FATFISTIPI=" & List(1).ToString & ")"
             ElseIf List.Count = 3 Then
-                qq = "And FATFISTIPI=FATFISTIPI"
+                tipSarti = "And FATFISTIPI=FATFISTIPI"
             End If
 
             ' The shared connection may have been left open by an earlier failed call, and opening
@@ -50,7 +50,7 @@ Public Class FrmFisList
                 "ISNULL((SELECT SUM(FTTUTAR) FROM FATFISTOPLAM WHERE FTREFNO=FATFISREFNO AND FTISLTIP=2),0) AS ARA," & vbNewLine &
                 "ISNULL((SELECT SUM(FTTUTAR) FROM FATFISTOPLAM WHERE FTREFNO=FATFISREFNO AND FTISLTIP=6),0) AS BANKA," & vbNewLine &
                 "ISNULL((SELECT SUM(FTTUTAR) FROM FATFISTOPLAM WHERE FTREFNO=FATFISREFNO AND FTISLTIP=4),0) AS CEK" & vbNewLine &
-                "from FATFIS WHERE FATFISTAR=@fistar " & qq & ")SS"
+                "from FATFIS WHERE FATFISTAR=@fistar " & tipSarti & ")SS"
             ' FATFISTAR is matched against a yyyyMMdd string. If no date is picked, CDate throws,
             ' and the catch below leaves the grid as it was.
             cmd.Parameters.AddWithValue("@fistar", CDate(txtfistar.EditValue).ToString("yyyyMMdd"))
@@ -101,9 +101,8 @@ Public Class FrmFisList
             ' A negative handle means no data row is focused, such as a group or filter row.
             If GridView1.FocusedRowHandle >= 0 Then 'ekranda kullanıcı bir satıra tıkladıysa
 
-                Dim ahh = GridView1.GetFocusedRowCellValue("TRN")
-                Dim trn As Boolean = ahh.ToString
-                Dim fiptip As Integer = GridView1.GetFocusedRowCellValue("FATFISREFNO")
+                Dim trn As Boolean = GridView1.GetFocusedRowCellValue("TRN").ToString
+                Dim refno As Integer = GridView1.GetFocusedRowCellValue("FATFISREFNO")
 
 
                 Using detayForm As New FrmIadeFatura
@@ -120,7 +119,7 @@ Public Class FrmFisList
                 cmd.CommandText = "select  * from FATFIS WITH(NOLOCK) WHERE FATFISREFNO=@refno"
                 ' This one @refno parameter is reused by the FATHAR and FATFISTOPLAM queries
                 ' below. Only the command text changes.
-                cmd.Parameters.AddWithValue("@refno", CStr(fiptip))
+                cmd.Parameters.AddWithValue("@refno", CStr(refno))
                 Dim dtfis As New DataTable
                 Dim adaptr As New SqlClient.SqlDataAdapter(cmd)
                 adaptr.Fill(dtfis)
@@ -150,7 +149,7 @@ Public Class FrmFisList
                     If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
 
                     detayForm.txtIadeRefNo.Text = ""
-                    detayForm.txtRefNo.Text = CStr(fiptip)
+                    detayForm.txtRefNo.Text = CStr(refno)
 
                     detayForm.XtraTabControl1.SelectedTabPage = detayForm.tabdetay
                     detayForm.ShowDialog()
