@@ -56,9 +56,7 @@ Partial Public Class FrmIadeFatura
         Try
             ' Malzeme Grubu Kdv Toplamları Durum Gösterge
             Dim aux = 0D
-            aux = 0D
             Dim xkdv = 0D
-            xkdv = 0D
             Dim kdv As Decimal
 
             For aa As Integer = 0 To dt.Rows.Count - 1
