@@ -106,58 +106,58 @@ Public Class FrmFisList
 
 
                 Using detayForm As New FrmIadeFatura
-                'tarih
-                detayForm.txtfistar.EditValue = CDate(GridView1.GetFocusedRowCellValue("FATFISTAR").ToString)
-                detayForm.txtevrakno1.Text = GridView1.GetFocusedRowCellValue("FATFISSAAT").ToString
+                    'tarih
+                    detayForm.txtfistar.EditValue = CDate(GridView1.GetFocusedRowCellValue("FATFISTAR").ToString)
+                    detayForm.txtevrakno1.Text = GridView1.GetFocusedRowCellValue("FATFISSAAT").ToString
 
-                If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
-                Program.baglan.Open()
-
-                Dim cmd As New SqlClient.SqlCommand
-                cmd.Connection = Program.baglan
-                'ana tablo bilgileri
-                cmd.CommandText = "select  * from FATFIS WITH(NOLOCK) WHERE FATFISREFNO=@refno"
-                ' This one @refno parameter is reused by the FATHAR and FATFISTOPLAM queries
-                ' below. Only the command text changes.
-                cmd.Parameters.AddWithValue("@refno", CStr(refno))
-                Dim dtfis As New DataTable
-                Dim adaptr As New SqlClient.SqlDataAdapter(cmd)
-                adaptr.Fill(dtfis)
-                detayForm.dtfis = dtfis
-                If dtfis.Rows.Count > 0 Then
-
-
-                    detayForm.txtGenelTop.EditValue = CDec(dtfis(0)("FATFISGENTOPLAM").ToString.Trim)
-                    detayForm.txtCarKod.Text = dtfis(0)("FATFISCARKOD").ToString.Trim
-                    detayForm.txtbaslik.Text = dtfis(0)("FATFISCARUNVAN").ToString.Trim
-                    detayForm.CarUnvan = dtfis(0)("FATFISCARUNVAN").ToString.Trim
-                    '***
-                    'detay tablo bilgileri
-                    cmd.CommandText = "SELECT * FROM FATHAR WITH(NOLOCK) WHERE FATHARREFNO=@refno ORDER BY FATHARSIRANO"
-                    adaptr.SelectCommand = cmd
-                    Dim dt As New DataTable
-                    adaptr.Fill(dt)
-                    detayForm.GridControl2.DataSource = dt
-                    'odeme kısmı
-                    cmd.CommandText = "SELECT * FROM FATFISTOPLAM WHERE FTREFNO=@refno"
-                    adaptr.SelectCommand = cmd
-                    Dim dtToplam As New DataTable
-                    adaptr.Fill(dtToplam)
-                    detayForm.GridControl3.DataSource = dtToplam
-
-                    '*** form aktarımları bitti
                     If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
+                    Program.baglan.Open()
 
-                    detayForm.txtIadeRefNo.Text = ""
-                    detayForm.txtRefNo.Text = CStr(refno)
+                    Dim cmd As New SqlClient.SqlCommand
+                    cmd.Connection = Program.baglan
+                    'ana tablo bilgileri
+                    cmd.CommandText = "select  * from FATFIS WITH(NOLOCK) WHERE FATFISREFNO=@refno"
+                    ' This one @refno parameter is reused by the FATHAR and FATFISTOPLAM queries
+                    ' below. Only the command text changes.
+                    cmd.Parameters.AddWithValue("@refno", CStr(refno))
+                    Dim dtfis As New DataTable
+                    Dim adaptr As New SqlClient.SqlDataAdapter(cmd)
+                    adaptr.Fill(dtfis)
+                    detayForm.dtfis = dtfis
+                    If dtfis.Rows.Count > 0 Then
 
-                    detayForm.XtraTabControl1.SelectedTabPage = detayForm.tabdetay
-                    detayForm.ShowDialog()
-                Else
-                    ' When no FATFIS row has this reference, the dialog is not shown.
-                    If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
-                    Msg.Mesaj("İade Fişi Bulunamadı" & vbNewLine & "Muhasebe İle Görüşünüz ...", True)
-                End If
+
+                        detayForm.txtGenelTop.EditValue = CDec(dtfis(0)("FATFISGENTOPLAM").ToString.Trim)
+                        detayForm.txtCarKod.Text = dtfis(0)("FATFISCARKOD").ToString.Trim
+                        detayForm.txtbaslik.Text = dtfis(0)("FATFISCARUNVAN").ToString.Trim
+                        detayForm.CarUnvan = dtfis(0)("FATFISCARUNVAN").ToString.Trim
+                        '***
+                        'detay tablo bilgileri
+                        cmd.CommandText = "SELECT * FROM FATHAR WITH(NOLOCK) WHERE FATHARREFNO=@refno ORDER BY FATHARSIRANO"
+                        adaptr.SelectCommand = cmd
+                        Dim dt As New DataTable
+                        adaptr.Fill(dt)
+                        detayForm.GridControl2.DataSource = dt
+                        'odeme kısmı
+                        cmd.CommandText = "SELECT * FROM FATFISTOPLAM WHERE FTREFNO=@refno"
+                        adaptr.SelectCommand = cmd
+                        Dim dtToplam As New DataTable
+                        adaptr.Fill(dtToplam)
+                        detayForm.GridControl3.DataSource = dtToplam
+
+                        '*** form aktarımları bitti
+                        If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
+
+                        detayForm.txtIadeRefNo.Text = ""
+                        detayForm.txtRefNo.Text = CStr(refno)
+
+                        detayForm.XtraTabControl1.SelectedTabPage = detayForm.tabdetay
+                        detayForm.ShowDialog()
+                    Else
+                        ' When no FATFIS row has this reference, the dialog is not shown.
+                        If Program.baglan.State = ConnectionState.Open Then Program.baglan.Close()
+                        Msg.Mesaj("İade Fişi Bulunamadı" & vbNewLine & "Muhasebe İle Görüşünüz ...", True)
+                    End If
                 End Using
 
             End If

@@ -948,22 +948,22 @@ Public Class FrmGuncelle
                 Baglan.Close()
             End If
             Me.Invoke(New MethodInvoker(Sub()
-            btnguncelle.Enabled = True
-            LabelControl1.Visible = False
-            ProgressBarControl1.EditValue = 0
-            txtaciklama.Text = ""
-            txttoplamsayi.Text = ""
-            toplamsayi = 0
-            GroupControl1.Enabled = True
-            GroupControl2.Enabled = True
-            SimpleButton1.Enabled = True
-            SimpleButton2.Enabled = True
-            Msg.Mesaj("Güncelleme İşlemi Başarıyla Tamamlandı ...", False)
-            ' Disposing the tray icon removes it from the notification area before the form
-            ' closes.
-            NotifyIcon1.Dispose()
-            Me.Close()
-                                        End Sub))
+                btnguncelle.Enabled = True
+                LabelControl1.Visible = False
+                ProgressBarControl1.EditValue = 0
+                txtaciklama.Text = ""
+                txttoplamsayi.Text = ""
+                toplamsayi = 0
+                GroupControl1.Enabled = True
+                GroupControl2.Enabled = True
+                SimpleButton1.Enabled = True
+                SimpleButton2.Enabled = True
+                Msg.Mesaj("Güncelleme İşlemi Başarıyla Tamamlandı ...", False)
+                ' Disposing the tray icon removes it from the notification area before the form
+                ' closes.
+                NotifyIcon1.Dispose()
+                Me.Close()
+            End Sub))
         Catch ex As Exception
             ' Rollback can itself throw, for example when the connection has already broken. The
             ' inner catch keeps the rest of this handler running, so the connection is still
@@ -976,17 +976,17 @@ Public Class FrmGuncelle
                 Baglan.Close()
             End If
             Me.Invoke(New MethodInvoker(Sub()
-            Msg.Mesaj(ex.Message & vbCrLf & ex.StackTrace, True)
-            btnguncelle.Enabled = True
-            LabelControl1.Visible = False
-            ProgressBarControl1.EditValue = 0
-            txtaciklama.Text = ""
-            txttoplamsayi.Text = ""
-            GroupControl1.Enabled = True
-            GroupControl2.Enabled = True
-            SimpleButton1.Enabled = True
-            SimpleButton2.Enabled = True
-                                        End Sub))
+                Msg.Mesaj(ex.Message & vbCrLf & ex.StackTrace, True)
+                btnguncelle.Enabled = True
+                LabelControl1.Visible = False
+                ProgressBarControl1.EditValue = 0
+                txtaciklama.Text = ""
+                txttoplamsayi.Text = ""
+                GroupControl1.Enabled = True
+                GroupControl2.Enabled = True
+                SimpleButton1.Enabled = True
+                SimpleButton2.Enabled = True
+            End Sub))
         End Try
     End Sub
 

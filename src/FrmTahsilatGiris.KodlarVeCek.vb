@@ -6,11 +6,11 @@ Partial Public Class FrmTahsilatGiris
     Private Sub txtkaskod_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtkaskod.ButtonClick
         Try
             Using frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.Nakit)
-            If frm.ShowDialog = DialogResult.OK Then
-                ' Only the first selected row is used.
-                txtkaskod.Text = frm.Result(0).ODETIPKOD
-                txtkasadi.Text = frm.Result(0).ODETIPACIKLAMA
-            End If
+                If frm.ShowDialog = DialogResult.OK Then
+                    ' Only the first selected row is used.
+                    txtkaskod.Text = frm.Result(0).ODETIPKOD
+                    txtkasadi.Text = frm.Result(0).ODETIPACIKLAMA
+                End If
             End Using
         Catch ex As Exception
 
@@ -54,10 +54,10 @@ Partial Public Class FrmTahsilatGiris
     Private Sub txtBanKod_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtBanKod.ButtonClick
         Try
             Using frm As New FrmOdemTipList(FrmOdemTipList.OdemTip.KrediKartı)
-            If frm.ShowDialog = DialogResult.OK Then
-                txtBanKod.Text = frm.Result(0).ODETIPKOD
-                txtBanAciklama.Text = frm.Result(0).ODETIPACIKLAMA
-            End If
+                If frm.ShowDialog = DialogResult.OK Then
+                    txtBanKod.Text = frm.Result(0).ODETIPKOD
+                    txtBanAciklama.Text = frm.Result(0).ODETIPACIKLAMA
+                End If
             End Using
         Catch ex As Exception
 

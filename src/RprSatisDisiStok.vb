@@ -45,23 +45,23 @@ Public Class RprSatisDisiStok
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Using Sql As New SqlClient.SqlCommand
-            Sql.Connection = Baglan
-            ' The TOP 1 subquery yields one type code per row, or NULL when no type matches.
-            Sql.CommandText = "select (SELECT TOP 1 STKFTKOD FROM STKFISTIP WHERE STKFTNO=STKHARTIPI)STKFTKOD,STKHARTAR," & vbCrLf _
-                 & "STKHARSTKKOD,STKHARSTKCINS,STKHARMIKTAR,STKHARFIYAT,STKHARTUTAR from STKHAR WHERE STKHARKAYNAK=1 AND STKHARGCFLAG=2 AND STKHAROZELFIS=0 AND STKHARDEPO=0 " & vbCrLf _
-                 & "and STKHARTAR >= @ILKTAR AND STKHARTAR < @SONTAR" & vbCrLf _
-                 & "ORDER BY STKHARTAR DESC"
-            ' Both bounds drop their time part; the upper bound is the start of the day after the end date, so the whole end date is included.
-            Sql.Parameters.Add("@ILKTAR", SqlDbType.DateTime).Value = CDate(txtIlkTarih.EditValue).Date
-            Sql.Parameters.Add("@SONTAR", SqlDbType.DateTime).Value = CDate(txtSonTarih.EditValue).Date.AddDays(1)
+                Sql.Connection = Baglan
+                ' The TOP 1 subquery yields one type code per row, or NULL when no type matches.
+                Sql.CommandText = "select (SELECT TOP 1 STKFTKOD FROM STKFISTIP WHERE STKFTNO=STKHARTIPI)STKFTKOD,STKHARTAR," & vbCrLf _
+                     & "STKHARSTKKOD,STKHARSTKCINS,STKHARMIKTAR,STKHARFIYAT,STKHARTUTAR from STKHAR WHERE STKHARKAYNAK=1 AND STKHARGCFLAG=2 AND STKHAROZELFIS=0 AND STKHARDEPO=0 " & vbCrLf _
+                     & "and STKHARTAR >= @ILKTAR AND STKHARTAR < @SONTAR" & vbCrLf _
+                     & "ORDER BY STKHARTAR DESC"
+                ' Both bounds drop their time part; the upper bound is the start of the day after the end date, so the whole end date is included.
+                Sql.Parameters.Add("@ILKTAR", SqlDbType.DateTime).Value = CDate(txtIlkTarih.EditValue).Date
+                Sql.Parameters.Add("@SONTAR", SqlDbType.DateTime).Value = CDate(txtSonTarih.EditValue).Date.AddDays(1)
 
-            Using adp As New SqlClient.SqlDataAdapter(Sql)
-            Dim dt As New DataTable()
-            adp.Fill(dt)
-            ' Each run binds a new table, replacing the previous results rather than adding to
-            ' them.
-            GridControl1.DataSource = dt
-            End Using
+                Using adp As New SqlClient.SqlDataAdapter(Sql)
+                    Dim dt As New DataTable()
+                    adp.Fill(dt)
+                    ' Each run binds a new table, replacing the previous results rather than adding to
+                    ' them.
+                    GridControl1.DataSource = dt
+                End Using
             End Using
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception

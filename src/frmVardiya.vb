@@ -29,17 +29,17 @@ Public Class FrmVardiya
             Dim ImpBaglan As New SqlConnection(AnaBaglan.ConnectionString)
             Using MikroBaglan As New SqlConnection(Baglan.ConnectionString)
 
-            ' The connection is opened only for the ÖKC document type.
-            If chkOkc.Checked = True Then
-                If MikroBaglan.State = ConnectionState.Open Then MikroBaglan.Close()
-                MikroBaglan.Open()
+                ' The connection is opened only for the ÖKC document type.
+                If chkOkc.Checked = True Then
+                    If MikroBaglan.State = ConnectionState.Open Then MikroBaglan.Close()
+                    MikroBaglan.Open()
 
-                Dim BelgeCommand As New SqlCommand
-                BelgeCommand.Connection = MikroBaglan
+                    Dim BelgeCommand As New SqlCommand
+                    BelgeCommand.Connection = MikroBaglan
 
-                BelgeCommand.CommandText = ""
+                    BelgeCommand.CommandText = ""
 
-            End If
+                End If
             End Using
 
 
