@@ -51,7 +51,8 @@ Public Class RprSatisDisiStok
                      & "STKHARSTKKOD,STKHARSTKCINS,STKHARMIKTAR,STKHARFIYAT,STKHARTUTAR from STKHAR WHERE STKHARKAYNAK=1 AND STKHARGCFLAG=2 AND STKHAROZELFIS=0 AND STKHARDEPO=0 " & vbCrLf _
                      & "and STKHARTAR >= @ILKTAR AND STKHARTAR < @SONTAR" & vbCrLf _
                      & "ORDER BY STKHARTAR DESC"
-                ' Both bounds drop their time part; the upper bound is the start of the day after the end date, so the whole end date is included.
+                ' Both bounds drop their time part; the upper bound is the start of the day after the
+                ' end date, so the whole end date is included.
                 Sql.Parameters.Add("@ILKTAR", SqlDbType.DateTime).Value = CDate(txtIlkTarih.EditValue).Date
                 Sql.Parameters.Add("@SONTAR", SqlDbType.DateTime).Value = CDate(txtSonTarih.EditValue).Date.AddDays(1)
 
@@ -63,7 +64,6 @@ Public Class RprSatisDisiStok
                     GridControl1.DataSource = dt
                 End Using
             End Using
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.Hata(ex)
         Finally
