@@ -489,8 +489,8 @@ VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCe
 
                         ' irsaliyekapat is set here from the payment rows before saving, as in
                         ' the device branch, so a type "1" row stores 0 in FATFISKAPFLAG and its
-                        ' absence stores 1. The payment loop below also uses it to choose the
-                        ' FaturaYaz form type.
+                        ' absence stores 1. It also chooses the FaturaYaz form type after the
+                        ' save.
                         For i As Integer = 0 To GridView1.DataRowCount - 1
                             If GridView1.GetRowCellValue(i, "FTISLTIP").ToString.Trim = "1" Then irsaliyekapat = True
                         Next
@@ -583,13 +583,6 @@ FATHARKDVTUTAR,FATHARTOPLAMTUT,FATHARSATKOD,FATHARNETTUTAR,FATHARNETFIYAT,FATHAR
                             cmd3.ExecuteNonQuery()
                         Next
                         For i As Integer = 0 To GridView1.DataRowCount - 1
-                            Dim stlktip As String = GridView1.GetRowCellValue(i, "FTISLTIP").ToString.Trim
-                            Select Case stlktip
-                                Case "1"
-                                    irsaliyekapat = True
-                                Case Else
-
-                            End Select
                             cmd3.CommandText =
                               "INSERT INTO FATFISTOPLAM(FTREFNO,FTISLTIP,FTTUTAR,FTISLKOD,FTKARTACIK,FTKARTKOD)
 VALUES('" + CStr(Program.ParamFatFisRefNo) + "','" + SqlMetin(GridView1.GetRowCellValue(i, "FTISLTIP").ToString.Trim) +
