@@ -383,12 +383,13 @@ Partial Public Class FrmTransfer
                     If ReflistValue.EndsWith(",") Then ReflistValue = ReflistValue.Substring(0, ReflistValue.Length - 1)
                     ' Totals are summed per date, and text fields use MAX because the merged
                     ' receipts share one header. Only the first row returned is read, and it
-                    ' builds the single Z-report invoice.
+                    ' builds the single Z-report invoice. As in the other blocks, only receipts
+                    ' whose FATFISTRNREFNO is 0 are merged; those already transferred are left out.
                     komut3.CommandText = "select FATFISTAR," & vbCrLf &
                         "SUM(FATFISMALTOP) FATFISMALTOP,SUM(FATFISKDVTUTARI)FATFISKDVTUTARI,SUM(FATFISGENTOPLAM)FATFISGENTOPLAM," & vbCrLf &
                         "SUM(FATFISBRUTTOPLAM) FATFISBRUTTOPLAM,SUM(FATFISARATOPLAM) FATFISARATOPLAM,SUM(FATFISKDVMATRAHI) FATFISKDVMATRAHI," & vbCrLf &
                         "max(FATFISANADEPO) FATFISANADEPO,MAX(FATFISCARUNVAN) FATFISCARUNVAN,max(FATFISISYKOD) FATFISISYKOD " & vbCrLf &
-                        "from FATFIS where FATFISREFNO IN (" & ReflistValue & ") GROUP BY FATFISTAR"
+                        "from FATFIS where FATFISREFNO IN (" & ReflistValue & ") AND FATFISTRNREFNO=0 GROUP BY FATFISTAR"
                     Dim sqlkmt10 As SqlDataReader = komut3.ExecuteReader
                     If sqlkmt10.Read Then
                         ' The Z invoice uses fixed values: type ParamFisTip, GCFLAG 2, KAYNAK 3,
@@ -444,7 +445,7 @@ Partial Public Class FrmTransfer
                             "FATHARSTKBRM, FATHARDEPOKOD, FATHARBARKOD, FATHAROZDESKOD, FATHARBENZERKOD, FATHARMIKTAR,FATHARFIYTIP, FATHARFIYAT, FATHARTUTAR," & vbCrLf &
                             "FATHAROZKOD,(SELECT top 1 FATFISEVRAKNO1 FROM FATFIS WITH(NOLOCK) WHERE FATFISREFNO=FATHARREFNO) FATHARACIKLAMA, FATHARKDVYUZ, FATHARISKYUZ1, FATHARISKYUZ2, FATHARISKYUZ3, FATHARISKYUZ4, FATHARISKYUZ5, FATHARISKYTUT1,FATHARTOPLAMIND," & vbCrLf &
                             "FATHARKDVMATRAH, FATHARKDVTUTAR, FATHARTOPLAMTUT, FATHARVADETAR, FATHARACIKLAMA1, FATHARACIKLAMA2, FATHARACIKLAMA3," & vbCrLf &
-                            "FATHARMASMER,FATHARSATKOD,FATHARNETTUTAR, FATHARNETFIYAT,FATHAROTVMATRAH, FATHAROTVORAN, FATHAROTVFIYAT, FATHARTOPOTV,FATHAREFATFLAG from FATHAR WITH(NOLOCK) WHERE FATHARREFNO IN (" & ReflistValue & ")"
+                            "FATHARMASMER,FATHARSATKOD,FATHARNETTUTAR, FATHARNETFIYAT,FATHAROTVMATRAH, FATHAROTVORAN, FATHAROTVFIYAT, FATHARTOPOTV,FATHAREFATFLAG from FATHAR WITH(NOLOCK) WHERE FATHARREFNO IN (SELECT FATFISREFNO FROM FATFIS WHERE FATFISREFNO IN (" & ReflistValue & ") AND FATFISTRNREFNO=0)"
                         Dim sda5 As New SqlDataAdapter(komut3)
                         Dim dt5 As New DataTable
                         sda5.Fill(dt5)
@@ -614,7 +615,7 @@ Partial Public Class FrmTransfer
 
                         ' Every receipt merged into the Z invoice is marked with the same FatRef.
                         ' That single invoice number then stands for all of them.
-                        komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & FatRef & "' WHERE FATFISREFNO IN (" & ReflistValue.ToString & ")"
+                        komut3.CommandText = "update FATFIS SET FATFISTRNREFNO='" & FatRef & "' WHERE FATFISREFNO IN (" & ReflistValue.ToString & ") AND FATFISTRNREFNO=0"
                         Isaretler.Add(komut3.CommandText)
 
                         ' This block writes no customer slip, so CarRef is not advanced.
