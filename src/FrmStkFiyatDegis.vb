@@ -68,6 +68,8 @@ values(@TRNKOD,2,1)"
             ' Reloads the list so the grid matches the database after the inserts.
             liste()
         Catch ex As Exception
+            If baglan.State = ConnectionState.Open Then baglan.Close()
+            Msg.Mesaj(ex.Message, True)
         End Try
     End Sub
 

@@ -212,6 +212,19 @@ Public Class EtiketTest
     End Sub
 
     <Fact>
+    Public Sub AktarimaYazilamazsaHataSoylenir()
+        Dim frm = Listele("UPDATE STKFIYAT SET STKFIYTUTAR=12.5 WHERE STKFIYSTKKOD='10002' AND STKFIYNO=1", 1)
+        frm.GridView1.SelectRow(0)
+        ' The company database cannot be reached under this name.
+        Program.SirketName = "YOK" & sirket
+        Ortam.Onay = True
+        frm.BarLargeButtonItem1.PerformClick()
+        Assert.Equal(2, Ortam.Kutular.Count)
+        Assert.DoesNotContain("Başarıyla", Ortam.Kutular(1))
+        Assert.Equal(ConnectionState.Closed, Program.baglan.State)
+    End Sub
+
+    <Fact>
     Public Sub FiyatTipiSecilmedenListelenmez()
         Dim frm = Listele("UPDATE STKFIYAT SET STKFIYTUTAR=12.5 WHERE STKFIYSTKKOD='10002' AND STKFIYNO=1", 1)
         frm.txtAnaFiyTip.EditValue = Nothing
