@@ -126,7 +126,6 @@ Partial Public Class FrmTahsilatGiris
             End If
         Next
         JsonStr &= "] }"
-        Program.ParamAcikHesCalFlag = True
         If Program.ParamAcikHesCalFlag Then
             ' When the customer is the default customer in ParamCarKod, the open-account tab is
             ' hidden. Any other customer opens on that tab.

@@ -131,6 +131,21 @@ Public Class TahsilatTest
     End Sub
 
     <Fact>
+    Public Sub AcikHesapTanimdaKapaliysaSekmesiGosterilmez()
+        ' TANACIKHESCALFLAG 0, as the start reads it.
+        Program.ParamAcikHesCalFlag = False
+        frm.txtcarkod.Text = "120 01 001"
+        frm.txtcarunvan.Text = "ÖRNEK GIDA LTD. ŞTİ."
+        Dim gorunur = True
+        Ortam.AcilincaYap(Of FrmTahsilatGiris)(Sub(t)
+                                                    gorunur = t.tabacikhesap.PageVisible
+                                                    t.btncancel.PerformClick()
+                                                End Sub)
+        frm.btnfis.PerformClick()
+        Assert.False(gorunur)
+    End Sub
+
+    <Fact>
     Public Sub OkcOlmadanAcikHesapSatisiKapanmamisKaydedilirNetBirimFiyatla()
         frm.txtbarkod.Text = "10002"
         Ortam.Tus(frm.txtbarkod, Keys.Enter)
